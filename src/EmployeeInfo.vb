@@ -1,0 +1,27 @@
+Option Strict Off
+Option Explicit On
+Module EmployeeInfo
+    Dim dbh As New DBHelper
+    Dim varRtn As Object
+
+    ''' <summary>
+    ''' Returns Employment_Department for the given SSN. If no row matches, the recordset stays at
+    ''' EOF and reading NUM raises an error.
+    ''' </summary>
+    Function EmpDept(ByVal strSSN As String) As Integer
+        Dim records As ADODB.Recordset
+        records = New ADODB.Recordset
+        records.ActiveConnection = mcnnPayPayroll
+
+        records.CursorType = ADODB.CursorTypeEnum.adOpenDynamic
+        records.Open("Select Employment.Employment_Department as NUM FROM Employment  WHERE ((Employment.SSN ='" & Replace(strSSN, "'", "''") & "'));")
+        If records.RecordCount > 0 Then records.MoveFirst()
+
+        EmpDept = records.Fields("NUM").Value
+        records.Close()
+
+        records = Nothing
+
+    End Function
+
+End Module

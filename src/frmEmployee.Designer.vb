@@ -1,0 +1,49 @@
+Partial Class frmEmployee
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtUD5Input As System.Windows.Forms.TextBox
+    Friend WithEvents lblUD4 As System.Windows.Forms.Label
+    Friend WithEvents txtUD4Input As System.Windows.Forms.TextBox
+    Friend WithEvents lblUD3 As System.Windows.Forms.Label
+    Friend WithEvents txtUD3Input As System.Windows.Forms.TextBox
+    Friend WithEvents lblUD2 As System.Windows.Forms.Label
+    Friend WithEvents txtUD2Input As System.Windows.Forms.TextBox
+    Friend WithEvents lblUD1 As System.Windows.Forms.Label
+    Friend WithEvents txtUD1Input As System.Windows.Forms.TextBox
+    Friend WithEvents lblTermination As System.Windows.Forms.Label
+    Friend WithEvents txtTermination As System.Windows.Forms.TextBox
+    Friend WithEvents lblHire As System.Windows.Forms.Label
+    Friend WithEvents txtHire As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtNumOfAllowances As System.Windows.Forms.TextBox
+    Friend WithEvents txtFedIncomeTaxAdditional As System.Windows.Forms.TextBox
+    Friend WithEvents lblMaritalStatus As System.Windows.Forms.Label
+    Friend WithEvents cboMaritalStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblAdditionaltax As System.Windows.Forms.Label
+    Friend WithEvents lblFedAllowances As System.Windows.Forms.Label
+    Friend WithEvents cboEmploymentCounty As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEmpCounty As System.Windows.Forms.Label
+    Friend WithEvents cboResidentStatusState As System.Windows.Forms.ComboBox
+    Friend WithEvents cboEmploymentState As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEmpState As System.Windows.Forms.Label
+    Friend WithEvents cboMaritalStatusState As System.Windows.Forms.ComboBox
+    Friend WithEvents lblMaritalStatusState As System.Windows.Forms.Label
+    Friend WithEvents lblResidentStatusState As System.Windows.Forms.Label
+    Friend WithEvents lblNumofAllowancesState As System.Windows.Forms.Label
+    Friend WithEvents txtNumofAllowancesState As System.Windows.Forms.TextBox
+    Friend WithEvents lblNumofAllowancesState1 As System.Windows.Forms.Label
+    Friend WithEvents txtNumofAllowancesState1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtStateIncomeTaxAdditional As System.Windows.Forms.TextBox
+    Friend WithEvents lblStateTaxPctFedTax As System.Windows.Forms.Label
+    Friend WithEvents txtStateTaxPctFedTax As System.Windows.Forms.TextBox
+    Friend WithEvents lblStateIncomeTaxAdditional As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkFedIncomeTax As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFedUnempTax As System.Windows.Forms.CheckBox
+    Friend WithEvents chkStateUnempTax As System.Windows.Forms.CheckBox
+    Friend WithEvents chkStateIncomeTax As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedicareTax As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSocialSecurityTax As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEmpTerminated As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,555 @@
+Option Compare Text
+
+Partial Public Class frmPayroll
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+#End Region
+
+#Region "Variables"
+
+#End Region
+
+#Region "Events"
+
+    ''' <summary>
+    ''' Fills dtDeductions in place and labels both copies of each of the five deduction slots and
+    ''' five wage slots, then shows only the slots that have a description.
+    ''' </summary>
+    Private Sub LoadUDData(ByVal dtDeductions As DataTable)
+        Dim sql As String
+        sql = "SELECT * FROM UDPayrollDeductions Order by  ID"
+        dbh.GetTable(dtDeductions, sql, mstrCnnPayroll)
+        ' Any rows at all means rows 0 to 4 are read directly, so the table needs at least five
+        ' rows or this throws. With no rows, every label is blanked.
+        If dtDeductions.Rows.Count > 0 Then
+            lblUDInput1.Text = dtDeductions.Rows(0)("Description").ToString
+            lblUDInput2.Text = dtDeductions.Rows(1)("Description").ToString
+            lblUDInput3.Text = dtDeductions.Rows(2)("Description").ToString
+            lblUDInput4.Text = dtDeductions.Rows(3)("Description").ToString
+            lblUDInput5.Text = dtDeductions.Rows(4)("Description").ToString
+
+            lblUD1.Text = dtDeductions.Rows(0)("Description").ToString
+            lblUD2.Text = dtDeductions.Rows(1)("Description").ToString
+            lblUD3.Text = dtDeductions.Rows(2)("Description").ToString
+            lblUD4.Text = dtDeductions.Rows(3)("Description").ToString
+            lblUD5.Text = dtDeductions.Rows(4)("Description").ToString
+        Else
+            lblUDInput1.Text = ""
+            lblUDInput2.Text = ""
+            lblUDInput3.Text = ""
+            lblUDInput4.Text = ""
+            lblUDInput5.Text = ""
+
+            lblUD1.Text = ""
+            lblUD2.Text = ""
+            lblUD3.Text = ""
+            lblUD4.Text = ""
+            lblUD5.Text = ""
+
+        End If
+
+        'Determine if User Defined Deduction is not taxable 
+        If dtDeductions.Rows.Count > 0 Then
+            ' Only slots with a description get a marker. "*" means not taxable and "^" means not
+            ' FICA taxable. A row that is neither gives "^* Dental", and a taxable row gives "
+            ' Dental".
+            If Len(lblUDInput1.Text) > 0 Then
+                Dim Str As String = ""
+                If Not dtDeductions.Rows(0)("taxable") Then Str = "*"
+                If Not dtDeductions.Rows(0)("FICAtaxable") Then Str = "^" & Str
+                lblUDInput1.Text = Str & " " & dtDeductions.Rows(0)("Description").ToString
+                lblUD1.Text = Str & " " & dtDeductions.Rows(0)("Description").ToString
+            End If
+            If Len(lblUDInput2.Text) > 0 Then
+                Dim Str As String = ""
+                If Not dtDeductions.Rows(1)("taxable") Then Str = "*"
+                If Not dtDeductions.Rows(1)("FICAtaxable") Then Str = "^" & Str
+                lblUDInput2.Text = Str & " " & dtDeductions.Rows(1)("Description").ToString
+                lblUD2.Text = Str & " " & dtDeductions.Rows(1)("Description").ToString
+            End If
+            If Len(lblUDInput3.Text) > 0 Then
+                Dim Str As String = ""
+                If Not dtDeductions.Rows(2)("taxable") Then Str = "*"
+                If Not dtDeductions.Rows(2)("FICAtaxable") Then Str = "^" & Str
+                lblUDInput3.Text = Str & " " & dtDeductions.Rows(2)("Description").ToString
+                lblUD3.Text = Str & " " & dtDeductions.Rows(2)("Description").ToString
+            End If
+            If Len(lblUDInput4.Text) > 0 Then
+                Dim Str As String = ""
+                If Not dtDeductions.Rows(3)("taxable") Then Str = "*"
+                If Not dtDeductions.Rows(3)("FICAtaxable") Then Str = "^" & Str
+                lblUDInput4.Text = Str & " " & dtDeductions.Rows(3)("Description").ToString
+                lblUD4.Text = Str & " " & dtDeductions.Rows(3)("Description").ToString
+            End If
+            If Len(lblUDInput5.Text) > 0 Then
+                Dim Str As String = ""
+                If Not dtDeductions.Rows(4)("taxable") Then Str = "*"
+                If Not dtDeductions.Rows(4)("FICAtaxable") Then Str = "^" & Str
+                lblUDInput5.Text = Str & " " & dtDeductions.Rows(4)("Description").ToString
+                lblUD5.Text = Str & " " & dtDeductions.Rows(4)("Description").ToString
+            End If
+
+        End If
+
+
+        ' The wage descriptions go into the form-level dtWageDesc rather than a parameter. A
+        ' non-empty table has the same five-row need as the deductions.
+        sql = "SELECT * FROM UDPayrollWages Order by  ID"
+        dbh.GetTable(dtWageDesc, sql, mstrCnnPayroll)
+        If dtWageDesc.Rows.Count > 0 Then
+            lblUDWage1.Text = dtWageDesc.Rows(0)("Description").ToString
+            lblUDWage2.Text = dtWageDesc.Rows(1)("Description").ToString
+            lblUDWage3.Text = dtWageDesc.Rows(2)("Description").ToString
+            lblUDWage4.Text = dtWageDesc.Rows(3)("Description").ToString
+            lblUDWage5.Text = dtWageDesc.Rows(4)("Description").ToString
+
+            lblUDWage1A.Text = dtWageDesc.Rows(0)("Description").ToString
+            lblUDWage2A.Text = dtWageDesc.Rows(1)("Description").ToString
+            lblUDWage3A.Text = dtWageDesc.Rows(2)("Description").ToString
+            lblUDWage4A.Text = dtWageDesc.Rows(3)("Description").ToString
+            lblUDWage5A.Text = dtWageDesc.Rows(4)("Description").ToString
+        Else
+            lblUDWage1.Text = ""
+            lblUDWage2.Text = ""
+            lblUDWage3.Text = ""
+            lblUDWage4.Text = ""
+            lblUDWage5.Text = ""
+
+            lblUDWage1A.Text = ""
+            lblUDWage2A.Text = ""
+            lblUDWage3A.Text = ""
+            lblUDWage4A.Text = ""
+            lblUDWage5A.Text = ""
+        End If
+
+
+        ' Every symbol is reset to "$" first, so a slot that was "%" on an earlier load does not
+        ' keep its old sign.
+        lblUD1Symbol.Text = "$"
+        lblUD2Symbol.Text = "$"
+        lblUD3Symbol.Text = "$"
+        lblUD4Symbol.Text = "$"
+        lblUD5Symbol.Text = "$"
+
+        ' PctofIncome is tested as a Boolean for each of the five rows.
+        If dtDeductions.Rows.Count > 0 Then
+            'Show the % sign if its a percent deduction.
+            With dtDeductions
+                If .Rows(0)("PctofIncome") Then lblUD1Symbol.Text = "%"
+                If .Rows(1)("PctofIncome") Then lblUD2Symbol.Text = "%"
+                If .Rows(2)("PctofIncome") Then lblUD3Symbol.Text = "%"
+                If .Rows(3)("PctofIncome") Then lblUD4Symbol.Text = "%"
+                If .Rows(4)("PctofIncome") Then lblUD5Symbol.Text = "%"
+            End With
+        End If
+
+        'If any of the UD Pay wage types are used then make them visible.
+        If Len(Trim(lblUDWage1.Text)) = 0 Then
+            ' A blank or whitespace-only wage description hides that slot's input boxes on both
+            ' tabs and its symbol.
+            txtUDPay1Val.Visible = False
+            txtUDPay1ValA.Visible = False
+            lblUDPay1Symbol.Visible = False
+        Else
+            txtUDPay1Val.Visible = True
+            txtUDPay1ValA.Visible = True
+            lblUDPay1Symbol.Visible = True
+        End If
+        If Len(Trim(lblUDWage2.Text)) = 0 Then
+            txtUDPay2Val.Visible = False
+            txtUDPay2ValA.Visible = False
+            lblUDPay2Symbol.Visible = False
+        Else
+            txtUDPay2Val.Visible = True
+            txtUDPay2ValA.Visible = True
+            lblUDPay2Symbol.Visible = True
+        End If
+        If Len(Trim(lblUDWage3.Text)) = 0 Then
+            txtUDPay3Val.Visible = False
+            txtUDPay3ValA.Visible = False
+            lblUDPay3Symbol.Visible = False
+        Else
+            txtUDPay3Val.Visible = True
+            txtUDPay3ValA.Visible = True
+            lblUDPay3Symbol.Visible = True
+        End If
+        If Len(Trim(lblUDWage4.Text)) = 0 Then
+            txtUDPay4Val.Visible = False
+            txtUDPay4ValA.Visible = False
+            lblUDPay4Symbol.Visible = False
+        Else
+            txtUDPay4Val.Visible = True
+            txtUDPay4ValA.Visible = True
+            lblUDPay4Symbol.Visible = True
+        End If
+        If Len(Trim(lblUDWage5.Text)) = 0 Then
+            txtUDPay5Val.Visible = False
+            txtUDPay5ValA.Visible = False
+            lblUDPay5Symbol.Visible = False
+        Else
+            txtUDPay5Val.Visible = True
+            txtUDPay5ValA.Visible = True
+            lblUDPay5Symbol.Visible = True
+        End If
+
+        ' The pay heading shows only when at least one wage slot is in use.
+        If txtUDPay1Val.Visible Or txtUDPay2Val.Visible Or txtUDPay3Val.Visible _
+            Or txtUDPay4Val.Visible Or txtUDPay5Val.Visible Then
+            lblPay.Visible = True
+        Else
+            lblPay.Visible = False
+        End If
+        grpUDInputs.Visible = True
+
+        'Second tab page
+
+        'If any of the UD deductions are used then make them visible.
+        If Len(Trim(lblUD1.Text)) = 0 Then
+            ' The test sees the label after the marker prefix. A whitespace-only description with
+            ' a "*" or "^" marker still counts as in use.
+            txtUD1Val.Visible = False
+            txtUD1Input.Visible = False
+            lblUD1Symbol.Visible = False
+        Else
+            txtUD1Val.Visible = True
+            txtUD1Input.Visible = True
+            lblUD1Symbol.Visible = True
+        End If
+        If Len(Trim(lblUD2.Text)) = 0 Then
+            txtUD2Val.Visible = False
+            txtUD2Input.Visible = False
+            lblUD2Symbol.Visible = False
+        Else
+            txtUD2Val.Visible = True
+            txtUD2Input.Visible = True
+            lblUD2Symbol.Visible = True
+        End If
+        If Len(Trim(lblUD3.Text)) = 0 Then
+            txtUD3Val.Visible = False
+            txtUD3Input.Visible = False
+            lblUD3Symbol.Visible = False
+        Else
+            txtUD3Val.Visible = True
+            txtUD3Input.Visible = True
+            lblUD3Symbol.Visible = True
+        End If
+        If Len(Trim(lblUD4.Text)) = 0 Then
+            txtUD4Val.Visible = False
+            txtUD4Input.Visible = False
+            lblUD4Symbol.Visible = False
+        Else
+            txtUD4Val.Visible = True
+            txtUD4Input.Visible = True
+            lblUD4Symbol.Visible = True
+        End If
+        If Len(Trim(lblUD5.Text)) = 0 Then
+            txtUD5Val.Visible = False
+            txtUD5Input.Visible = False
+            lblUD5Symbol.Visible = False
+        Else
+            txtUD5Val.Visible = True
+            txtUD5Input.Visible = True
+            lblUD5Symbol.Visible = True
+
+        End If
+        ' This decides the group's final visibility from the deduction inputs alone. Wage slots do
+        ' not keep it shown.
+        If txtUD1Input.Visible Or txtUD2Input.Visible Or txtUD3Input.Visible Or _
+            txtUD4Input.Visible Or txtUD5Input.Visible Then
+            grpUDInputs.Visible = True
+        Else
+            grpUDInputs.Visible = False
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' Closes the form unless a field holds invalid input or a pending save fails validation. In
+    ''' both of those cases the user stays on the record.
+    ''' </summary>
+    Private Sub btnHome_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHome.Click
+        Try
+            Cursor = Cursors.WaitCursor
+            ' A Leave handler set this flag and put focus back on the bad field, so the form must
+            ' not close.
+            If mblnInputError Then
+                Cursor = Cursors.Arrow
+                Exit Sub
+            End If
+            If mblnSaveData Then
+                If Not ValidateAndSaveData() Then
+                    Cursor = Cursors.Arrow
+                    Exit Sub
+                End If
+            End If
+            Me.Close()
+            Cursor = Cursors.Arrow
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            ' Runs on every path, so the cursor is restored even after an exception.
+            Cursor = Cursors.Arrow
+        End Try
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+     Handles btnCancel.Click
+        Cursor = Cursors.WaitCursor
+        CancelRowUpdate()
+        Cursor = Cursors.Arrow
+    End Sub
+
+    Private Sub btnNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNext.Click
+        ' At the last record nothing happens, and nothing is saved.
+        If mintRow < mintRowCount - 1 Then
+            'Determine if there have been any changes via the RowUpdated event.
+            If mblnSaveData Then
+                If Not ValidateAndSaveData() Then
+                    Cursor = Cursors.Arrow
+                    Exit Sub
+                End If
+            End If
+            mintRow = mintRow + 1
+            ' Column 0 of the grid row holds the key used to rebind the next record.
+            mstrSSN = mdataGrid.Item(mintRow, 0)
+            ' The flag stays up while binding, so RowChanged does not mark the freshly loaded
+            ' record as changed.
+            mblnLoading = True
+            InitilizeBinding()
+            mblnLoading = False
+            lblPage.Text = RecordCounter()
+        End If
+    End Sub
+
+    Private Sub btnPrevious_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrevious.Click
+        ' Pending changes are saved before the bounds check, so a save can happen even when
+        ' already on the first record.
+        If mblnSaveData Then
+            If Not ValidateAndSaveData() Then
+                Cursor = Cursors.Arrow
+                Exit Sub
+            End If
+        End If
+        If mintRow > 0 Then
+            mintRow = mintRow - 1
+            mstrSSN = mdataGrid.Item(mintRow, 0)
+            mblnLoading = True
+            InitilizeBinding()
+            mblnLoading = False
+        End If
+        lblPage.Text = RecordCounter()
+    End Sub
+
+    Protected Sub RowChanged(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
+        ' Only edits made after loading mark the record dirty and enable Cancel.
+        If Not mblnLoading Then
+            btnCancel.Enabled = True
+            mblnSaveData = True
+        End If
+    End Sub
+
+    Private Sub txtHrsRegular_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHrsRegular.Leave
+        ' Cleared on every Leave, so a later valid exit from any checked field unblocks closing.
+        mblnInputError = False
+        ' Recalculation runs only after a real edit, not when the user just tabs through.
+        If txtHrsRegular.Modified Then
+            ErrorProvider1.SetError(txtHrsRegular, "")
+            If Not IsNumeric(txtHrsRegular.Text) Then
+                'Assume empty text box consists of only spaces
+                If Trim(txtHrsRegular.Text) = "" Then
+                    ' Blank text is shown as 0 and the handler returns here.
+                    txtHrsRegular.Text = 0
+                    Exit Sub
+                Else
+                    ' The message reads "greater than or equal to zero", but the only check is
+                    ' IsNumeric. Focus goes back to the field, and the flag blocks btnHome.
+                    ErrorProvider1.SetError(txtHrsRegular, "Must be greater than or equal to zero")
+                    txtHrsRegular.Focus()
+                    mblnInputError = True
+                    Exit Sub
+                End If
+            End If
+            With mdrTempWageData
+                ' The value is stored as Single in the working row before recalculating.
+                .Item("HrsRegular") = CSng(txtHrsRegular.Text)
+            End With
+            CalcPayrollRow(mdrTempWageData, mdtDeductions)
+            ' LoadText runs after CalcPayrollRow so it shows the recalculated row.
+            LoadText()
+        End If
+        ' Cleared so the next Leave without an edit does not recalculate again.
+        txtHrsRegular.Modified = False
+
+    End Sub
+    ''' <summary>
+    ''' Same flow as txtHrsRegular_Leave, writing HrsOT. This handler has no Handles clause.
+    ''' </summary>
+    Private Sub txtHrsOT_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+        mblnInputError = False
+        If txtHrsOT.Modified Then
+            ErrorProvider1.SetError(txtHrsOT, "")
+            If Not IsNumeric(txtHrsOT.Text) Then
+                'Assume empty text box consists of only spaces
+                If Trim(txtHrsOT.Text) = "" Then
+                    txtHrsOT.Text = 0
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(txtHrsOT, "Must be greater than or equal to zero")
+                    txtHrsOT.Focus()
+                    mblnInputError = True
+                    Exit Sub
+                End If
+            End If
+            With mdrTempWageData
+                .Item("HrsOT") = CSng(txtHrsOT.Text)
+            End With
+            CalcPayrollRow(mdrTempWageData, mdtDeductions)
+            LoadText()
+        End If
+        txtHrsOT.Modified = False
+
+    End Sub
+    ''' <summary>
+    ''' Same flow as txtHrsRegular_Leave, writing HrsSick. This handler has no Handles clause.
+    ''' </summary>
+    Private Sub txtHrsSick_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+        mblnInputError = False
+        If txtHrsSick.Modified Then
+            ErrorProvider1.SetError(txtHrsSick, "")
+            If Not IsNumeric(txtHrsSick.Text) Then
+                'Assume empty text box consists of only spaces
+                If Trim(txtHrsSick.Text) = "" Then
+                    txtHrsSick.Text = 0
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(txtHrsSick, "Must be greater than or equal to zero")
+                    txtHrsSick.Focus()
+                    mblnInputError = True
+                    Exit Sub
+                End If
+            End If
+            With mdrTempWageData
+                .Item("HrsSick") = CSng(txtHrsSick.Text)
+            End With
+            CalcPayrollRow(mdrTempWageData, mdtDeductions)
+            LoadText()
+        End If
+        txtHrsSick.Modified = False
+
+    End Sub
+    ''' <summary>
+    ''' Same flow as txtHrsRegular_Leave, writing HrsVacation. This handler has no Handles clause.
+    ''' </summary>
+    Private Sub txtHrsVacation_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+        mblnInputError = False
+        If txtHrsVacation.Modified Then
+            ErrorProvider1.SetError(txtHrsVacation, "")
+            If Not IsNumeric(txtHrsVacation.Text) Then
+                'Assume empty text box consists of only spaces
+                If Trim(txtHrsVacation.Text) = "" Then
+                    txtHrsVacation.Text = 0
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(txtHrsVacation, "Must be greater than or equal to zero")
+                    txtHrsVacation.Focus()
+                    mblnInputError = True
+                    Exit Sub
+                End If
+            End If
+            With mdrTempWageData
+                .Item("HrsVacation") = CSng(txtHrsVacation.Text)
+            End With
+            CalcPayrollRow(mdrTempWageData, mdtDeductions)
+            LoadText()
+        End If
+        txtHrsVacation.Modified = False
+
+    End Sub
+
+    ''' <summary>
+    ''' Same flow as txtHrsRegular_Leave, writing wage slot 1.
+    ''' </summary>
+    Private Sub txtUDPay1Val_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUDPay1Val.Leave
+        mblnInputError = False
+        If txtUDPay1Val.Modified Then
+            ErrorProvider1.SetError(txtUDPay1Val, "")
+            If Not IsNumeric(txtUDPay1Val.Text) Then
+                'Assume empty text box consists of only spaces
+                If Trim(txtUDPay1Val.Text) = "" Then
+                    txtUDPay1Val.Text = 0
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(txtUDPay1Val, "Must be greater than or equal to zero")
+                    txtUDPay1Val.Focus()
+                    mblnInputError = True
+                    Exit Sub
+                End If
+            End If
+            With mdrTempWageData
+                .Item("UDPay1Val") = CSng(txtUDPay1Val.Text)
+            End With
+            CalcPayrollRow(mdrTempWageData, mdtDeductions)
+            LoadText()
+        End If
+        txtUDPay1Val.Modified = False
+
+    End Sub
+    ''' <summary>
+    ''' Same flow, writing wage slot 2.
+    ''' </summary>
+    Private Sub txtUDPay2Val_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUDPay2Val.Leave
+        mblnInputError = False
+        If txtUDPay2Val.Modified Then
+            ErrorProvider1.SetError(txtUDPay2Val, "")
+            If Not IsNumeric(txtUDPay2Val.Text) Then
+                'Assume empty text box consists of only spaces
+                If Trim(txtUDPay2Val.Text) = "" Then
+                    txtUDPay2Val.Text = 0
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(txtUDPay2Val, "Must be greater than or equal to zero")
+                    txtUDPay2Val.Focus()
+                    mblnInputError = True
+                    Exit Sub
+                End If
+            End If
+            With mdrTempWageData
+                .Item("UDpay2Val") = CSng(txtUDPay2Val.Text)
+            End With
+            CalcPayrollRow(mdrTempWageData, mdtDeductions)
+            LoadText()
+        End If
+        txtUDPay2Val.Modified = False
+
+    End Sub
+    ''' <summary>
+    ''' Same flow, writing wage slot 3.
+    ''' </summary>
+    Private Sub txtUDPay3Val_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUDPay3Val.Leave
+        mblnInputError = False
+        If txtUDPay3Val.Modified Then
+            ErrorProvider1.SetError(txtUDPay3Val, "")
+            If Not IsNumeric(txtUDPay3Val.Text) Then
+                'Assume empty text box consists of only spaces
+                If Trim(txtUDPay3Val.Text) = "" Then
+                    txtUDPay3Val.Text = 0
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(txtUDPay3Val, "Must be greater than or equal to zero")
+                    txtUDPay3Val.Focus()
+                    mblnInputError = True
+                    Exit Sub
+                End If
+            End If
+            With mdrTempWageData
+                .Item("UDpay3Val") = CSng(txtUDPay3Val.Text)
+            End With
+            CalcPayrollRow(mdrTempWageData, mdtDeductions)
+            LoadText()
+        End If
+        txtUDPay3Val.Modified = False
+
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,3 @@
+Public Partial Class rptRetirePayLiability
+
+End Class
