@@ -64,7 +64,7 @@ Friend Class DBHelper
     Protected Friend Function PayrollFileName()
         Dim intlen As Integer
         Dim lngPos As Integer
-        Dim strPay As String = strPath
+        Dim strPay As String = Replace(strPath, "/", "\")
         intlen = Len(strPay)    'lngPos holds revers order slash postions
         lngPos = 1              'intlen hold lenght of the Variant 
         Do While lngPos > 0
@@ -135,7 +135,7 @@ Friend Class DBHelper
     End Property
 
     'Generic Database
-    Public Property strCnnGeneric(ByVal strpath As String) 'Get connection string
+    Default Public Property strCnnGeneric(ByVal strpath As String) 'Get connection string
         Set(ByVal value)
 
         End Set
