@@ -204,6 +204,18 @@ Friend Class DBHelper
         End Try
     End Sub
 
+    Protected Friend Function FillTable(ByVal strTableName As String, ByVal strQuery As String, ByRef daDB As OleDbDataAdapter) As DataTable
+        'Returns DataTable strTableName filled from the payroll database by SQL statement strQuery;
+        'daDB returns the adapter that filled it
+        FillTable = New DataTable(strTableName)
+        daDB = New OleDbDataAdapter(strQuery, New OleDbConnection(strCnnPayroll))
+        Try
+            daDB.Fill(FillTable)
+        Catch
+            MsgBox("Unable to access data. " & vbCrLf & Err.Description, vbOKOnly, "DorneVia")
+        End Try
+    End Function
+
     Protected Friend Sub SaveDataTableToDB(ByRef tblSource As DataTable, ByVal strQuery As String, ByVal strcnn As String)
         'Sub updates database with strCnn connection string, base on SQL statement strQuery
         'and put put data from tblData DataTable
@@ -679,6 +691,31 @@ Friend Class DBHelper
         End Try
 
 
+    End Function
+
+    Protected Friend Function SubmitPayroll() As Boolean
+        'Copies the payroll in progress into PayrollArchive with the submit date and empties TempWageData
+        Dim tblWage As New DataTable
+        Dim strColumns As String
+        Dim dtSubmitted As Date = Now
+        Dim cnnPayroll As New OleDbConnection(strCnnPayroll)
+        Dim cmdPayroll As OleDbCommand
+
+        GetTable(tblWage, "SELECT * FROM TempWageData", strCnnPayroll)
+        If tblWage.Rows.Count = 0 Then
+            MsgBox("There is no payroll in progress to submit.", vbOKOnly, "DorneVia")
+            Return False
+        End If
+        If CheckFoundInArchive("TempWageData", Format(tblWage.Rows(0).Item("DateEndPeriod"), "MM/dd/yyyy")) Then Return False
+
+        strColumns = String.Join(", ", (From col As DataColumn In tblWage.Columns Where col.ColumnName <> "DateSubmitted" Select "[" & col.ColumnName & "]").ToArray())
+        cmdPayroll = New OleDbCommand("INSERT INTO PayrollArchive (DateSubmitted, " & strColumns & ") SELECT ?, " & strColumns & " FROM TempWageData", cnnPayroll)
+        cmdPayroll.Parameters.AddWithValue("DateSubmitted", dtSubmitted.AddTicks(-dtSubmitted.Ticks Mod TimeSpan.TicksPerSecond))
+        cnnPayroll.Open()
+        cmdPayroll.ExecuteNonQuery()
+        cnnPayroll.Close()
+        DBExecuteNonQuery("DELETE * FROM TempWageData", strCnnPayroll)
+        Return True
     End Function
 
     Protected Friend Function ReadDBPW()

@@ -5,6 +5,17 @@ Module EmployeeInfo
     Dim varRtn As Object
 
     ''' <summary>
+    ''' The ADODB connection to the current payroll file, opened on each use.
+    ''' </summary>
+    ReadOnly Property mcnnPayPayroll() As ADODB.Connection
+        Get
+            mcnnPayPayroll = New ADODB.Connection
+            mcnnPayPayroll.ConnectionString = dbh.strCnnPayroll
+            mcnnPayPayroll.Open()
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Returns Employment_Department for the given SSN. If no row matches, the recordset stays at
     ''' EOF and reading NUM raises an error.
     ''' </summary>

@@ -60,7 +60,7 @@ Public Class FileHelper
                 strTargetName = dbh.AppPath & "\ProgramDataBase\TaxTables." & dbh.DBExtension
                 ' Option Compare Text makes this comparison ignore case, so a differently cased
                 ' path to the live tax table is still caught. Exit Function here returns False.
-                If strSourceName = strTargetName Then
+                If IO.Path.GetFullPath(Replace(strSourceName, "\", "/")) = IO.Path.GetFullPath(Replace(strTargetName, "\", "/")) Then
                     MsgBox("The file you selected is the default tax table. It is the tax table that is currently used by DorneVia .", MsgBoxStyle.OKOnly, "DorneVia")
                     Exit Function
                 End If
@@ -167,7 +167,7 @@ Public Class FileHelper
                 strTargetName = ReadPayrollDBPath()
 
                 ' Importing from the file that is currently in use is refused.
-                If UCase(strSourceName) = UCase(strTargetName) Then
+                If UCase(IO.Path.GetFullPath(Replace(strSourceName, "\", "/"))) = UCase(IO.Path.GetFullPath(Replace(strTargetName, "\", "/"))) Then
                     MsgBox("The file you selected is the file that is currently in use.", MsgBoxStyle.OKOnly, "DorneVia")
                     Exit Function
                 End If

@@ -31,6 +31,9 @@ Partial Public Class frmEmployee
     Friend WithEvents txtSSN As System.Windows.Forms.TextBox
     Friend WithEvents txtFName As System.Windows.Forms.TextBox
     Friend WithEvents txtLname As System.Windows.Forms.TextBox
+    Friend WithEvents lblDOB, lblPhone, lblZip, lblState, lblCity, lblAddress, lblSSN, lblMInit, lblFname, lblLname, lblTitle, lblUD5 As System.Windows.Forms.Label
+    Friend WithEvents txtPhone, txtZipCode, txtState, txtCity, txtAddress, txtMInit As System.Windows.Forms.TextBox
+    Friend WithEvents btnHome As System.Windows.Forms.Button
 
     Protected Function ValidData() As Boolean
         ' Two flags choose which tab to show. Errors on the first tab win over tax-tab errors when
@@ -241,7 +244,172 @@ Partial Public Class frmEmployee
             DBHelper.DBExecuteNonQuery(sql, mstrCnnPayroll)
         End If
     End Sub
-    Private Sub txtLname_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ''' <summary>
+    ''' Set by the opener before showing the form: the SSN of the employee to edit (mblnAdd False).
+    ''' </summary>
+    Public mstrSSN As String
+    Private mdtStates As DataTable
+    Private mdtCounties As New DataTable
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        dbh = New DBHelper
+        mstrCnnPayroll = dbh.strCnnPayroll
+    End Sub
+
+    Private Sub frmEmployee_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If mblnAdd Then
+            ' A new employee is staged as a blank row of TempEmployee and copied into Employee on Close.
+            mstrSSN = ""
+            DBHelper.DBExecuteNonQuery("DELETE * FROM TempEmployee", mstrCnnPayroll)
+            DBHelper.DBExecuteNonQuery("INSERT INTO TempEmployee (SSN) VALUES ('')", mstrCnnPayroll)
+            mstrQuery = "SELECT * FROM TempEmployee"
+        Else
+            mstrQuery = "SELECT * FROM Employee"
+        End If
+        mdtEmployee = New DataTable
+        Dim cmdEmployee As New OleDb.OleDbCommand(mstrQuery & " WHERE SSN = ?", New OleDb.OleDbConnection(mstrCnnPayroll))
+        cmdEmployee.Parameters.AddWithValue("SSN", mstrSSN)
+        Dim daEmployee As New OleDb.OleDbDataAdapter(cmdEmployee)
+        daEmployee.Fill(mdtEmployee)
+
+        ' The lists, then every control bound to its column of row 0.
+        dbh.GetTable(mdtCounties, "SELECT DISTINCT StateAbbr, CountyAbbr FROM CountyTaxRates", dbh.strCnnTaxtable)
+        mdtStates = dbh.GetStatesTable(dbh.strCnnTaxtable)
+        SetList(cboMaritalStatus, dbh.GetMaritalStatusTable, "Status", "StatusAbbr")
+        SetList(cboResidentStatusState, dbh.GetResidentStatusTable, "Status", "StatusAbbr")
+        SetList(cboEmploymentState, mdtStates, "StateName", "StateAbbr")
+        SetList(cboMaritalStatusState, Nothing, "Status", "StatusAbbr")
+        SetList(cboEmploymentCounty, Nothing, "CountyAbbr", "CountyAbbr")
+        Dim ctls() As Control = {txtLname, txtFName, txtMInit, txtSSN, txtAddress, txtCity, txtState, txtZipCode, txtPhone, txtDOB, txtHire, txtTermination, _
+            txtSalaryAnnual, txtPayHourly, txtOTMultiplier, txtUD1Input, txtUD2Input, txtUD3Input, txtUD4Input, txtUD5Input, _
+            txtNumOfAllowances, txtFedIncomeTaxAdditional, txtNumofAllowancesState, txtNumofAllowancesState1, txtStateTaxPctFedTax, txtStateIncomeTaxAdditional, _
+            chkSalary, chkEmpTerminated, chkFedIncomeTax, chkFedUnempTax, chkStateIncomeTax, chkStateUnempTax, chkSocialSecurityTax, chkMedicareTax, chkLocalIncomeTax, chkLocalIncomeTax2, _
+            cboMaritalStatus, cboEmploymentCounty, cboMaritalStatusState, cboResidentStatusState, cboEmploymentState}
+        Dim strColumns() As String = {"LName", "FName", "MInit", "SSN", "Address", "City", "State", "ZipCode", "Phone", "DateOfBirth", "HireDate", "TerminationDate", _
+            "SalaryAnnual", "PayRate_Hr", "OTMultiplier", "UD1Input", "UD2Input", "UD3Input", "UD4Input", "UD5Input", _
+            "NumOfAllowances", "FedIncomeTaxAdditional", "NumOfAllowancesState", "NumOfAllowancesState1", "StateTaxPctFedTax", "StateIncomeTaxAdditional", _
+            "Salary", "Terminated", "CollectFedIncomeTax", "CollectFedUnempTax", "CollectStateIncomeTax", "CollectStateUnempTax", "CollectSocialSecurityTax", "CollectMedicareTax", "CollectLocalIncomeTax", "CollectLocalIncomeTax2", _
+            "MaritalStatus", "EmploymentCounty", "MaritalStatusState", "ResidentStatusState", "EmploymentState"}
+        ' A control binds once it is created, so the tax tab's controls are created now, not when first shown.
+        TabControl1.SelectedIndex = 1
+        TabControl1.SelectedIndex = 0
+        For i As Integer = 0 To ctls.Length - 1
+            If TypeOf ctls(i) Is TextBox Then
+                ctls(i).DataBindings.Add("Text", mdtEmployee, strColumns(i), True, DataSourceUpdateMode.OnPropertyChanged, "", IIf(strColumns(i) Like "*Date*", "d", ""))
+            ElseIf TypeOf ctls(i) Is CheckBox Then
+                ctls(i).DataBindings.Add("Checked", mdtEmployee, strColumns(i), True, DataSourceUpdateMode.OnPropertyChanged)
+            Else
+                ctls(i).DataBindings.Add("SelectedValue", mdtEmployee, strColumns(i))
+            End If
+        Next
+        cboEmploymentState_SelectedIndexChanged(cboEmploymentState, EventArgs.Empty)
+
+        ' The five deduction inputs are labelled from UDPayrollDeductions; unused slots are hidden.
+        Dim dtUD As New DataTable
+        dbh.GetTable(dtUD, "SELECT * FROM UDPayrollDeductions ORDER BY ID", mstrCnnPayroll)
+        Dim lblUDs() As Label = {lblUD1, lblUD2, lblUD3, lblUD4, lblUD5}
+        Dim lblSymbols() As Label = {lblUD1Symbol, lblUD2Symbol, lblUD3Symbol, lblUD4Symbol, lblUD5Symbol}
+        Dim txtUDs() As TextBox = {txtUD1Input, txtUD2Input, txtUD3Input, txtUD4Input, txtUD5Input}
+        For i As Integer = 0 To 4
+            lblUDs(i).Text = dtUD.Rows(i)("Description").ToString
+            lblSymbols(i).Text = IIf(dtUD.Rows(i)("PctOfIncome"), "%", "$")
+            lblUDs(i).Visible = lblUDs(i).Text <> ""
+            lblSymbols(i).Visible = lblUDs(i).Visible
+            txtUDs(i).Visible = lblUDs(i).Visible
+        Next
+        grpUDInputs.Visible = dbh.GetUDPayrollDeductionsCount() > 0
+        AddHandler mdtEmployee.ColumnChanged, Sub() btnCancel.Enabled = True
+        btnCancel.Enabled = False
+    End Sub
+
+    Private Sub SetList(ByVal cbo As ComboBox, ByVal dtList As Object, ByVal strDisplay As String, ByVal strValue As String)
+        cbo.DisplayMember = strDisplay
+        cbo.ValueMember = strValue
+        cbo.DataSource = dtList
+    End Sub
+
+    ''' <summary>
+    ''' The state's row in States says which state fields apply, what the allowance labels read and
+    ''' whether it has county tax; the fields that don't apply are disabled.
+    ''' </summary>
+    Private Sub cboEmploymentState_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboEmploymentState.SelectedIndexChanged
+        If cboEmploymentState.DataBindings.Count = 0 Then Exit Sub
+        Dim drState As DataRow = mdtStates.NewRow
+        If cboEmploymentState.SelectedIndex >= 0 Then drState = CType(cboEmploymentState.SelectedItem, DataRowView).Row
+        With drState
+            If .Item("MaritalStatusLetters").ToString <> "" Then
+                cboMaritalStatusState.DataSource = dbh.GetMaritalStatusStatesTable_Letters(.Item("MaritalStatusLetters") = "A-E")
+            Else
+                cboMaritalStatusState.DataSource = dbh.GetMaritalStatusStatesTable(.Item("ZeroExemptions").Equals(True), .Item("StatusSingle").Equals(True), .Item("StatusHeadOfHousehold").Equals(True), _
+                    .Item("StatusMarried1Income").Equals(True), .Item("StatusMarried2Income").Equals(True), .Item("StatusMarriedFileSeparate").Equals(True), .Item("StatusMarriedFileJoint").Equals(True))
+            End If
+            cboMaritalStatusState.Enabled = cboMaritalStatusState.Items.Count > 0
+            cboResidentStatusState.Enabled = .Item("ResidentStatus").Equals(True)
+            lblNumofAllowancesState.Text = .Item("AllowancesDesc").ToString
+            txtNumofAllowancesState.Enabled = lblNumofAllowancesState.Text <> ""
+            lblNumofAllowancesState1.Text = .Item("AllowancesDesc1").ToString
+            txtNumofAllowancesState1.Enabled = lblNumofAllowancesState1.Text <> ""
+            txtStateTaxPctFedTax.Enabled = .Item("StateTaxPctFedTax").Equals(True)
+            mblnCountyTax = .Item("CountyTax").Equals(True)
+            cboEmploymentCounty.DataSource = New DataView(mdtCounties, "StateAbbr = '" & .Item("StateAbbr").ToString & "'", "CountyAbbr", DataViewRowState.CurrentRows)
+            cboEmploymentCounty.Enabled = mblnCountyTax
+        End With
+        ' The new lists show the employee's saved values where they hold them.
+        cboMaritalStatusState.DataBindings(0).ReadValue()
+        cboEmploymentCounty.DataBindings(0).ReadValue()
+    End Sub
+
+    Private Function SSNExist(ByVal strSSN As String) As Boolean
+        Dim cnnPayroll As New OleDb.OleDbConnection(mstrCnnPayroll)
+        Dim cmdSSN As New OleDb.OleDbCommand("SELECT SSN FROM Employee WHERE SSN = ?", cnnPayroll)
+        cmdSSN.Parameters.AddWithValue("SSN", strSSN)
+        cnnPayroll.Open()
+        Dim drSSN As OleDb.OleDbDataReader = cmdSSN.ExecuteReader
+        SSNExist = drSSN.Read
+        drSSN.Close()
+        cnnPayroll.Close()
+    End Function
+
+    ''' <summary>
+    ''' The employee's row in TempWageData, if a payroll is in progress, takes the saved employee data.
+    ''' </summary>
+    Private Sub UpdateTempWageWithEmployeeData(ByVal strSSN As String)
+        dbh.UpdateDB_WithDataRow(mdtEmployee.Rows(0), "TempWageData", "SSN")
+    End Sub
+
+    Private Sub btnHome_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHome.Click, mnuBacktoMain.Click
+        ' The lists write what they show, as leaving them does.
+        For Each cbo As ComboBox In {cboMaritalStatus, cboEmploymentState, cboEmploymentCounty, cboMaritalStatusState, cboResidentStatusState}
+            cbo.DataBindings(0).WriteValue()
+        Next
+        Me.BindingContext(mdtEmployee).EndCurrentEdit()
+        If ValidateAndSaveData() Then
+            InsertTempEmployeeIntoEmployeeTable()
+            Close()
+        End If
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        ' The row and the bound controls go back to the saved values.
+        Me.BindingContext(mdtEmployee).CancelCurrentEdit()
+        mdtEmployee.RejectChanges()
+        btnCancel.Enabled = False
+    End Sub
+
+    Private Sub btnCancelNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancelNew.Click
+        Close()
+    End Sub
+
+    ''' <summary>
+    ''' An amount that is not a number is shown as 0, so that its column can take it.
+    ''' </summary>
+    Private Sub txtAmount_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFedIncomeTaxAdditional.Leave, txtOTMultiplier.Leave, txtPayHourly.Leave, _
+        txtSalaryAnnual.Leave, txtStateIncomeTaxAdditional.Leave, txtUD1Input.Leave, txtUD2Input.Leave, txtUD3Input.Leave, txtUD4Input.Leave, txtUD5Input.Leave
+        If Trim(sender.Text) <> "" And Not IsNumeric(sender.Text) Then sender.Text = "0"
+    End Sub
+    Private Sub txtLname_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLname.KeyPress
         ' Enter (13) acts like Tab. Setting Handled stops the text box from processing the
         ' character itself.
         If Asc(e.KeyChar) = 13 Then
@@ -249,63 +417,63 @@ Partial Public Class frmEmployee
             e.Handled = True
         End If
     End Sub
-    Private Sub txtFname_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtFname_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFName.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtMInit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtMInit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMInit.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtSSN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSSN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSSN.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtAddress_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtAddress_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAddress.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtState_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtState_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtState.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtZipcode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtZipcode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZipCode.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtPhone_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPhone_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPhone.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtDOB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtDOB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDOB.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
@@ -527,7 +695,7 @@ Partial Public Class frmEmployee
         txtStateIncomeTaxAdditional.SelectAll()
     End Sub
 
-    Private Sub txtDOB_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtDOB_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDOB.Validating
         ' Text that is not a date, including empty text, stores DBNull in the row and flags
         ' unsaved data. Valid dates are not written here, and e.Cancel is never set, so focus can
         ' always leave.

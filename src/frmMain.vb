@@ -9,6 +9,9 @@ Public Class frmMain
     Private fh As New FileHelper
     Private WithEvents mnuMain As New MenuStrip
     Private WithEvents pnlButtons As New FlowLayoutPanel
+    Private WithEvents dgEmployees As New DataGrid
+    Private dtpDateStartPeriod As New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Width = 100, .Value = Today.AddDays(-6)}
+    Private dtpDateEndPeriod As New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Width = 100}
 
     Public Sub New()
         MyBase.New()
@@ -25,6 +28,37 @@ Public Class frmMain
         AddButton("Deduction Setup", GetType(frmSetupDeductItem))
         AddButton("Wage Setup", GetType(frmSetupWageItem))
         AddButton("Withholding Table Revisions", GetType(frmTaxRevisions))
+        AddButton("Print Checks", GetType(frmPrintCheck))
+        AddButton("Quarterly Report", GetType(frmQuarterlyTax))
+        AddButton("Retirement Liability", GetType(frmRetirePayLiability))
+        Dim btnAddEmployee As New Button With {.Text = "Add Employee", .AutoSize = True}
+        AddHandler btnAddEmployee.Click, Sub() ShowEmployeeScreen(New frmEmployee With {.mblnAdd = True})
+        pnlButtons.Controls.Add(btnAddEmployee)
+        ' Payroll input starts a payroll for the period picked here when none is in progress.
+        Dim btnPayrollInput As New Button With {.Text = "Payroll Input", .AutoSize = True}
+        AddHandler btnPayrollInput.Click, Sub()
+                                              Using frm As New frmPayroll With {.mdtDateStartPeriod = dtpDateStartPeriod.Value.Date, .mdtDateEndPeriod = dtpDateEndPeriod.Value.Date}
+                                                  frm.ShowDialog(Me)
+                                              End Using
+                                          End Sub
+        Dim btnSubmitPayroll As New Button With {.Text = "Submit Payroll", .AutoSize = True}
+        AddHandler btnSubmitPayroll.Click, Sub() If (New DBHelper).SubmitPayroll() Then MsgBox("The payroll has been submitted.", vbOKOnly, "DorneVia")
+        pnlButtons.Controls.AddRange({New Label With {.Text = "Pay period", .AutoSize = True, .Margin = New Padding(3, 8, 0, 0)}, dtpDateStartPeriod,
+                                      New Label With {.Text = "to", .AutoSize = True, .Margin = New Padding(0, 8, 0, 0)}, dtpDateEndPeriod, btnPayrollInput, btnSubmitPayroll})
+        ' The employee list: a row's buttons open its setup and its SSN change.
+        Dim tsEmployees As New DataGridTableStyle With {.MappingName = "Employee"}
+        tsEmployees.GridColumnStyles.Add(New DataGridTextBoxColumn With {.MappingName = "LName", .HeaderText = "Last Name"})
+        tsEmployees.GridColumnStyles.Add(New DataGridTextBoxColumn With {.MappingName = "FName", .HeaderText = "First Name"})
+        tsEmployees.GridColumnStyles.Add(New DataGridTextBoxColumn With {.MappingName = "SSN", .HeaderText = "SSN"})
+        Dim colEdit As New DataGridButtonColumn With {.MappingName = "EditEmployee"}
+        Dim colChangeSSN As New DataGridButtonColumn With {.MappingName = "ChangeSSN"}
+        AddHandler colEdit.Click, Sub(sender, e) ShowEmployeeScreen(New frmEmployee With {.mstrSSN = dgEmployees(e.Row, 2)})
+        AddHandler colChangeSSN.Click, Sub(sender, e) ShowEmployeeScreen(New frmSSNReplace With {.strSSN = dgEmployees(e.Row, 2)})
+        tsEmployees.GridColumnStyles.AddRange({colEdit, colChangeSSN})
+        dgEmployees.TableStyles.Add(tsEmployees)
+        dgEmployees.ReadOnly = True
+        dgEmployees.Dock = DockStyle.Fill
+        Me.Controls.Add(dgEmployees)
         Me.Controls.Add(pnlButtons)
         Me.Controls.Add(mnuMain)
         Me.MainMenuStrip = mnuMain
@@ -50,6 +84,25 @@ Public Class frmMain
 
     Private Sub ShowPayrollFile()
         Me.Text = "DorneVia - " & strPath
+        LoadEmployees()
+    End Sub
+
+    Private Sub LoadEmployees()
+        Dim dbh As New DBHelper
+        Dim dtEmployees As New DataTable("Employee")
+        dbh.GetTable(dtEmployees, "SELECT LName, FName, SSN, 'Edit' AS EditEmployee, 'Change SSN' AS ChangeSSN FROM Employee ORDER BY LName, FName", dbh.strCnnPayroll)
+        dtEmployees.DefaultView.AllowNew = False
+        dgEmployees.DataSource = dtEmployees
+    End Sub
+
+    ''' <summary>
+    ''' Opens an employee screen, then shows the list again with what it changed.
+    ''' </summary>
+    Private Sub ShowEmployeeScreen(ByVal frm As Form)
+        Using frm
+            frm.ShowDialog(Me)
+        End Using
+        LoadEmployees()
     End Sub
 
     Private Sub mnuNew_Click(ByVal sender As Object, ByVal e As EventArgs)

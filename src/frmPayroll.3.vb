@@ -4,10 +4,37 @@ Partial Public Class frmPayroll
     Inherits System.Windows.Forms.Form
 
 #Region " Windows Form Designer generated code "
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        mstrCnnPayroll = dbh.strCnnPayroll
+        AddHandler mdtTempWageData.RowChanged, AddressOf RowChanged
+    End Sub
 #End Region
 
 #Region "Variables"
-
+    Private dbh As New DBHelper
+    Private mstrCnnPayroll As String
+    Private dtWageDesc As New DataTable
+    Private mdtDeductions As New DataTable
+    ''' <summary>
+    ''' Every TempWageData row, keyed by SSN; mdrTempWageData is the employee shown.
+    ''' </summary>
+    Private mdtTempWageData As New DataTable
+    Private mdrTempWageData As DataRow
+    Private mdataGrid As New DataGrid
+    Private mblnInputError As Boolean
+    Private mblnSaveData As Boolean
+    Private mblnLoading As Boolean
+    Private mintRow As Integer
+    Private mintRowCount As Integer
+    Private mstrSSN As String
+    ''' <summary>
+    ''' The period the main window asks for; used only when no payroll is in progress.
+    ''' </summary>
+    Friend mdtDateStartPeriod As Date
+    Friend mdtDateEndPeriod As Date
+    Private Const mstrQuery As String = "SELECT * FROM TempWageData ORDER BY LName, FName"
 #End Region
 
 #Region "Events"
@@ -382,9 +409,9 @@ Partial Public Class frmPayroll
 
     End Sub
     ''' <summary>
-    ''' Same flow as txtHrsRegular_Leave, writing HrsOT. This handler has no Handles clause.
+    ''' Same flow as txtHrsRegular_Leave, writing HrsOT.
     ''' </summary>
-    Private Sub txtHrsOT_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHrsOT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHrsOT.Leave
         mblnInputError = False
         If txtHrsOT.Modified Then
             ErrorProvider1.SetError(txtHrsOT, "")
@@ -410,9 +437,9 @@ Partial Public Class frmPayroll
 
     End Sub
     ''' <summary>
-    ''' Same flow as txtHrsRegular_Leave, writing HrsSick. This handler has no Handles clause.
+    ''' Same flow as txtHrsRegular_Leave, writing HrsSick.
     ''' </summary>
-    Private Sub txtHrsSick_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHrsSick_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHrsSick.Leave
         mblnInputError = False
         If txtHrsSick.Modified Then
             ErrorProvider1.SetError(txtHrsSick, "")
@@ -438,9 +465,9 @@ Partial Public Class frmPayroll
 
     End Sub
     ''' <summary>
-    ''' Same flow as txtHrsRegular_Leave, writing HrsVacation. This handler has no Handles clause.
+    ''' Same flow as txtHrsRegular_Leave, writing HrsVacation.
     ''' </summary>
-    Private Sub txtHrsVacation_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHrsVacation_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHrsVacation.Leave
         mblnInputError = False
         If txtHrsVacation.Modified Then
             ErrorProvider1.SetError(txtHrsVacation, "")
@@ -550,6 +577,262 @@ Partial Public Class frmPayroll
         txtUDPay3Val.Modified = False
 
     End Sub
+    ''' <summary>
+    ''' Same flow as txtHrsRegular_Leave for the deduction inputs and wage slots 4 and 5, writing
+    ''' the column named like the box without "txt".
+    ''' </summary>
+    Private Sub txtInput_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUD1Input.Leave, _
+        txtUD2Input.Leave, txtUD3Input.Leave, txtUD4Input.Leave, txtUD5Input.Leave, txtUDPay4Val.Leave, txtUDPay5Val.Leave
+        Dim txtInput As TextBox = sender
+        mblnInputError = False
+        If txtInput.Modified Then
+            ErrorProvider1.SetError(txtInput, "")
+            If Not IsNumeric(txtInput.Text) Then
+                'Assume empty text box consists of only spaces
+                If Trim(txtInput.Text) = "" Then
+                    txtInput.Text = 0
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(txtInput, "Must be greater than or equal to zero")
+                    txtInput.Focus()
+                    mblnInputError = True
+                    Exit Sub
+                End If
+            End If
+            mdrTempWageData.Item(Mid(txtInput.Name, 4)) = CSng(txtInput.Text)
+            CalcPayrollRow(mdrTempWageData, mdtDeductions)
+            LoadText()
+        End If
+        txtInput.Modified = False
+    End Sub
+
+    Private Sub txtInput_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHrsRegular.Click, _
+        txtUD1Input.Click, txtUD2Input.Click, txtUD3Input.Click, txtUD4Input.Click, txtUD5Input.Click, _
+        txtUDPay1Val.Click, txtUDPay2Val.Click, txtUDPay3Val.Click, txtUDPay4Val.Click, txtUDPay5Val.Click
+        CType(sender, TextBox).SelectAll()
+    End Sub
+
+    Private Sub txtInput_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtHrsRegular.KeyPress, _
+        txtUD1Input.KeyPress, txtUD2Input.KeyPress, txtUD3Input.KeyPress, txtUD4Input.KeyPress, txtUD5Input.KeyPress, _
+        txtUDPay1Val.KeyPress, txtUDPay2Val.KeyPress, txtUDPay3Val.KeyPress, txtUDPay4Val.KeyPress, txtUDPay5Val.KeyPress
+        ' Enter (13) acts like Tab.
+        If Asc(e.KeyChar) = 13 Then
+            ProcessTabKey(True)
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads and recalculates the period in progress (starting one for mdtDateStartPeriod to
+    ''' mdtDateEndPeriod when TempWageData is empty), then shows the first employee.
+    ''' </summary>
+    Private Sub frmPayroll_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim drRow As DataRow
+        mblnLoading = True
+        LoadUDData(mdtDeductions)
+        dbh.GetTable(mdtTempWageData, mstrQuery, mstrCnnPayroll)
+        If mdtTempWageData.Rows.Count = 0 Then
+            StartPayPeriod()
+            dbh.GetTable(mdtTempWageData, mstrQuery, mstrCnnPayroll)
+        End If
+        ' Every row is figured again, so employee changes made since it was last saved are seen.
+        For Each drRow In mdtTempWageData.Rows
+            CalcPayrollRow(drRow, mdtDeductions)
+        Next
+        dbh.SaveDataTableToDB(mdtTempWageData, mstrQuery, mstrCnnPayroll)
+        mdtTempWageData.AcceptChanges()
+        mblnLoading = False
+        mintRowCount = mdtTempWageData.Rows.Count
+        If mintRowCount = 0 Then
+            MsgBox("There are no active employees to pay.", vbOKOnly, "DorneVia")
+            Me.Close()
+            Exit Sub
+        End If
+        mdtTempWageData.PrimaryKey = New DataColumn() {mdtTempWageData.Columns("SSN")}
+        mdataGrid.Visible = False
+        Me.Controls.Add(mdataGrid)
+        mdataGrid.DataSource = mdtTempWageData.DefaultView.ToTable(False, "SSN")
+        mintRow = 0
+        mstrSSN = mdataGrid.Item(mintRow, 0)
+        mblnLoading = True
+        InitilizeBinding()
+        mblnLoading = False
+        lblPage.Text = RecordCounter()
+        btnCancel.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' One TempWageData row per employee not terminated, with the period's dates, PayPeriodDesc
+    ''' from Company and the deduction and wage descriptions.
+    ''' </summary>
+    Private Sub StartPayPeriod()
+        Dim dtEmployee As New DataTable
+        Dim cnnPayroll As New OleDb.OleDbConnection(mstrCnnPayroll)
+        Dim cmd As OleDb.OleDbCommand
+        Dim strColumns As String
+        Dim i As Integer
+        dbh.GetTable(dtEmployee, "SELECT * FROM Employee", mstrCnnPayroll)
+        strColumns = String.Join(", ", (From col As DataColumn In dtEmployee.Columns Select "[" & col.ColumnName & "]").ToArray())
+        cmd = New OleDb.OleDbCommand("INSERT INTO TempWageData (DateStartPeriod, DateEndPeriod, PayPeriodDesc, UD1Desc, UD2Desc, UD3Desc, UD4Desc, UD5Desc, " & _
+            "UDPay1Desc, UDPay2Desc, UDPay3Desc, UDPay4Desc, UDPay5Desc, " & strColumns & ") SELECT ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
+            strColumns & " FROM Employee WHERE Terminated = False", cnnPayroll)
+        cmd.Parameters.AddWithValue("DateStartPeriod", mdtDateStartPeriod)
+        cmd.Parameters.AddWithValue("DateEndPeriod", mdtDateEndPeriod)
+        cmd.Parameters.AddWithValue("PayPeriodDesc", dbh.ReadPayPeriodDesc())
+        For i = 0 To 4
+            cmd.Parameters.AddWithValue("UDDesc", mdtDeductions.Rows(i)("Description").ToString)
+        Next
+        For i = 0 To 4
+            cmd.Parameters.AddWithValue("UDPayDesc", dtWageDesc.Rows(i)("Description").ToString)
+        Next
+        cnnPayroll.Open()
+        cmd.ExecuteNonQuery()
+        cnnPayroll.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the row of mstrSSN.
+    ''' </summary>
+    Protected Sub InitilizeBinding()
+        mdrTempWageData = mdtTempWageData.Rows.Find(mstrSSN)
+        LoadText()
+    End Sub
+
+    ''' <summary>
+    ''' Fills every computed column of the row through PayrollCalcs, for the tax year of the
+    ''' period's end date. Deduction slots without a description take nothing.
+    ''' </summary>
+    Private Sub CalcPayrollRow(ByVal drRow As DataRow, ByVal dtDeductions As DataTable)
+        Dim cnnPayroll As New OleDb.OleDbConnection(mstrCnnPayroll)
+        Dim cnnTaxTables As New OleDb.OleDbConnection(dbh.strCnnTaxtable)
+        Dim objCalc As PayrollCalcs
+        Dim dtEnd As Date = drRow.Item("DateEndPeriod")
+        Dim sngStateIncomeTax, sngLocalIncomeTax As Single
+        Dim i As Integer
+        cnnPayroll.Open()
+        cnnTaxTables.Open()
+        objCalc = New PayrollCalcs(cnnPayroll, cnnTaxTables, drRow)
+        With drRow
+            .Item("PaySalary") = objCalc.CalcPaySalary()
+            .Item("PayRegular") = objCalc.CalcPayRegular()
+            .Item("PayOT") = objCalc.CalcPayOT()
+            .Item("PaySick") = objCalc.CalcPaySick()
+            .Item("PayVacation") = objCalc.CalcPayVacation()
+            .Item("GrossIncome") = Math.Round(.Item("PaySalary") + .Item("PayRegular") + .Item("PayOT") + .Item("PaySick") + .Item("PayVacation") _
+                + .Item("UDPay1Val") + .Item("UDPay2Val") + .Item("UDPay3Val") + .Item("UDPay4Val") + .Item("UDPay5Val"), 2)
+            For i = 1 To 5
+                If dtDeductions.Rows.Count >= i AndAlso Trim(dtDeductions.Rows(i - 1)("Description").ToString) <> "" Then
+                    .Item("UD" & i & "Val") = objCalc.CalcDeduction(i, .Item("GrossIncome"), dtEnd)
+                Else
+                    .Item("UD" & i & "Val") = 0
+                End If
+            Next
+            .Item("GrossTaxableIncome") = objCalc.CalcGrossTaxable(.Item("GrossIncome"), .Item("UD1Val"), .Item("UD2Val"), .Item("UD3Val"), .Item("UD4Val"), .Item("UD5Val"))
+            .Item("GrossFICATaxableIncome") = objCalc.CalcGrossFICATaxable(.Item("GrossIncome"), .Item("UD1Val"), .Item("UD2Val"), .Item("UD3Val"), .Item("UD4Val"), .Item("UD5Val"), dtEnd)
+            .Item("GrossSSTaxableIncome") = objCalc.CalcGrossSSTaxable(.Item("GrossIncome"), .Item("UD1Val"), .Item("UD2Val"), .Item("UD3Val"), .Item("UD4Val"), .Item("UD5Val"), dtEnd)
+            .Item("SSTax") = objCalc.CalcSSTax(.Item("GrossSSTaxableIncome"), Year(dtEnd))
+            .Item("MedicareTax") = objCalc.CalcMedicareTax(.Item("GrossFICATaxableIncome"), Year(dtEnd))
+            .Item("IncomeTax") = objCalc.CalcFedIncometax(.Item("GrossTaxableIncome"), Year(dtEnd))
+            objCalc.CalcStateIncomeTax(.Item("GrossTaxableIncome"), .Item("IncomeTax"), .Item("SSTax"), .Item("MedicareTax"), Year(dtEnd), sngStateIncomeTax, sngLocalIncomeTax)
+            .Item("StateIncomeTax") = sngStateIncomeTax
+            .Item("LocalIncomeTax") = sngLocalIncomeTax
+            ' An earned income credit advance (0 unless enabled) is paid on top of the net pay.
+            .Item("NetIncome") = Math.Round(.Item("GrossIncome") - .Item("SSTax") - .Item("MedicareTax") - .Item("IncomeTax") - .Item("StateIncomeTax") - .Item("LocalIncomeTax") _
+                - .Item("UD1Val") - .Item("UD2Val") - .Item("UD3Val") - .Item("UD4Val") - .Item("UD5Val") _
+                + objCalc.CalcEIC(.Item("GrossTaxableIncome"), .Item("GrossFICATaxableIncome"), Year(dtEnd)), 2)
+        End With
+        cnnPayroll.Close()
+        cnnTaxTables.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Shows mdrTempWageData on both tabs.
+    ''' </summary>
+    Private Sub LoadText()
+        With mdrTempWageData
+            txtLname.Text = .Item("LName").ToString
+            txtFName.Text = .Item("FName").ToString
+            txtMInit.Text = .Item("MInit").ToString
+            txtSSN.Text = .Item("SSN").ToString
+            chkSalary.Checked = .Item("Salary")
+            txtSalaryAnnual.Text = Format(dbh.NumberCheck(.Item("SalaryAnnual")), "0.00")
+            txtPayHourly.Text = Format(dbh.NumberCheck(.Item("PayRate_Hr")), "0.00")
+            txtOTMultiplier.Text = Format(dbh.NumberCheck(.Item("OTMultiplier")), "0.00")
+            txtPayperiodDesc.Text = .Item("PayPeriodDesc").ToString
+            txtDateStartPeriod.Text = Format(.Item("DateStartPeriod"), "MM/dd/yyyy")
+            txtDateEndPeriod.Text = Format(.Item("DateEndPeriod"), "MM/dd/yyyy")
+
+            txtHrsRegular.Text = Format(dbh.NumberCheck(.Item("HrsRegular")), "0.00")
+            txtHrsOT.Text = Format(dbh.NumberCheck(.Item("HrsOT")), "0.00")
+            txtHrsSick.Text = Format(dbh.NumberCheck(.Item("HrsSick")), "0.00")
+            txtHrsVacation.Text = Format(dbh.NumberCheck(.Item("HrsVacation")), "0.00")
+            txtUD1Input.Text = Format(dbh.NumberCheck(.Item("UD1Input")), "0.00")
+            txtUD2Input.Text = Format(dbh.NumberCheck(.Item("UD2Input")), "0.00")
+            txtUD3Input.Text = Format(dbh.NumberCheck(.Item("UD3Input")), "0.00")
+            txtUD4Input.Text = Format(dbh.NumberCheck(.Item("UD4Input")), "0.00")
+            txtUD5Input.Text = Format(dbh.NumberCheck(.Item("UD5Input")), "0.00")
+            txtUDPay1Val.Text = Format(dbh.NumberCheck(.Item("UDPay1Val")), "0.00")
+            txtUDPay2Val.Text = Format(dbh.NumberCheck(.Item("UDPay2Val")), "0.00")
+            txtUDPay3Val.Text = Format(dbh.NumberCheck(.Item("UDPay3Val")), "0.00")
+            txtUDPay4Val.Text = Format(dbh.NumberCheck(.Item("UDPay4Val")), "0.00")
+            txtUDPay5Val.Text = Format(dbh.NumberCheck(.Item("UDPay5Val")), "0.00")
+
+            txtPaySalary.Text = Format(.Item("PaySalary"), "0.00")
+            txtPayRegular.Text = Format(.Item("PayRegular"), "0.00")
+            txtPayOT.Text = Format(.Item("PayOT"), "0.00")
+            txtPaySick.Text = Format(.Item("PaySick"), "0.00")
+            txtPayVacation.Text = Format(.Item("PayVacation"), "0.00")
+            txtUDPay1ValA.Text = txtUDPay1Val.Text
+            txtUDPay2ValA.Text = txtUDPay2Val.Text
+            txtUDPay3ValA.Text = txtUDPay3Val.Text
+            txtUDPay4ValA.Text = txtUDPay4Val.Text
+            txtUDPay5ValA.Text = txtUDPay5Val.Text
+            txtGrossIncome.Text = Format(.Item("GrossIncome"), "0.00")
+            txtGrossTaxableIncome.Text = Format(.Item("GrossTaxableIncome"), "0.00")
+            txtGrossFICATaxableIncome.Text = Format(.Item("GrossFICATaxableIncome"), "0.00")
+            txtUD1Val.Text = Format(.Item("UD1Val"), "0.00")
+            txtUD2Val.Text = Format(.Item("UD2Val"), "0.00")
+            txtUD3Val.Text = Format(.Item("UD3Val"), "0.00")
+            txtUD4Val.Text = Format(.Item("UD4Val"), "0.00")
+            txtUD5Val.Text = Format(.Item("UD5Val"), "0.00")
+            txtSStax.Text = Format(.Item("SSTax"), "0.00")
+            txtMedicareTax.Text = Format(.Item("MedicareTax"), "0.00")
+            txtIncomeTax.Text = Format(.Item("IncomeTax"), "0.00")
+            txtStateIncomeTax.Text = Format(.Item("StateIncomeTax"), "0.00")
+            txtLocalIncomeTax.Text = Format(.Item("LocalIncomeTax"), "0.00")
+            txtNetIncome.Text = Format(.Item("NetIncome"), "0.00")
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Writes the changed row to TempWageData unless a field holds invalid input.
+    ''' </summary>
+    Protected Function ValidateAndSaveData() As Boolean
+        If mblnInputError Then Return False
+        dbh.SaveDataTableToDB(mdtTempWageData, mstrQuery, mstrCnnPayroll)
+        mdtTempWageData.AcceptChanges()
+        btnCancel.Enabled = False
+        mblnSaveData = False
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Brings back the row as last saved.
+    ''' </summary>
+    Protected Sub CancelRowUpdate()
+        mblnLoading = True
+        mdrTempWageData.RejectChanges()
+        mblnLoading = False
+        ErrorProvider1.Clear()
+        mblnInputError = False
+        LoadText()
+        btnCancel.Enabled = False
+        mblnSaveData = False
+    End Sub
+
+    Private Function RecordCounter() As String
+        Return (mintRow + 1) & " of " & mintRowCount
+    End Function
 #End Region
 
 End Class

@@ -84,4 +84,17 @@ Partial Public Class frmPayroll
     ''' </summary>
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
     Friend WithEvents grpControls As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTitle As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtGrossIncome As System.Windows.Forms.TextBox
+    Friend WithEvents txtGrossTaxableIncome As System.Windows.Forms.TextBox
+    Friend WithEvents lblHrsRegular As System.Windows.Forms.Label
+    Friend WithEvents lblHrsOT As System.Windows.Forms.Label
+    Friend WithEvents txtHrsOT As System.Windows.Forms.TextBox
+    Friend WithEvents lblHrsSick As System.Windows.Forms.Label
+    Friend WithEvents txtHrsSick As System.Windows.Forms.TextBox
+    Friend WithEvents lblHrsVacation As System.Windows.Forms.Label
+    Friend WithEvents txtHrsVacation As System.Windows.Forms.TextBox
 End Class

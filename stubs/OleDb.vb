@@ -50,7 +50,7 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
-        Private Function ToSqlite() As SqliteCommand
+        Friend Function ToSqlite() As SqliteCommand
             Dim cmd As New SqliteCommand(JetSql.ToSqlite(CommandText), Connection.Sqlite)
             For Each value As Object In Parameters.Values
                 cmd.Parameters.Add(New SqliteParameter With {.Value = value})
@@ -100,6 +100,10 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
             Sqlite = New SqliteDataAdapter(New SqliteCommand(JetSql.ToSqlite(selectCommandText), selectConnection.Sqlite))
+        End Sub
+
+        Public Sub New(ByVal selectCommand As OleDbCommand)
+            Sqlite = New SqliteDataAdapter(selectCommand.ToSqlite())
         End Sub
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer

@@ -22,4 +22,132 @@ Public Class FileJobsTests
         Assert.False(fh.CreateNewPayrollFile())
         Assert.Contains("already exists", TestFiles.Messages.Last())
     End Sub
+
+    <Fact>
+    Public Sub OpenTakesAPayrollFileAndRefusesTheTaxTableFile()
+        Dim strFile As String = TestFiles.NewPayrollFile()
+        Dim strTax As String = Replace(dbh.AppPath & "\ProgramDataBase\TaxTables.mde", "\", "/")
+        TestFiles.Answer(strTax, MsgBoxResult.Ok)
+        Assert.False(fh.SelectPayrollFileToOpen())
+        Assert.Equal("This is not a valid payroll file. File operation has been canceled.", TestFiles.Messages.Single())
+        Assert.Equal(strFile, ModuleMain.strPath)
+
+        Dim strOther As String = Path.Combine(Path.GetDirectoryName(strFile), "Other.mde")
+        File.Copy(strFile, strOther, True)
+        TestFiles.Answer(strOther)
+        Assert.True(fh.SelectPayrollFileToOpen())
+        Assert.Equal(strOther, ModuleMain.strPath)
+    End Sub
+
+    <Fact>
+    Public Sub BackupWritesACompactedCopyUnderTheNameGiven()
+        Dim strFile As String = TestFiles.NewPayrollFile()
+        DBHelper.DBExecuteNonQuery("INSERT INTO Employee (SSN, LName, FName) VALUES ('111-22-3333', 'Backup', 'Kept')", dbh.strCnnPayroll)
+        Dim strBackup As String = Path.Combine(Path.GetTempPath(), "PayrollBackup.mde")
+        If File.Exists(strBackup) Then File.Delete(strBackup)
+        TestFiles.Answer(strBackup)
+        fh.CreateBackupPayrollFile()
+        Dim dt As New DataTable
+        dbh.GetTable(dt, "SELECT LName FROM Employee", dbh(strBackup))
+        Assert.Equal("Backup", dt.Rows(0)("LName"))
+        Assert.True(File.Exists(strFile))
+        Assert.False(File.Exists(Path.ChangeExtension(strFile, Nothing) & "_New.mde"))
+    End Sub
+
+    <Fact>
+    Public Sub ImportTaxTablesSetsTheOldFileAsideAndRefusesTheLiveFile()
+        TestFiles.NewPayrollFile()
+        Dim strLive As String = Replace(dbh.AppPath & "\ProgramDataBase\TaxTables.mde", "\", "/")
+        Dim strAside As String = Replace(dbh.AppPath & "\ProgramDataBase\TaxTables_" & Format(Now, "MMddyyyy") & ".mde", "\", "/")
+        If File.Exists(strAside) Then File.Delete(strAside)
+        TestFiles.Answer(strLive, MsgBoxResult.Ok)
+        Assert.False(fh.ImportTaxtableFile())
+        Assert.StartsWith("The file you selected is the default tax table.", TestFiles.Messages.Last())
+
+        Dim strNew As String = Path.Combine(Path.GetTempPath(), "TaxTables.mde")
+        TestFiles.MakeDB(strNew, "TaxTables.sql")
+        TestFiles.Answer(strNew, MsgBoxResult.Ok)
+        Assert.True(fh.ImportTaxtableFile())
+        Assert.True(File.Exists(strAside))
+        Assert.True(dbh.TaxTablesFound())
+    End Sub
+
+    <Fact>
+    Public Sub ImportPayrollSetupCopiesCompanyEmployeesAndSetupLists()
+        Dim strSource As String = Path.Combine(Path.GetTempPath(), "Source.mde")
+        TestFiles.NewPayrollFile()
+        File.Copy(ModuleMain.strPath, strSource, True)
+        Dim strCnn As String = dbh(strSource)
+        DBHelper.DBExecuteNonQuery("INSERT INTO Employee (SSN, LName, FName) VALUES ('111-22-3333', 'Imported', 'Ann')", strCnn)
+        DBHelper.DBExecuteNonQuery("UPDATE Company SET EmployerName = 'Source Co' WHERE ID = 1", strCnn)
+        DBHelper.DBExecuteNonQuery("UPDATE UDPayrollDeductions SET Description = '401(k)' WHERE ID = 1", strCnn)
+        DBHelper.DBExecuteNonQuery("UPDATE UDPayrollWages SET Description = 'Bonus' WHERE ID = 2", strCnn)
+
+        TestFiles.Answer(strSource, MsgBoxResult.Yes, MsgBoxResult.Ok)
+        fh.ImportUserInfo()
+        Assert.Contains("- Employee", TestFiles.Messages.Last())
+        Dim dt As New DataTable
+        dbh.GetTable(dt, "SELECT E.LName, C.EmployerName, D.Description AS D1, W.Description AS W2 FROM Employee E, Company C, UDPayrollDeductions D, UDPayrollWages W WHERE D.ID = 1 AND W.ID = 2", dbh.strCnnPayroll)
+        Assert.Equal({"Imported", "Source Co", "401(k)", "Bonus"}, dt.Rows(0).ItemArray.Select(Function(o) o.ToString).ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub DeductionSetupKeepsADeductionAndMarksALimitThatIsNotANumber()
+        TestFiles.NewPayrollFile()
+        Using frm As New frmSetupDeductItem
+            frm.Show()
+            frm.txtDesc1.Text = "401(k)"
+            frm.txtLimit1.Text = "2000"
+            TestFiles.Leave(frm.txtLimit1)
+            frm.chkTaxable1.Checked = True
+            frm.btnSave.PerformClick()
+            frm.txtLimit2.Text = "abc"
+            frm.txtDesc2.Text = "Dental"
+            TestFiles.Leave(frm.txtLimit2)
+            Assert.Equal("You must enter a number", frm.ErrorProvider1.GetError(frm.txtLimit2))
+            frm.txtDesc2.Text = ""
+        End Using
+        Using frm As New frmSetupDeductItem
+            frm.Show()
+            Assert.Equal({"401(k)", "2000", "True"}, {frm.txtDesc1.Text, frm.txtLimit1.Text, frm.chkTaxable1.Checked.ToString})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WageSetupKeepsAWage()
+        TestFiles.NewPayrollFile()
+        Using frm As New frmSetupWageItem
+            frm.Show()
+            frm.txtDesc3.Text = "Tips"
+            frm.btnSave.PerformClick()
+        End Using
+        Using frm As New frmSetupWageItem
+            frm.Show()
+            Assert.Equal("Tips", frm.txtDesc3.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithholdingTableRevisionsListsTheUpdatesRows()
+        TestFiles.NewPayrollFile()
+        Dim dtUpdates As New DataTable
+        dbh.GetTable(dtUpdates, "SELECT * FROM Updates", dbh.strCnnTaxtable)
+        Using frm As New frmTaxRevisions
+            frm.Show()
+            Assert.Equal(dtUpdates.Rows.Count, CType(frm.dgTaxUpdates.DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartShowsTheTrialThenMakesAndRecordsThePayrollFile()
+        TestFiles.NewPayrollFile()
+        File.Delete(ModuleMain.strPath)
+        File.Delete(Replace(dbh.AppPath & "\ProgramDataBase\UserSettings.xml", "\", "/"))
+        ModuleMain.strPath = ""
+        TestFiles.Answer("Continue Trial", "Close")
+        ModuleMain.Main()
+        Assert.True(gblnDEMO)
+        Assert.True(dbh.PayrollTablesVerify(ModuleMain.strPath))
+        Assert.Equal(ModuleMain.strPath, fh.ReadPayrollDBPath())
+    End Sub
 End Class

@@ -50,7 +50,8 @@ Module TestFiles
     End Function
 
     ''' <summary>
-    ''' Queues answers: a MsgBoxResult for the next message box, a path for the next file dialog.
+    ''' Queues answers: a MsgBoxResult for the next message box, a path for the next file dialog,
+    ''' a button's text to click it on the newest form, or "Close" to close that form.
     ''' </summary>
     Public Sub Answer(ByVal ParamArray answers() As Object)
         mqueAnswers = New Queue(Of Object)(answers)
@@ -68,16 +69,31 @@ Module TestFiles
     End Function
 
     Private Sub mtmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mtmrAnswer.Tick
-        For Each frm As Form In Application.OpenForms
-            If frm.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm))
-                frm.DialogResult = If(mqueAnswers.Count > 0, CType(mqueAnswers.Dequeue(), DialogResult), DialogResult.OK)
-                Exit Sub
-            ElseIf frm.GetType().Name = "DialogForm" And frm.Visible Then
-                AllControls(frm).OfType(Of ComboBox)().First(Function(cb) cb.Parent Is frm AndAlso cb.DropDownStyle = ComboBoxStyle.DropDown).Text = mqueAnswers.Dequeue()
-                AllControls(frm).OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
-                Exit Sub
+        If Application.OpenForms.Count = 0 Then Exit Sub
+        Dim frm As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+        If frm.GetType().Name = "MessageBoxForm" Then
+            Messages.Add(frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm))
+            frm.DialogResult = If(mqueAnswers.Count > 0 AndAlso TypeOf mqueAnswers.Peek() Is MsgBoxResult, CType(mqueAnswers.Dequeue(), DialogResult), DialogResult.OK)
+        ElseIf mqueAnswers.Count = 0 Or Not frm.Visible Then
+        ElseIf frm.GetType().Name = "DialogForm" Then
+            AllControls(frm).OfType(Of ComboBox)().First(Function(cb) cb.Parent Is frm AndAlso cb.DropDownStyle = ComboBoxStyle.DropDown).Text = mqueAnswers.Dequeue()
+            AllControls(frm).OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
+        ElseIf "Close".Equals(mqueAnswers.Peek()) Then
+            mqueAnswers.Dequeue()
+            frm.Close()
+        Else
+            Dim btn As Button = AllControls(frm).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = mqueAnswers.Peek().ToString)
+            If btn IsNot Nothing Then
+                mqueAnswers.Dequeue()
+                btn.PerformClick()
             End If
-        Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's Leave event, as moving the focus away from it does.
+    ''' </summary>
+    Public Sub Leave(ByVal ctl As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
     End Sub
 End Module
