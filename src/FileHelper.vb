@@ -167,7 +167,7 @@ Public Class FileHelper
                 strTargetName = ReadPayrollDBPath()
 
                 ' Importing from the file that is currently in use is refused.
-                If UCase(IO.Path.GetFullPath(Replace(strSourceName, "\", "/"))) = UCase(IO.Path.GetFullPath(Replace(strTargetName, "\", "/"))) Then
+                If strTargetName <> "" AndAlso UCase(IO.Path.GetFullPath(Replace(strSourceName, "\", "/"))) = UCase(IO.Path.GetFullPath(Replace(strTargetName, "\", "/"))) Then
                     MsgBox("The file you selected is the file that is currently in use.", MsgBoxStyle.OKOnly, "DorneVia")
                     Exit Function
                 End If

@@ -90,5 +90,11 @@ Partial Public Class frmHistory
     Friend WithEvents btnPrevious As System.Windows.Forms.Button
     Friend WithEvents lblPage As System.Windows.Forms.Label
     Friend WithEvents lblAllowanceFed As System.Windows.Forms.Label
+    Friend WithEvents BntHome As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3, GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label7, Label8, Label9, Label10, Label11, Label12, lblTitle As System.Windows.Forms.Label
+    Friend WithEvents lblHrsOT, lblHrsRegular, lblHrsSick, lblHrsVacation, lblPayOvertime, lblPaySalary, lblPaySick, lblPayVacation As System.Windows.Forms.Label
+    Friend WithEvents txtDateEndPeriod, txtDateStartPeriod, txtPayperiodDesc, txtGrossIncome, txtGrossTaxableIncome, txtNetIncome As System.Windows.Forms.TextBox
+    Friend WithEvents txtHrsOT, txtHrsRegular, txtHrsSick, txtHrsVacation, txtPaySalary, txtPaySick, txtPayVacation As System.Windows.Forms.TextBox
 #End Region
 End Class

@@ -20,7 +20,10 @@ Public Class frmMain
         mnuFile.DropDownItems.Add("&Open Payroll File", Nothing, AddressOf mnuOpen_Click)
         mnuFile.DropDownItems.Add("&Backup Payroll File", Nothing, Sub() fh.CreateBackupPayrollFile())
         mnuFile.DropDownItems.Add("Import &Tax Tables", Nothing, Sub() fh.ImportTaxtableFile())
-        mnuFile.DropDownItems.Add("Import Payroll &Setup", Nothing, Sub() fh.ImportUserInfo())
+        mnuFile.DropDownItems.Add("Import Payroll &Setup", Nothing, Sub()
+                                                                  fh.ImportUserInfo()
+                                                                  LoadEmployees()
+                                                              End Sub)
         mnuFile.DropDownItems.Add("E&xit", Nothing, Sub() Me.Close())
         mnuMain.Items.Add(mnuFile)
         pnlButtons.Dock = DockStyle.Top
@@ -31,6 +34,7 @@ Public Class frmMain
         AddButton("Print Checks", GetType(frmPrintCheck))
         AddButton("Quarterly Report", GetType(frmQuarterlyTax))
         AddButton("Retirement Liability", GetType(frmRetirePayLiability))
+        AddButton("Payroll History", GetType(frmHistory))
         Dim btnAddEmployee As New Button With {.Text = "Add Employee", .AutoSize = True}
         AddHandler btnAddEmployee.Click, Sub() ShowEmployeeScreen(New frmEmployee With {.mblnAdd = True})
         pnlButtons.Controls.Add(btnAddEmployee)
