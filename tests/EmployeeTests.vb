@@ -20,11 +20,6 @@ Public Class EmployeeTests
         Return frm
     End Function
 
-    Private Function Table(ByVal strQuery As String) As DataTable
-        Table = New DataTable
-        dbh.GetTable(Table, strQuery, dbh.strCnnPayroll)
-    End Function
-
     <Fact>
     Public Sub AddRefusesAnSSNWithoutDashesAndCloseSavesTheEmployee()
         TestFiles.NewPayrollFile()

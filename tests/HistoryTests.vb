@@ -12,12 +12,7 @@ Public Class HistoryTests
         " ('2024-01-01 00:00:00', '2024-01-07 00:00:00', '2024-01-08 09:30:00', 'Able', 'Ann', '111-22-3333', 15, 30, 450, 500, 31, 400.25, 'Weekly', 'Dental', 12.5);"
 
     Private Function OpenHistory() As frmHistory
-        Using cnn As New SqliteConnection("Data Source=" & TestFiles.NewPayrollFile())
-            cnn.Open()
-            Using cmd As New SqliteCommand(ArchiveRows, cnn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        TestFiles.NewPayrollFileWith(ArchiveRows)
         OpenHistory = New frmHistory
         OpenHistory.Show()
     End Function

@@ -28,11 +28,6 @@ Public Class PayrollInputTests
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(txt, {EventArgs.Empty})
     End Sub
 
-    Private Function Table(ByVal strQuery As String) As DataTable
-        Table = New DataTable
-        dbh.GetTable(Table, strQuery, dbh.strCnnPayroll)
-    End Function
-
     <Fact>
     Public Sub StartingAPeriodMakesOneCalculatedRowPerActiveEmployee()
         Dim frm As frmPayroll = OpenPayroll()

@@ -19,21 +19,6 @@ Public Class ReportTests
             strSSN, strDate, dblGross, dblNet)
     End Function
 
-    Private Sub NewPayrollFileWith(ByVal strSQL As String)
-        Using cnn As New SqliteConnection("Data Source=" & TestFiles.NewPayrollFile())
-            cnn.Open()
-            Using cmd As New SqliteCommand(strSQL, cnn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Function Table(ByVal strSQL As String) As DataTable
-        Dim dbh As New DBHelper
-        Table = New DataTable
-        dbh.GetTable(Table, strSQL, dbh.strCnnPayroll)
-    End Function
-
     <Fact>
     Public Sub PrintChecksPrintsTheTickedCheckWithItsYearToDateTotalsShiftedByTheMargins()
         NewPayrollFileWith(Employees & Check("111-11-1111", "2019-01-04", 1000, 700) & Check("111-11-1111", "2019-01-11", 1000, 700) & Check("222-22-2222", "2019-01-11", 800, 600))

@@ -14,15 +14,6 @@ Public Class RetireTests
         " ('Baker', 'Bob', '2024-03-31 00:00:00', 2, 'Office', 40), ('Cole', 'Cy', '2024-04-05 00:00:00', 2, 'Men''s', 30)," &
         " ('Dunn', 'Di', '2024-02-02 00:00:00', 1, 'Men''s', 20), ('Eads', 'Ed', '2024-02-09 00:00:00', 2, 'Men''s', 0);"
 
-    Private Sub NewPayrollFileWith(ByVal strSQL As String)
-        Using cnn As New SqliteConnection("Data Source=" & TestFiles.NewPayrollFile())
-            cnn.Open()
-            Using cmd As New SqliteCommand(strSQL, cnn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ' Runs the report as a user would: option, list choice, dates, Run; returns the viewer's report.
     Private Function RunReport(ByVal intOption As Short, ByVal intChoice As Integer) As rptRetirePayLiability
         NewPayrollFileWith(RetireRows)

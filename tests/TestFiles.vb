@@ -50,6 +50,27 @@ Module TestFiles
     End Function
 
     ''' <summary>
+    ''' A fresh payroll file (NewPayrollFile) with the rows that strSQL puts in.
+    ''' </summary>
+    Public Sub NewPayrollFileWith(ByVal strSQL As String)
+        Using cnn As New SqliteConnection("Data Source=" & NewPayrollFile())
+            cnn.Open()
+            Using cmd As New SqliteCommand(strSQL, cnn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The rows strQuery reads from the current payroll file.
+    ''' </summary>
+    Public Function Table(ByVal strQuery As String) As DataTable
+        Dim dbh As New DBHelper
+        Table = New DataTable
+        dbh.GetTable(Table, strQuery, dbh.strCnnPayroll)
+    End Function
+
+    ''' <summary>
     ''' Queues answers: a MsgBoxResult for the next message box, a path for the next file dialog,
     ''' a button's text to click it on the newest form, or "Close" to close that form.
     ''' </summary>
