@@ -643,7 +643,7 @@ Public Class FileHelper
         With SaveFileDialog1
             .FileName = ""
             .Title = "Create New Payroll File"
-            .Filter = dbh.DBExtension & " files (*." & dbh.DBExtension & ")|*" & dbh.DBExtension
+            .Filter = dbh.DBExtension & " files (*." & dbh.DBExtension & ")|*." & dbh.DBExtension
             .DefaultExt = dbh.DBExtension
             .InitialDirectory = strPath
             ' The overwrite prompt is off because an existing name is refused outright below and
@@ -773,7 +773,7 @@ Public Class FileHelper
         With SaveFileDialog1
             ' DefaultExt adds the extension, which is why the title asks for the name without one.
             .Title = "Enter backup file name. (No Extention)"
-            .Filter = dbh.DBExtension & " files (*." & dbh.DBExtension & ")|*" & dbh.DBExtension
+            .Filter = dbh.DBExtension & " files (*." & dbh.DBExtension & ")|*." & dbh.DBExtension
             .DefaultExt = dbh.DBExtension
             .InitialDirectory = strTargetName
             .FileName = strSourceName & "_Backup"

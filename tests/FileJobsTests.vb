@@ -13,7 +13,7 @@ Public Class FileJobsTests
         Dim strOld As String = TestFiles.NewPayrollFile()
         Dim strNew As String = Path.Combine(Path.GetDirectoryName(strOld), "Second.mde")
         If File.Exists(strNew) Then File.Delete(strNew)
-        TestFiles.Answer(strNew)
+        TestFiles.Answer(Path.ChangeExtension(strNew, Nothing))
         Assert.True(fh.CreateNewPayrollFile())
         Assert.Equal(strNew, ModuleMain.strPath)
         Assert.True(dbh.PayrollTablesVerify(strNew))
@@ -45,7 +45,7 @@ Public Class FileJobsTests
         DBHelper.DBExecuteNonQuery("INSERT INTO Employee (SSN, LName, FName) VALUES ('111-22-3333', 'Backup', 'Kept')", dbh.strCnnPayroll)
         Dim strBackup As String = Path.Combine(Path.GetTempPath(), "PayrollBackup.mde")
         If File.Exists(strBackup) Then File.Delete(strBackup)
-        TestFiles.Answer(strBackup)
+        TestFiles.Answer(Path.ChangeExtension(strBackup, Nothing))
         fh.CreateBackupPayrollFile()
         Dim dt As New DataTable
         dbh.GetTable(dt, "SELECT LName FROM Employee", dbh(strBackup))
