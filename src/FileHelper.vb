@@ -26,17 +26,17 @@ Public Class FileHelper
         Dim K As Integer
         Dim blnSuccess As Boolean
 
-        strPath = dbh.AppPath & "\ProgramDatabase"
+        strPath = dbh.AppPath & "\ProgramDataBase"
 
         With OpenFileDialog1
             .FileName = ""
             .Title = "Select file to be opened"
             ' The pattern has no dot before the extension. With an extension of mde it reads
-            ' Taxtables*mde, which lists both TaxTables.mde and the dated TaxTables_ copies made
+            ' TaxTables*mde, which lists both TaxTables.mde and the dated TaxTables_ copies made
             ' below, so a set-aside copy can be picked again.
-            .Filter = dbh.DBExtension & " files (TaxTables." & dbh.DBExtension & ")|Taxtables*" & dbh.DBExtension
+            .Filter = dbh.DBExtension & " files (TaxTables." & dbh.DBExtension & ")|TaxTables*" & dbh.DBExtension
             .DefaultExt = dbh.DBExtension
-            .InitialDirectory = strPath
+            .InitialDirectory = IO.Path.GetFullPath(Replace(strPath, "\", "/"))
         End With
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -132,7 +132,7 @@ Public Class FileHelper
             .Title = "Select file to be opened"
             .Filter = dbh.DBExtension & " files (Payroll." & dbh.DBExtension & ")|*" & dbh.DBExtension
             .DefaultExt = dbh.DBExtension
-            .InitialDirectory = strPath
+            .InitialDirectory = IO.Path.GetFullPath(Replace(strPath, "\", "/"))
 
         End With
 
@@ -645,7 +645,7 @@ Public Class FileHelper
             .Title = "Create New Payroll File"
             .Filter = dbh.DBExtension & " files (*." & dbh.DBExtension & ")|*." & dbh.DBExtension
             .DefaultExt = dbh.DBExtension
-            .InitialDirectory = strPath
+            .InitialDirectory = IO.Path.GetFullPath(Replace(strPath, "\", "/"))
             ' The overwrite prompt is off because an existing name is refused outright below and
             ' never overwritten.
             .OverwritePrompt = False
@@ -725,7 +725,7 @@ Public Class FileHelper
 
         With OpenFileDialog1
             .FileName = ""
-            .InitialDirectory = strPath
+            .InitialDirectory = IO.Path.GetFullPath(Replace(strPath, "\", "/"))
             .Title = "Select file to be opened"
             .Filter = dbh.DBExtension & " files (*." & dbh.DBExtension & ")|*" & dbh.DBExtension
             .DefaultExt = dbh.DBExtension
@@ -775,7 +775,7 @@ Public Class FileHelper
             .Title = "Enter backup file name. (No Extention)"
             .Filter = dbh.DBExtension & " files (*." & dbh.DBExtension & ")|*." & dbh.DBExtension
             .DefaultExt = dbh.DBExtension
-            .InitialDirectory = strTargetName
+            .InitialDirectory = IO.Path.GetFullPath(Replace(strTargetName, "\", "/"))
             .FileName = strSourceName & "_Backup"
             .OverwritePrompt = True
         End With

@@ -298,6 +298,8 @@ Partial Public Class frmEmployee
         For i As Integer = 0 To ctls.Length - 1
             If TypeOf ctls(i) Is TextBox Then
                 ctls(i).DataBindings.Add("Text", mdtEmployee, strColumns(i), True, DataSourceUpdateMode.OnPropertyChanged, "", IIf(strColumns(i) Like "*Date*", "d", ""))
+                ' Empty text is the null value "": an emptied amount or date is saved as no value.
+                AddHandler ctls(i).DataBindings(0).Parse, Sub(o, ev) If "".Equals(ev.Value) And ev.DesiredType IsNot GetType(String) Then ev.Value = DBNull.Value
             ElseIf TypeOf ctls(i) Is CheckBox Then
                 ctls(i).DataBindings.Add("Checked", mdtEmployee, strColumns(i), True, DataSourceUpdateMode.OnPropertyChanged)
             Else

@@ -42,6 +42,9 @@ Partial Public Class frmQuarterlyTax
                 Me.txtStateUnempTaxRateDesc.DataBindings.Add("text", States, "UnEmpRateDesc")
                 Me.txtStateUnempWageLimitDesc.DataBindings.Add("text", States, "UnEmpTaxableWageLimit")
                 bmb1.ResumeBinding()
+                ' The boxes show the current state's guidance from the first showing.
+                Me.txtStateUnempTaxRateDesc.DataBindings(0).ReadValue()
+                Me.txtStateUnempWageLimitDesc.DataBindings(0).ReadValue()
                 Dim dtCompany As New DataTable
                 Dim strCompany = "Select State from Company"
                 dbh.GetTable(dtCompany, strCompany, dbh.strCnnPayroll)
@@ -53,6 +56,8 @@ Partial Public Class frmQuarterlyTax
                     ' Only the first Company row is used to preselect the state.
                     cboState.SelectedValue = dtCompany.Rows(0).Item("State")
                 End If
+                ' With no state found the combo shows the state whose guidance the boxes show.
+                cboState.SelectedIndex = bmb1.Position
 
                 'Populate TaxYear to display Quarterly report 
                 Dim dtTax As New DataTable

@@ -50,13 +50,14 @@ Public Class frmTaxRevisions
     Private Function DataGrid_Load() As Boolean
         Dim iDGWidth As Integer
 
-        ' With no rows the grid is left unbound and unstyled, and the function returns False.
+        ' Hides the blank append row so users can't add states.
+        mdtTaxUpdatesDG.DefaultView.AllowNew = False
+
+        ' Bound even with no rows: an unbound grid fails when it loses the focus.
+        dgTaxUpdates.DataSource = mdtTaxUpdatesDG
+
+        ' With no rows the grid is left unstyled, and the function returns False.
         If mdtTaxUpdatesDG.Rows.Count > 0 Then
-
-            ' Hides the blank append row so users can't add states.
-            mdtTaxUpdatesDG.DefaultView.AllowNew = False
-
-            dgTaxUpdates.DataSource = mdtTaxUpdatesDG
 
             'Setup Grid Table Styles
 

@@ -118,7 +118,11 @@ Public Class EmployeeTests
         frm.cboEmploymentState.SelectedValue = "CA"
         frm.btnCancel.PerformClick()
         Assert.Equal({"10", "Indiana", "True"}, {frm.txtFedIncomeTaxAdditional.Text, frm.cboEmploymentState.Text, frm.cboEmploymentCounty.Enabled.ToString})
-        frm.Close()
+        ' An emptied amount is saved as no amount
+        frm.txtUD1Input.Text = ""
+        frm.txtFedIncomeTaxAdditional.Text = ""
+        frm.btnHome.PerformClick()
+        Assert.Equal({"", "0"}, Table("SELECT UD1Input, FedIncomeTaxAdditional FROM Employee").Rows(0).ItemArray.Select(Function(o) o.ToString))
     End Sub
 
     <Fact>

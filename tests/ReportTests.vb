@@ -77,10 +77,13 @@ Public Class ReportTests
         NewPayrollFileWith(Employees & Check("111-11-1111", "2019-01-11", 1000, 700) & Check("222-22-2222", "2019-01-11", 800, 600) & Check("111-11-1111", "2019-04-05", 1000, 700))
         Using frm As New frmQuarterlyTax
             frm.Show()
+            ' With no company state the guidance is the state that the combo shows
+            Assert.Equal({"California", "7000"}, {frm.cboState.Text, frm.txtStateUnempWageLimitDesc.Text})
             frm.txtFedUnempTaxRate.Text = "0.5"
             frm.txtStateUnempTaxRate.Text = "3"
             frm.txtStateUnempWageLimit.Text = "7000"
             frm.BntHome.PerformClick()
+            Assert.False(frm.Visible)
         End Using
         Using frm As New frmQuarterlyTax
             frm.Show()
