@@ -250,7 +250,7 @@ Friend Class DBHelper
         End With
     End Sub
 
-    Protected Friend Sub UpdateDB_WithDataRow(ByVal dtSource As DataRow, ByVal strTableName As String, Optional ByVal strKey1 As String = "", Optional ByVal strKey2 As String = "", Optional ByVal strKey3 As String = "")
+    Protected Friend Sub UpdateDB_WithDataRow(ByVal dtSource As DataRow, ByVal strTableName As String, Optional ByVal strKey1 As String = "", Optional ByVal strKey2 As String = "", Optional ByVal strKey3 As String = "", Optional ByVal blnWriteNulls As Boolean = False)
         Dim strColumnName, StrColumnType As String
         Dim introw, i As Integer
         Dim strQuery As String
@@ -289,6 +289,10 @@ Friend Class DBHelper
                                 End If
 
                             End If
+                        ElseIf blnWriteNulls And IsDBNull(.Rows(introw).Item(i)) Then
+                            ' An empty value is written as no value, when the caller asks for it.
+                            strQuery &= IIf(newrow, "", ",") & "[" & strColumnName & "]=NULL "
+                            newrow = False
                         End If
                     End If
                 Next

@@ -378,7 +378,7 @@ Partial Public Class frmEmployee
     ''' The employee's row in TempWageData, if a payroll is in progress, takes the saved employee data.
     ''' </summary>
     Private Sub UpdateTempWageWithEmployeeData(ByVal strSSN As String)
-        dbh.UpdateDB_WithDataRow(mdtEmployee.Rows(0), "TempWageData", "SSN")
+        dbh.UpdateDB_WithDataRow(mdtEmployee.Rows(0), "TempWageData", "SSN", blnWriteNulls:=True)
     End Sub
 
     Private Sub btnHome_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHome.Click, mnuBacktoMain.Click
@@ -397,6 +397,7 @@ Partial Public Class frmEmployee
         ' The row and the bound controls go back to the saved values.
         Me.BindingContext(mdtEmployee).CancelCurrentEdit()
         mdtEmployee.RejectChanges()
+        CType(Me.BindingContext(mdtEmployee), CurrencyManager).Refresh()
         btnCancel.Enabled = False
     End Sub
 

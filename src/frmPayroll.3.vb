@@ -384,9 +384,8 @@ Partial Public Class frmPayroll
             If Not IsNumeric(txtHrsRegular.Text) Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtHrsRegular.Text) = "" Then
-                    ' Blank text is shown as 0 and the handler returns here.
+                    ' Blank text is shown as 0 and counts as 0.
                     txtHrsRegular.Text = 0
-                    Exit Sub
                 Else
                     ' The message reads "greater than or equal to zero", but the only check is
                     ' IsNumeric. Focus goes back to the field, and the flag blocks btnHome.
@@ -419,7 +418,6 @@ Partial Public Class frmPayroll
                 'Assume empty text box consists of only spaces
                 If Trim(txtHrsOT.Text) = "" Then
                     txtHrsOT.Text = 0
-                    Exit Sub
                 Else
                     ErrorProvider1.SetError(txtHrsOT, "Must be greater than or equal to zero")
                     txtHrsOT.Focus()
@@ -447,7 +445,6 @@ Partial Public Class frmPayroll
                 'Assume empty text box consists of only spaces
                 If Trim(txtHrsSick.Text) = "" Then
                     txtHrsSick.Text = 0
-                    Exit Sub
                 Else
                     ErrorProvider1.SetError(txtHrsSick, "Must be greater than or equal to zero")
                     txtHrsSick.Focus()
@@ -475,7 +472,6 @@ Partial Public Class frmPayroll
                 'Assume empty text box consists of only spaces
                 If Trim(txtHrsVacation.Text) = "" Then
                     txtHrsVacation.Text = 0
-                    Exit Sub
                 Else
                     ErrorProvider1.SetError(txtHrsVacation, "Must be greater than or equal to zero")
                     txtHrsVacation.Focus()
@@ -504,7 +500,6 @@ Partial Public Class frmPayroll
                 'Assume empty text box consists of only spaces
                 If Trim(txtUDPay1Val.Text) = "" Then
                     txtUDPay1Val.Text = 0
-                    Exit Sub
                 Else
                     ErrorProvider1.SetError(txtUDPay1Val, "Must be greater than or equal to zero")
                     txtUDPay1Val.Focus()
@@ -532,7 +527,6 @@ Partial Public Class frmPayroll
                 'Assume empty text box consists of only spaces
                 If Trim(txtUDPay2Val.Text) = "" Then
                     txtUDPay2Val.Text = 0
-                    Exit Sub
                 Else
                     ErrorProvider1.SetError(txtUDPay2Val, "Must be greater than or equal to zero")
                     txtUDPay2Val.Focus()
@@ -560,7 +554,6 @@ Partial Public Class frmPayroll
                 'Assume empty text box consists of only spaces
                 If Trim(txtUDPay3Val.Text) = "" Then
                     txtUDPay3Val.Text = 0
-                    Exit Sub
                 Else
                     ErrorProvider1.SetError(txtUDPay3Val, "Must be greater than or equal to zero")
                     txtUDPay3Val.Focus()
@@ -591,7 +584,6 @@ Partial Public Class frmPayroll
                 'Assume empty text box consists of only spaces
                 If Trim(txtInput.Text) = "" Then
                     txtInput.Text = 0
-                    Exit Sub
                 Else
                     ErrorProvider1.SetError(txtInput, "Must be greater than or equal to zero")
                     txtInput.Focus()
@@ -635,8 +627,14 @@ Partial Public Class frmPayroll
             StartPayPeriod()
             dbh.GetTable(mdtTempWageData, mstrQuery, mstrCnnPayroll)
         End If
-        ' Every row is figured again, so employee changes made since it was last saved are seen.
+        ' Every row is figured again, so employee changes made since it was last saved are seen, and
+        ' takes the current descriptions: a wage slot without one counts nothing.
         For Each drRow In mdtTempWageData.Rows
+            For i As Integer = 1 To 5
+                drRow("UD" & i & "Desc") = mdtDeductions.Rows(i - 1)("Description").ToString
+                drRow("UDPay" & i & "Desc") = dtWageDesc.Rows(i - 1)("Description").ToString
+                If Trim(drRow("UDPay" & i & "Desc")) = "" Then drRow("UDPay" & i & "Val") = 0
+            Next
             CalcPayrollRow(drRow, mdtDeductions)
         Next
         dbh.SaveDataTableToDB(mdtTempWageData, mstrQuery, mstrCnnPayroll)

@@ -118,11 +118,14 @@ Public Class EmployeeTests
         frm.cboEmploymentState.SelectedValue = "CA"
         frm.btnCancel.PerformClick()
         Assert.Equal({"10", "Indiana", "True"}, {frm.txtFedIncomeTaxAdditional.Text, frm.cboEmploymentState.Text, frm.cboEmploymentCounty.Enabled.ToString})
+        frm.txtFedIncomeTaxAdditional.Text = "77"
+        frm.btnCancel.PerformClick()
+        Assert.Equal({"10", "False"}, {frm.txtFedIncomeTaxAdditional.Text, frm.btnCancel.Enabled.ToString})
         ' An emptied amount is saved as no amount
         frm.txtUD1Input.Text = ""
         frm.txtFedIncomeTaxAdditional.Text = ""
         frm.btnHome.PerformClick()
-        Assert.Equal({"", "0"}, Table("SELECT UD1Input, FedIncomeTaxAdditional FROM Employee").Rows(0).ItemArray.Select(Function(o) o.ToString))
+        Assert.Equal({"", "0", "", "0"}, Table("SELECT e.UD1Input, e.FedIncomeTaxAdditional, t.UD1Input, t.FedIncomeTaxAdditional FROM Employee e, TempWageData t").Rows(0).ItemArray.Select(Function(o) o.ToString))
     End Sub
 
     <Fact>

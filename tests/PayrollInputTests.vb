@@ -71,8 +71,12 @@ Public Class PayrollInputTests
         Assert.Equal({sngGross, 30, sngTaxable, sngFed, sngSS, sngMedicare, sngState, sngGross - 30 - sngFed - sngSS - sngMedicare - sngState}.Select(Function(x) Format(x, "0.00")),
                      {dr("GrossIncome"), dr("UD1Val"), dr("GrossTaxableIncome"), dr("IncomeTax"), dr("SSTax"), dr("MedicareTax"), dr("StateIncomeTax"), dr("NetIncome")}.Select(Function(o) Format(o, "0.00")))
 
+        ' Wage setup changed during the period: slot 1 described, slot 2 holds an amount but no description
+        DBHelper.DBExecuteNonQuery("UPDATE UDPayrollWages SET Description = 'Bonus' WHERE ID = 1", dbh.strCnnPayroll)
+        DBHelper.DBExecuteNonQuery("UPDATE TempWageData SET UDPay2Val = 30", dbh.strCnnPayroll)
         frm = New frmPayroll
         frm.Show()
+        Assert.Equal("Bonus", Table("SELECT UDPay1Desc FROM TempWageData WHERE SSN = '222-22-2222'").Rows(0)(0))
         frm.btnNext.PerformClick()
         Assert.Equal({"40.00", "5.00", Format(dr("IncomeTax"), "0.00"), Format(dr("NetIncome"), "0.00")}, {frm.txtHrsRegular.Text, frm.txtHrsOT.Text, frm.txtIncomeTax.Text, frm.txtNetIncome.Text})
         frm.Close()
@@ -83,6 +87,8 @@ Public Class PayrollInputTests
         Dim frm As frmPayroll = OpenPayroll()
         frm.btnNext.PerformClick()
         EnterText(frm.txtHrsRegular, "40")
+        EnterText(frm.txtHrsRegular, "")
+        Assert.Equal({"0.00", "0.00"}, {frm.txtHrsRegular.Text, frm.txtPayRegular.Text})
         EnterText(frm.txtHrsOT, "abc")
         Assert.NotEqual("", frm.ErrorProvider1.GetError(frm.txtHrsOT))
         frm.btnHome.PerformClick()
