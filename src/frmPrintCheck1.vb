@@ -141,6 +141,9 @@ Public Class frmPrintCheck1
                 If myDataGridHTI.Column = CHECKCOLUMN Then
                     dgEmployees.Item(myDataGridHTI.Row, CHECKCOLUMN) = _
                         Not CBool(dgEmployees.Item(myDataGridHTI.Row, CHECKCOLUMN))
+                    ' The grid's edit of the box starts again from the value just set, so that it does
+                    ' not put the old one back.
+                    dgEmployees.BeginEdit(dgEmployees.TableStyles(0).GridColumnStyles(CHECKCOLUMN), myDataGridHTI.Row)
                 End If
             End If
         End If
@@ -365,6 +368,9 @@ Public Class frmPrintCheck1
                     ' blank instead of (null).
                     .TableStyles(0).GridColumnStyles.Item(4).NullText = ""
                     .TableStyles(0).GridColumnStyles.Item(7).NullText = ""
+                    ' A new box column shows its first row from an edit of its own until that edit ends,
+                    ' so it is ended here and every box shows whether its row is ticked.
+                    .EndEdit(blcChkBox, 0, True)
                 End With
                 Return True
             Else
