@@ -660,29 +660,21 @@ Partial Public Class frmPayroll
     End Sub
 
     ''' <summary>
-    ''' One TempWageData row per employee not terminated, with the period's dates, PayPeriodDesc
-    ''' from Company and the deduction and wage descriptions.
+    ''' One TempWageData row per employee not terminated, with the period's dates and PayPeriodDesc
+    ''' from Company; frmPayroll_Load puts in the deduction and wage descriptions.
     ''' </summary>
     Private Sub StartPayPeriod()
         Dim dtEmployee As New DataTable
         Dim cnnPayroll As New OleDb.OleDbConnection(mstrCnnPayroll)
         Dim cmd As OleDb.OleDbCommand
         Dim strColumns As String
-        Dim i As Integer
         dbh.GetTable(dtEmployee, "SELECT * FROM Employee", mstrCnnPayroll)
         strColumns = String.Join(", ", (From col As DataColumn In dtEmployee.Columns Select "[" & col.ColumnName & "]").ToArray())
-        cmd = New OleDb.OleDbCommand("INSERT INTO TempWageData (DateStartPeriod, DateEndPeriod, PayPeriodDesc, UD1Desc, UD2Desc, UD3Desc, UD4Desc, UD5Desc, " & _
-            "UDPay1Desc, UDPay2Desc, UDPay3Desc, UDPay4Desc, UDPay5Desc, " & strColumns & ") SELECT ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
+        cmd = New OleDb.OleDbCommand("INSERT INTO TempWageData (DateStartPeriod, DateEndPeriod, PayPeriodDesc, " & strColumns & ") SELECT ?, ?, ?, " & _
             strColumns & " FROM Employee WHERE Terminated = False", cnnPayroll)
         cmd.Parameters.AddWithValue("DateStartPeriod", mdtDateStartPeriod)
         cmd.Parameters.AddWithValue("DateEndPeriod", mdtDateEndPeriod)
         cmd.Parameters.AddWithValue("PayPeriodDesc", dbh.ReadPayPeriodDesc())
-        For i = 0 To 4
-            cmd.Parameters.AddWithValue("UDDesc", mdtDeductions.Rows(i)("Description").ToString)
-        Next
-        For i = 0 To 4
-            cmd.Parameters.AddWithValue("UDPayDesc", dtWageDesc.Rows(i)("Description").ToString)
-        Next
         cnnPayroll.Open()
         cmd.ExecuteNonQuery()
         cnnPayroll.Close()
