@@ -171,7 +171,9 @@ Friend Class DBHelper
             cmdDB.Connection.Open()
             cmdDB.ExecuteNonQuery()
             cnnDB.Close()
+            Return True
         Catch
+            If Not IsNothing(cnnDB) Then cnnDB.Close()
             MsgBox("Data update encountered problems" & vbCrLf & Err.Description, vbOKOnly, "DorneVia")
         End Try
     End Function
@@ -256,6 +258,7 @@ Friend Class DBHelper
         Dim strQuery As String
         Dim newrow As Boolean
         With dtSource.Table
+            introw = .Rows.IndexOf(dtSource)
             If .Columns.Count > 0 Then
                 strQuery = "UPDATE " & strTableName
                 strQuery &= " SET "
@@ -333,7 +336,7 @@ Friend Class DBHelper
         GetTable(tblPayroll, strQuery, strCnn)
 
         With tblPayroll
-            If .Columns(0).ColumnName <> "TaxDBVersion" Then
+            If .Columns.Count = 0 OrElse .Columns(0).ColumnName <> "TaxDBVersion" Then
                 strErr = "The tax table file you selected is not compatable with this version of DorneVia."
                 MsgBox(strErr, vbOKOnly, "DorneVia")
             ElseIf .Rows(0).Item("TaxDBVersion") < 4 Or .Rows(0).Item("TaxDBVersion") >= 5 Then
@@ -364,7 +367,7 @@ Friend Class DBHelper
         GetTable(tblPayroll, strQuery, strCnn)
 
         With tblPayroll
-            If .Columns(0).ColumnName <> "PayrollDBVersion" Then
+            If .Columns.Count = 0 OrElse .Columns(0).ColumnName <> "PayrollDBVersion" Then
                 strErr = "This is not a valid payroll file. File operation has been canceled."
                 MsgBox(strErr, vbOKOnly, "DorneVia")
             ElseIf .Rows(0).Item("PayrollDBVersion") < 3 Or .Rows(0).Item("PayrollDBVersion") >= 4 Then
@@ -398,6 +401,7 @@ Friend Class DBHelper
             cnnPayroll.Close()
             GetUDPayrollDeductionsCount = lngItemCnt
         Catch
+            cnnPayroll.Close()
             GetUDPayrollDeductionsCount = 0
         End Try
     End Function
@@ -422,6 +426,7 @@ Friend Class DBHelper
             cnnPayroll.Close()
             GetUDPayrollWagesCount = lngItemCnt
         Catch
+            cnnPayroll.Close()
             GetUDPayrollWagesCount = 0
         End Try
     End Function
@@ -463,6 +468,7 @@ Friend Class DBHelper
             cnnPayroll.Close()
             GetCompanyCount = lngCompanyCnt
         Catch
+            cnnPayroll.Close()
             GetCompanyCount = 0
         End Try
     End Function
@@ -771,6 +777,7 @@ Friend Class DBHelper
             cnnPayroll.Close()
             ReadPayPeriodDesc = varRetValue
         Catch
+            cnnPayroll.Close()
             ReadPayPeriodDesc = ""
         End Try
     End Function
@@ -797,6 +804,7 @@ Friend Class DBHelper
             cnnPayroll.Close()
             ReadUserdbVersion = varRetValue
         Catch
+            cnnPayroll.Close()
             ReadUserdbVersion = ""
         End Try
     End Function
@@ -824,6 +832,7 @@ Friend Class DBHelper
             cnnPayroll.Close()
             ReadTaxTableDBVersion = varRetValue
         Catch
+            cnnPayroll.Close()
             ReadTaxTableDBVersion = ""
         End Try
     End Function
@@ -850,6 +859,7 @@ Friend Class DBHelper
             cnnPayroll.Close()
             ReadTaxTabledbYear = varRetValue
         Catch
+            cnnPayroll.Close()
             ReadTaxTabledbYear = Nothing
         End Try
     End Function
@@ -877,6 +887,7 @@ Friend Class DBHelper
             cnnPayroll.Close()
             GetEmployeeCount = lngEmpCnt
         Catch
+            cnnPayroll.Close()
             GetEmployeeCount = 0
         End Try
     End Function

@@ -17,7 +17,7 @@ Module EmployeeInfo
 
     ''' <summary>
     ''' Returns Employment_Department for the given SSN. If no row matches, the recordset stays at
-    ''' EOF and reading NUM raises an error.
+    ''' EOF and reading NUM raises an error, after the recordset is closed.
     ''' </summary>
     Function EmpDept(ByVal strSSN As String) As Integer
         Dim records As ADODB.Recordset
@@ -28,8 +28,11 @@ Module EmployeeInfo
         records.Open("Select Employment.Employment_Department as NUM FROM Employment  WHERE ((Employment.SSN ='" & Replace(strSSN, "'", "''") & "'));")
         If records.RecordCount > 0 Then records.MoveFirst()
 
-        EmpDept = records.Fields("NUM").Value
-        records.Close()
+        Try
+            EmpDept = records.Fields("NUM").Value
+        Finally
+            records.Close()
+        End Try
 
         records = Nothing
 

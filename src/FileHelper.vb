@@ -94,6 +94,8 @@ Public Class FileHelper
                 FileCopy(strSourceName, strTargetName)
 
             Catch ex As Exception
+                ' The tables set aside above are put back, so the program keeps its tax tables.
+                If Dir(strTargetName) = "" And Dir(strLeftOver) <> "" Then Rename(strLeftOver, strTargetName)
                 MsgBox("Program was unable to import the new tax tables.", MsgBoxStyle.OKOnly, "DorneVia")
                 Return False
             End Try
@@ -143,13 +145,12 @@ Public Class FileHelper
             Try
                 strSQL = "Select * from Version"
                 ' Only the Version table is read here. A file is accepted when the first column of
-                ' that table is named PayrollDBVersion; a file without a Version table fails into
-                ' the Catch.
+                ' that table is named PayrollDBVersion; a file without a Version table is not.
                 dbh.GetTable(dtbl, strSQL, CStr(dbh(strSourceName)))
 
                 With dtbl
                     ' Exit Function on a mismatch returns False after the message.
-                    If .Columns(0).ColumnName = "PayrollDBVersion" Then
+                    If .Columns.Count > 0 AndAlso .Columns(0).ColumnName = "PayrollDBVersion" Then
                     Else
                         strFilter = "This is not a valid Payroll file"
                         MsgBox(strFilter, MsgBoxStyle.OKOnly, "DorneVia")
@@ -183,7 +184,7 @@ Public Class FileHelper
                         ' and leaves it untouched.
                         If intAnswer = 6 Then
                             ' Each import returns the source row count, 0 when the source table is
-                            ' empty (the target is still cleared), or -1 after its own error
+                            ' empty (the target is left as it is), or -1 after its own error
                             ' message. Anything not above zero takes the Else text.
                             If ImportEmployeeInfo(strSourceName) > 0 Then
                                 strImportedTables = strImportedTables & vbNewLine & "- Employee"
@@ -244,6 +245,7 @@ Public Class FileHelper
                 Else
                     MsgBox("No data was imported.", MsgBoxStyle.OKOnly, "DorneVia")
                 End If
+                Return True
 
             Catch ex As Exception
                 MsgBox("Program was unable to update the database.", MsgBoxStyle.OKOnly, "DorneVia")
@@ -275,6 +277,8 @@ Public Class FileHelper
         Dim colCount As Integer
 
         Dim arrValue(), arrName() As String
+        Dim cnnPayroll As New OleDb.OleDbConnection(dbh.strCnnPayroll)
+        Dim trnPayroll As OleDb.OleDbTransaction
 
         Try
 
@@ -283,12 +287,13 @@ Public Class FileHelper
             ' The current table is read only for its column names; its rows are not kept.
             dbh.GetTable(dtblTarget, strSQL, CStr(dbh.strCnnPayroll))
 
-            ' The current rows are deleted before the source row count is checked. An empty source
-            ' leaves the table empty and still returns 0.
-            strSQL = "DELETE * FROM Employee"
-            dbh.DBExecuteNonQuery(strSQL, CStr(dbh.strCnnPayroll))
-
+            ' An empty source leaves the current rows as they are. Otherwise they are deleted and
+            ' the source rows inserted in one transaction, so a failed insert changes nothing.
             If dtblSource.Rows.Count > 0 Then
+                cnnPayroll.Open()
+                trnPayroll = cnnPayroll.BeginTransaction()
+                strSQL = "DELETE * FROM Employee"
+                Call New OleDb.OleDbCommand(strSQL, cnnPayroll, trnPayroll).ExecuteNonQuery()
 
                 With dtblSource
                     ' The arrays are sized once from the source column count and reused for every
@@ -310,10 +315,10 @@ Public Class FileHelper
                             ' default.
                             If dtblTarget.Columns.Contains(arrName(colCount)) Then
                                 If Not IsDBNull(.Rows(rowCount)(colCount)) Then
-                                    arrValue(colCount) = .Rows(rowCount)(colCount)
+                                    arrValue(colCount) = Convert.ToString(.Rows(rowCount)(colCount), Globalization.CultureInfo.InvariantCulture)
                                     strDataType = .Columns(colCount).DataType.ToString
 
-                                    If colCount = 0 Then
+                                    If Right(strDestinationColumnList, 1) = "(" Then
                                         strDestinationColumnList = strDestinationColumnList & arrName(colCount)
                                         ' Text is wrapped in single quotes with each quote
                                         ' doubled, so it's becomes 'it''s'. Dates are wrapped in #
@@ -344,17 +349,21 @@ Public Class FileHelper
                         strDestinationValueList = strDestinationValueList & ")"
 
                         ' One INSERT runs per source row. An error on any row ends the loop and
-                        ' returns -1; rows already inserted stay.
+                        ' returns -1; the transaction is not committed, so no row is changed.
                         strSQL = strDestinationColumnList & " " & strDestinationValueList
-                        dbh.DBExecuteNonQuery(strSQL, CStr(dbh.strCnnPayroll))
+                        Call New OleDb.OleDbCommand(strSQL, cnnPayroll, trnPayroll).ExecuteNonQuery()
 
                     Next
 
                 End With
 
+                trnPayroll.Commit()
+                cnnPayroll.Close()
             End If
             Return dtblSource.Rows.Count
         Catch ex As Exception
+            ' Closing the connection rolls back the transaction that was not committed.
+            cnnPayroll.Close()
             MsgBox("Program was unable to update Employee Information.", MsgBoxStyle.OKOnly, "DorneVia")
             Return -1
         End Try
@@ -379,6 +388,8 @@ Public Class FileHelper
         Dim colCount As Integer
 
         Dim arrValue(), arrName() As String
+        Dim cnnPayroll As New OleDb.OleDbConnection(dbh.strCnnPayroll)
+        Dim trnPayroll As OleDb.OleDbTransaction
 
         Try
 
@@ -386,11 +397,13 @@ Public Class FileHelper
             dbh.GetTable(dtblSource, strSQL, CStr(dbh(strSourceName)))
             dbh.GetTable(dtblTarget, strSQL, CStr(dbh.strCnnPayroll))
 
-            ' The current Company rows are deleted even when the source has none.
-            strSQL = "DELETE * FROM Company"
-            dbh.DBExecuteNonQuery(strSQL, CStr(dbh.strCnnPayroll))
-
+            ' An empty source leaves the current rows as they are. Otherwise they are deleted and
+            ' the source rows inserted in one transaction, so a failed insert changes nothing.
             If dtblSource.Rows.Count > 0 Then
+                cnnPayroll.Open()
+                trnPayroll = cnnPayroll.BeginTransaction()
+                strSQL = "DELETE * FROM Company"
+                Call New OleDb.OleDbCommand(strSQL, cnnPayroll, trnPayroll).ExecuteNonQuery()
 
                 With dtblSource
                     ReDim arrName(.Columns.Count - 1)
@@ -405,10 +418,10 @@ Public Class FileHelper
 
                             If dtblTarget.Columns.Contains(arrName(colCount)) Then
                                 If Not IsDBNull(.Rows(rowCount)(colCount)) Then
-                                    arrValue(colCount) = .Rows(rowCount)(colCount)
+                                    arrValue(colCount) = Convert.ToString(.Rows(rowCount)(colCount), Globalization.CultureInfo.InvariantCulture)
                                     strDataType = .Columns(colCount).DataType.ToString
 
-                                    If colCount = 0 Then
+                                    If Right(strDestinationColumnList, 1) = "(" Then
                                         strDestinationColumnList = strDestinationColumnList & arrName(colCount)
                                         If strDataType = "System.String" Then
                                             strDestinationValueList = strDestinationValueList & "'" & Replace(arrValue(colCount), "'", "''") & "'"
@@ -436,15 +449,19 @@ Public Class FileHelper
                         strDestinationValueList = strDestinationValueList & ")"
 
                         strSQL = strDestinationColumnList & " " & strDestinationValueList
-                        dbh.DBExecuteNonQuery(strSQL, CStr(dbh.strCnnPayroll))
+                        Call New OleDb.OleDbCommand(strSQL, cnnPayroll, trnPayroll).ExecuteNonQuery()
 
                     Next
 
                 End With
 
+                trnPayroll.Commit()
+                cnnPayroll.Close()
             End If
             Return dtblSource.Rows.Count
         Catch ex As Exception
+            ' Closing the connection rolls back the transaction that was not committed.
+            cnnPayroll.Close()
             MsgBox("Program was unable to update Company Information.", MsgBoxStyle.OKOnly, "DorneVia")
             Return -1
         End Try
@@ -469,6 +486,8 @@ Public Class FileHelper
         Dim colCount As Integer
 
         Dim arrValue(), arrName() As String
+        Dim cnnPayroll As New OleDb.OleDbConnection(dbh.strCnnPayroll)
+        Dim trnPayroll As OleDb.OleDbTransaction
 
         Try
 
@@ -476,10 +495,13 @@ Public Class FileHelper
             dbh.GetTable(dtblSource, strSQL, CStr(dbh(strSourceName)))
             dbh.GetTable(dtblTarget, strSQL, CStr(dbh.strCnnPayroll))
 
-            strSQL = "DELETE * FROM UDPayrollDeductions"
-            dbh.DBExecuteNonQuery(strSQL, CStr(dbh.strCnnPayroll))
-
+            ' An empty source leaves the current rows as they are. Otherwise they are deleted and
+            ' the source rows inserted in one transaction, so a failed insert changes nothing.
             If dtblSource.Rows.Count > 0 Then
+                cnnPayroll.Open()
+                trnPayroll = cnnPayroll.BeginTransaction()
+                strSQL = "DELETE * FROM UDPayrollDeductions"
+                Call New OleDb.OleDbCommand(strSQL, cnnPayroll, trnPayroll).ExecuteNonQuery()
 
                 With dtblSource
                     ReDim arrName(.Columns.Count - 1)
@@ -495,11 +517,11 @@ Public Class FileHelper
                             ' AndAlso skips the null test for columns the current table lacks. The
                             ' outcome matches the nested checks in ImportEmployeeInfo.
                             If dtblTarget.Columns.Contains(arrName(colCount)) AndAlso Not IsDBNull(.Rows(rowCount)(colCount)) Then
-                                arrValue(colCount) = .Rows(rowCount)(colCount)
+                                arrValue(colCount) = Convert.ToString(.Rows(rowCount)(colCount), Globalization.CultureInfo.InvariantCulture)
                                 strDataType = .Columns(colCount).DataType.ToString
 
 
-                                If colCount = 0 Then
+                                If Right(strDestinationColumnList, 1) = "(" Then
                                     strDestinationColumnList = strDestinationColumnList & arrName(colCount)
                                     If strDataType = "System.String" Then
                                         strDestinationValueList = strDestinationValueList & " '" & Replace(arrValue(colCount), "'", "''") & "'"
@@ -525,14 +547,18 @@ Public Class FileHelper
                         strDestinationValueList = strDestinationValueList & ")"
 
                         strSQL = strDestinationColumnList & " " & strDestinationValueList
-                        dbh.DBExecuteNonQuery(strSQL, CStr(dbh.strCnnPayroll))
+                        Call New OleDb.OleDbCommand(strSQL, cnnPayroll, trnPayroll).ExecuteNonQuery()
 
                     Next
                 End With
 
+                trnPayroll.Commit()
+                cnnPayroll.Close()
             End If
             Return dtblSource.Rows.Count
         Catch ex As Exception
+            ' Closing the connection rolls back the transaction that was not committed.
+            cnnPayroll.Close()
             MsgBox("Program was unable to update Payroll Deduction Setup Information.", MsgBoxStyle.OKOnly, "DorneVia")
             Return -1
         End Try
@@ -556,6 +582,8 @@ Public Class FileHelper
         Dim colCount As Integer
 
         Dim arrValue(), arrName() As String
+        Dim cnnPayroll As New OleDb.OleDbConnection(dbh.strCnnPayroll)
+        Dim trnPayroll As OleDb.OleDbTransaction
 
         Try
 
@@ -564,10 +592,13 @@ Public Class FileHelper
             dbh.GetTable(dtblSource, strSQL, CStr(dbh(strSourceName)))
             dbh.GetTable(dtblTarget, strSQL, CStr(dbh.strCnnPayroll))
 
-            strSQL = "DELETE * FROM UDPayrollWages"
-            dbh.DBExecuteNonQuery(strSQL, CStr(dbh.strCnnPayroll))
-
+            ' An empty source leaves the current rows as they are. Otherwise they are deleted and
+            ' the source rows inserted in one transaction, so a failed insert changes nothing.
             If dtblSource.Rows.Count > 0 Then
+                cnnPayroll.Open()
+                trnPayroll = cnnPayroll.BeginTransaction()
+                strSQL = "DELETE * FROM UDPayrollWages"
+                Call New OleDb.OleDbCommand(strSQL, cnnPayroll, trnPayroll).ExecuteNonQuery()
 
                 With dtblSource
                     ReDim arrName(.Columns.Count - 1)
@@ -581,11 +612,11 @@ Public Class FileHelper
                             arrName(colCount) = .Columns(colCount).Caption
 
                             If dtblTarget.Columns.Contains(arrName(colCount)) AndAlso Not IsDBNull(.Rows(rowCount)(colCount)) Then
-                                arrValue(colCount) = .Rows(rowCount)(colCount)
+                                arrValue(colCount) = Convert.ToString(.Rows(rowCount)(colCount), Globalization.CultureInfo.InvariantCulture)
                                 strDataType = .Columns(colCount).DataType.ToString
 
 
-                                If colCount = 0 Then
+                                If Right(strDestinationColumnList, 1) = "(" Then
                                     strDestinationColumnList = strDestinationColumnList & arrName(colCount)
                                     If strDataType = "System.String" Then
                                         strDestinationValueList = strDestinationValueList & " '" & Replace(arrValue(colCount), "'", "''") & "'"
@@ -611,14 +642,18 @@ Public Class FileHelper
                         strDestinationValueList = strDestinationValueList & ")"
 
                         strSQL = strDestinationColumnList & " " & strDestinationValueList
-                        dbh.DBExecuteNonQuery(strSQL, CStr(dbh.strCnnPayroll))
+                        Call New OleDb.OleDbCommand(strSQL, cnnPayroll, trnPayroll).ExecuteNonQuery()
 
                     Next
                 End With
 
+                trnPayroll.Commit()
+                cnnPayroll.Close()
             End If
             Return dtblSource.Rows.Count
         Catch ex As Exception
+            ' Closing the connection rolls back the transaction that was not committed.
+            cnnPayroll.Close()
             MsgBox("Program was unable to update Payroll Wage Setup Information.", MsgBoxStyle.OKOnly, "DorneVia")
             Return -1
         End Try
@@ -756,7 +791,7 @@ Public Class FileHelper
 
     ''' <summary>
     ''' Compacts the current payroll database and copies it to a name the user picks. The copy
-    ''' source is built from PayrollFileName inside UserDataBase, not from the stored database path.
+    ''' source is the current database path, wherever the file is.
     ''' </summary>
     Protected Friend Function CreateBackupPayrollFile() As Boolean
 
@@ -765,7 +800,7 @@ Public Class FileHelper
         Dim strTargetName As String
 
         strSourceName = dbh.PayrollFileName()
-        strPath = dbh.AppDataPath & "\UserDataBase\" & strSourceName & "." & dbh.DBExtension
+        strPath = ModuleMain.strPath
         ' strTargetName holds the folder only as the dialog's starting directory; the chosen file
         ' name replaces it below.
         strTargetName = dbh.AppDataPath & "\UserDataBase"
@@ -792,6 +827,7 @@ Public Class FileHelper
             Try
 
                 FileCopy(CStr(strPath), CStr(strTargetName))
+                Return True
 
             Catch ex As Exception
                 MsgBox("Backup Failed." & vbNewLine & Err.Description, MsgBoxStyle.OKOnly, "DorneVia")
@@ -901,9 +937,9 @@ Public Class FileHelper
         dtstProgramSettings.Tables("UserSettings").Rows(0)("PayrollDBPath") = strPayrollDBPath
 
         Try
-            ' Write errors are caught and dropped, so no message reaches the user.
             dtstProgramSettings.WriteXml(strTargetName)
         Catch
+            MsgBox("Unable to save program settings." & vbCrLf & Err.Description, vbOKOnly, "DorneVia")
         Finally
             dtstProgramSettings = Nothing
         End Try
@@ -928,6 +964,7 @@ Public Class FileHelper
         Try
             dtstProgramSettings.WriteXml(strTargetName)
         Catch
+            MsgBox("Unable to save program settings." & vbCrLf & Err.Description, vbOKOnly, "DorneVia")
         Finally
             dtstProgramSettings = Nothing
         End Try
@@ -981,16 +1018,16 @@ Public Class FileHelper
                 If IsNothing(.Tables("UserSettings").Columns("PayrollDBPath")) Then
                     With .Tables("UserSettings")
                         .Columns.Add("PayrollDBPath", GetType(System.String))
-                        ' NewRow creates a detached row that is never added, so rows already in
-                        ' the table hold DBNull in a newly added column.
-                        .NewRow()("PayrollDBPath") = ""
+                        ' The first row, the one read and written, takes an empty value in the
+                        ' newly added column.
+                        .Rows(0)("PayrollDBPath") = ""
                     End With
                 End If
 
                 If IsNothing(.Tables("UserSettings").Columns("CheckPrint_TopAdjust")) Then
                     With .Tables("UserSettings")
                         .Columns.Add("CheckPrint_TopAdjust", GetType(System.String))
-                        .NewRow()("CheckPrint_TopAdjust") = ""
+                        .Rows(0)("CheckPrint_TopAdjust") = ""
                     End With
                 End If
 
@@ -998,7 +1035,7 @@ Public Class FileHelper
                 If IsNothing(.Tables("UserSettings").Columns("CheckPrint_LeftAdjust")) Then
                     With .Tables("UserSettings")
                         .Columns.Add("CheckPrint_LeftAdjust", GetType(System.String))
-                        .NewRow()("CheckPrint_LeftAdjust") = ""
+                        .Rows(0)("CheckPrint_LeftAdjust") = ""
                     End With
                 End If
             End With

@@ -353,8 +353,8 @@ Public Class QtrTaxCalcEmployer
                 msngFedUnempIncomeLimit = objFedUETax("IncomeLimit")
             End While
 
-            'If user tax rate, put it in here, checking for errors
-            If IsNumeric(FTfltUsrFedUETaxRate) Then
+            'If the user entered a rate for this year, the lower of it and the table rate is used
+            If FTtblUsrTaxRates.Rows.Count > 0 Then
                 If FTfltUsrFedUETaxRate < msngFedUnempRate Then
                     msngFedUnempRate = FTfltUsrFedUETaxRate
                 End If
@@ -416,6 +416,8 @@ Public Class QtrTaxCalcEmployer
                     End If
             End Select
         Else
+            objcnnPayroll.Close()
+            objcnnTaxTables.Close()
             fltFedUnempTaxUser = 0
         End If
 
@@ -531,6 +533,8 @@ Public Class QtrTaxCalcEmployer
                     End If
             End Select
         Else
+            objcnnPayroll.Close()
+            objcnnTaxTables.Close()
             fltStateUnempTaxUser = 0
         End If
         'Now that the tax is calculated prevent negative number if tax already reached
@@ -644,6 +648,8 @@ Public Class QtrTaxCalcEmployer
                     End If
             End Select
         Else
+            objcnnPayroll.Close()
+            objcnnTaxTables.Close()
             fltCalETTTaxUser = 0
         End If
         'Now that the tax is calculated prevent negative number if tax already reached

@@ -19,8 +19,25 @@ Namespace Global.System.Data.OleDb
             Sqlite.Open()
         End Sub
 
+        ' Closing the connection rolls back a transaction that was not committed.
         Public Sub Close()
             Sqlite.Close()
+        End Sub
+
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Sqlite.BeginTransaction())
+        End Function
+    End Class
+
+    Public Class OleDbTransaction
+        Friend ReadOnly Sqlite As SqliteTransaction
+
+        Friend Sub New(ByVal transaction As SqliteTransaction)
+            Sqlite = transaction
+        End Sub
+
+        Public Sub Commit()
+            Sqlite.Commit()
         End Sub
     End Class
 
@@ -40,6 +57,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbCommand
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -50,8 +68,14 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
+        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection, ByVal transaction As OleDbTransaction)
+            Me.New(cmdText, connection)
+            Me.Transaction = transaction
+        End Sub
+
         Friend Function ToSqlite() As SqliteCommand
             Dim cmd As New SqliteCommand(JetSql.ToSqlite(CommandText), Connection.Sqlite)
+            If Transaction IsNot Nothing Then cmd.Transaction = Transaction.Sqlite
             For Each value As Object In Parameters.Values
                 cmd.Parameters.Add(New SqliteParameter With {.Value = value})
             Next

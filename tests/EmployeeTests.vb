@@ -129,6 +129,17 @@ Public Class EmployeeTests
     End Sub
 
     <Fact>
+    Public Sub UpdateFromATableWritesEachRowToItsOwnEmployee()
+        TestFiles.NewPayrollFile()
+        DBHelper.DBExecuteNonQuery("INSERT INTO Employee (SSN, LName) VALUES ('111-11-1111', 'Adams'), ('222-22-2222', 'Baker')", dbh.strCnnPayroll)
+        Dim dt As DataTable = Table("SELECT SSN, City FROM Employee ORDER BY SSN")
+        dt.Rows(0)("City") = "Fresno"
+        dt.Rows(1)("City") = "Austin"
+        dbh.UpdateDB_WithDataTable(dt, "Employee", "SSN")
+        Assert.Equal({"Fresno", "Austin"}, Table("SELECT City FROM Employee ORDER BY SSN").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+    End Sub
+
+    <Fact>
     Public Sub ChangeSSNMovesEmployeeHistoryAndPayrollAndRefusesAUsedSSN()
         TestFiles.NewPayrollFile()
         DBHelper.DBExecuteNonQuery("INSERT INTO Employee (SSN, LName) VALUES ('111-11-1111', 'Adams'), ('222-22-2222', 'Baker')", dbh.strCnnPayroll)

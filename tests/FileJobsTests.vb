@@ -46,12 +46,22 @@ Public Class FileJobsTests
         Dim strBackup As String = Path.Combine(Path.GetTempPath(), "PayrollBackup.mde")
         If File.Exists(strBackup) Then File.Delete(strBackup)
         TestFiles.Answer(Path.ChangeExtension(strBackup, Nothing))
-        fh.CreateBackupPayrollFile()
+        Assert.True(fh.CreateBackupPayrollFile())
         Dim dt As New DataTable
         dbh.GetTable(dt, "SELECT LName FROM Employee", dbh(strBackup))
         Assert.Equal("Backup", dt.Rows(0)("LName"))
         Assert.True(File.Exists(strFile))
         Assert.False(File.Exists(Path.ChangeExtension(strFile, Nothing) & "_New.mde"))
+        ' A payroll file in another folder is the one backed up
+        ModuleMain.strPath = Path.Combine(Path.GetTempPath(), "Elsewhere.mde")
+        File.Copy(strFile, ModuleMain.strPath, True)
+        DBHelper.DBExecuteNonQuery("UPDATE Employee SET LName = 'Elsewhere'", dbh.strCnnPayroll)
+        File.Delete(strBackup)
+        TestFiles.Answer(Path.ChangeExtension(strBackup, Nothing))
+        Assert.True(fh.CreateBackupPayrollFile())
+        dt.Clear()
+        dbh.GetTable(dt, "SELECT LName FROM Employee", dbh(strBackup))
+        Assert.Equal("Elsewhere", dt.Rows(0)("LName"))
     End Sub
 
     <Fact>
@@ -78,17 +88,26 @@ Public Class FileJobsTests
         TestFiles.NewPayrollFile()
         File.Copy(ModuleMain.strPath, strSource, True)
         Dim strCnn As String = dbh(strSource)
-        DBHelper.DBExecuteNonQuery("INSERT INTO Employee (SSN, LName, FName) VALUES ('111-22-3333', 'Imported', 'Ann')", strCnn)
+        ' The second employee has no last name, the first column
+        DBHelper.DBExecuteNonQuery("INSERT INTO Employee (SSN, LName, FName) VALUES ('111-22-3333', 'Imported', 'Ann'), ('222-33-4444', NULL, 'Bo')", strCnn)
         DBHelper.DBExecuteNonQuery("UPDATE Company SET EmployerName = 'Source Co' WHERE ID = 1", strCnn)
         DBHelper.DBExecuteNonQuery("UPDATE UDPayrollDeductions SET Description = '401(k)' WHERE ID = 1", strCnn)
         DBHelper.DBExecuteNonQuery("UPDATE UDPayrollWages SET Description = 'Bonus' WHERE ID = 2", strCnn)
+        DBHelper.DBExecuteNonQuery("INSERT INTO Employee (SSN, LName) VALUES ('999-99-9999', 'Replaced')", dbh.strCnnPayroll)
 
-        TestFiles.Answer(strSource, MsgBoxResult.Yes, MsgBoxResult.Ok)
-        fh.ImportUserInfo()
+        TestFiles.Answer(strSource, MsgBoxResult.Yes, MsgBoxResult.Yes, MsgBoxResult.Ok)
+        Assert.True(fh.ImportUserInfo())
         Assert.Contains("- Employee", TestFiles.Messages.Last())
         Dim dt As New DataTable
-        dbh.GetTable(dt, "SELECT E.LName, C.EmployerName, D.Description AS D1, W.Description AS W2 FROM Employee E, Company C, UDPayrollDeductions D, UDPayrollWages W WHERE D.ID = 1 AND W.ID = 2", dbh.strCnnPayroll)
+        dbh.GetTable(dt, "SELECT E.LName, C.EmployerName, D.Description AS D1, W.Description AS W2 FROM Employee E, Company C, UDPayrollDeductions D, UDPayrollWages W WHERE D.ID = 1 AND W.ID = 2 ORDER BY E.SSN", dbh.strCnnPayroll)
         Assert.Equal({"Imported", "Source Co", "401(k)", "Bonus"}, dt.Rows(0).ItemArray.Select(Function(o) o.ToString).ToArray)
+        Assert.Equal({"111-22-3333", "222-33-4444"}, Table("SELECT SSN FROM Employee ORDER BY SSN").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+
+        ' A source with no employees leaves the current ones in place
+        DBHelper.DBExecuteNonQuery("DELETE FROM Employee", strCnn)
+        TestFiles.Answer(strSource, MsgBoxResult.Yes, MsgBoxResult.No, MsgBoxResult.Ok)
+        Assert.True(fh.ImportUserInfo())
+        Assert.Equal(2, Table("SELECT SSN FROM Employee").Rows.Count)
     End Sub
 
     <Fact>
@@ -143,9 +162,12 @@ Public Class FileJobsTests
         TestFiles.NewPayrollFile()
         File.Delete(ModuleMain.strPath)
         File.Delete(Replace(dbh.AppPath & "\ProgramDataBase\UserSettings.xml", "\", "/"))
+        ' A tax table file that is not a database is reported as not found
+        File.WriteAllText(Replace(dbh.AppPath & "\ProgramDataBase\TaxTables.mde", "\", "/"), "not a database")
         ModuleMain.strPath = ""
         TestFiles.Answer("Continue Trial", "Close")
         ModuleMain.Main()
+        Assert.EndsWith("was not found.", TestFiles.Messages.Last())
         Assert.True(gblnDEMO)
         Assert.True(dbh.PayrollTablesVerify(ModuleMain.strPath))
         Assert.Equal(ModuleMain.strPath, fh.ReadPayrollDBPath())

@@ -116,8 +116,10 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub FutaTakesTheTableRateWhenTheEnteredRateIsHigher()
-        NewPayrollFileWith(Employees & Check("222-22-2222", "2019-01-11", 1000, 700) & "INSERT INTO UserTaxRates VALUES ('FUTA', 2019, 7, 0);")
+    Public Sub FutaTakesTheTableRateWhenTheEnteredRateIsHigherOrMissing()
+        NewPayrollFileWith(Employees & Check("222-22-2222", "2019-01-11", 1000, 700))
+        Assert.Equal({"60 0 0"}, QuarterTaxes(1))
+        DBHelper.DBExecuteNonQuery("INSERT INTO UserTaxRates VALUES ('FUTA', 2019, 7, 0)", (New DBHelper).strCnnPayroll)
         Assert.Equal({"60 0 0"}, QuarterTaxes(1))
     End Sub
 
@@ -125,6 +127,6 @@ Public Class ReportTests
     Public Sub CalETTIsOnlyForCaliforniaEmployeesWhoseFlagIsSet()
         NewPayrollFileWith(Employees & "INSERT INTO Employee (LName, FName, SSN, EmploymentState) VALUES ('Cole', 'Cy', '333-33-3333', 'ca');" &
             Check("111-11-1111", "2019-01-11", 1000, 700) & Check("222-22-2222", "2019-01-11", 1000, 700) & Check("333-33-3333", "2019-01-11", 1000, 700))
-        Assert.Equal({"0 0 1"}, QuarterTaxes(1))
+        Assert.Equal({"120 0 1"}, QuarterTaxes(1))
     End Sub
 End Class
