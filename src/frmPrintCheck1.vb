@@ -664,24 +664,31 @@ Public Class frmPrintCheck1
     End Function
 
     ''' <summary>
-    ''' For each ticked row, empties and refills TempCheckYTD and TempCheck using that row's check
-    ''' date. The report query built in CreateCheck reads these tables.
+    ''' Empties TempCheckYTD and TempCheck, then fills them for each ticked row using that row's
+    ''' check date. The report query built in CreateCheck reads TempCheckYTD.
     ''' </summary>
     Private Sub InsertTempCheckTable()
         Dim intIndex As Integer
         Dim CheckDate As Object
         Dim strQuery As String
         Dim strCnn As String = dbh.strCnnPayroll
+        Dim cnn As New OleDb.OleDbConnection(strCnn)
+        Dim cmd As OleDb.OleDbCommand
 
+        'Clear out the temp table before doing anything
+        strQuery = " Delete * From TempCheckYTD" 'Adds the ability to print a check out of chronological order
+        Call DBHelper.DBExecuteNonQuery(strQuery, strCnn)
+
+        'Clear out the temporary TempCheck table
+        strQuery = " Delete * From TempCheck" 'Adds the ability to print a check out of chronological order
+        Call DBHelper.DBExecuteNonQuery(strQuery, strCnn)
+
+        cnn.Open()
         For intIndex = 0 To mdtEmployeesDG.Rows.Count - 1
             If CBool(mdtEmployeesDG.Rows(intIndex)("chkbox")) = True Then
                 ' A ticked row must already have a DatePaid, set through the Update button,
                 ' because the value goes straight into the date literals below.
                 CheckDate = mdtEmployeesDG.Rows(intIndex)("datepaid")
-
-                'Clear out the temp table before doing anything
-                strQuery = " Delete * From TempCheckYTD" 'Adds the ability to print a check out of chronological order
-                Call DBHelper.DBExecuteNonQuery(strQuery, strCnn)
 
                 'Insert new multiple at a time values in temporary TempCheckYTD table
                 strQuery = "INSERT INTO TempCheckYTD "
@@ -704,18 +711,17 @@ Public Class frmPrintCheck1
                 ' The year-to-date window runs from the start of the check date's calendar year up
                 ' to and including the check date, so the current check counts toward its own
                 ' totals. For a check dated 3/15, rows paid 1/1 through 3/15 of that year are
-                ' summed per SSN. Every SSN with rows in that window gets a row, not only the
-                ' ticked employees. Manual rows are not filtered out here, so they count toward
-                ' the totals.
+                ' summed for this row's SSN, so each ticked check keeps the totals of its own date
+                ' (an SSN ticked twice keeps its first). Manual rows are not filtered out here, so
+                ' they count toward the totals.
                 strQuery &= " WHERE ((DatePaid <= #" & CheckDate & "#)"
                 strQuery &= " AND (YEAR(DatePaid)=Year(#" & CheckDate & "#)))"
+                strQuery &= " AND SSN = ? AND SSN NOT IN (SELECT SSN FROM TempCheckYTD)"
                 strQuery &= " GROUP BY SSN"
                 'INSERT RECORDS INTO  TempCheckYTD table
-                Call DBHelper.DBExecuteNonQuery(strQuery, strCnn)
-
-                'Clear out the temporary TempCheck table
-                strQuery = " Delete * From TempCheck" 'Adds the ability to print a check out of chronological order
-                Call DBHelper.DBExecuteNonQuery(strQuery, strCnn)
+                cmd = New OleDb.OleDbCommand(strQuery, cnn)
+                cmd.Parameters.AddWithValue("SSN", mdtEmployeesDG.Rows(intIndex)("SSN"))
+                cmd.ExecuteNonQuery()
 
                 'Insert the check records into the TempCheck table.
                 strQuery = " INSERT INTO TempCheck "
@@ -783,18 +789,22 @@ Public Class frmPrintCheck1
                 ' The check date falls inside the year-to-date window above, so each copied check
                 ' already has a matching totals row to join.
                 strQuery &= " LEFT JOIN TempCheckYTD ON PayrollArchive.SSN = TempCheckYTD.SSN"
-                ' Only rows paid on exactly this check date in the current period, excluding
-                ' Manual rows, are copied.
+                ' Only this ticked row, paid on exactly this check date in the current period,
+                ' excluding Manual rows, is copied.
                 strQuery &= " WHERE (PayrollArchive.DatePaid = #" & CheckDate & "#"
                 strQuery &= " AND PayrollArchive.DateEndPeriod =#" & mstrDateEndPeriod & "#"
                 ' Not need to print anything for Manual Checks - which are out of sequence
                 ' And everything in sequence has already been printed.
                 strQuery &= " AND PayrollArchive.PayPeriodDesc <>'Manual')" ' 9-26-07 fixed check
+                strQuery &= " AND PayrollArchive.ID = ?"
                 strQuery &= " Order By PayrollArchive.LName, PayrollArchive.FName,PayrollArchive.DateEndPeriod,PayrollArchive.DateSubmitted"
-                Call DBHelper.DBExecuteNonQuery(strQuery, strCnn)
+                cmd = New OleDb.OleDbCommand(strQuery, cnn)
+                cmd.Parameters.AddWithValue("ID", mdtEmployeesDG.Rows(intIndex)("ID"))
+                cmd.ExecuteNonQuery()
 
             End If
         Next
+        cnn.Close()
     End Sub
 
     Private Sub dtpCheckDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpCheckDate.ValueChanged

@@ -38,6 +38,12 @@ Public Class ReportTests
             frm.dgEmployees.Item(0, 1) = True
             frm.txtCheckDate.Text = "1/14/2019"
             frm.btnCheckdate.PerformClick()
+            ' Bob's check is dated earlier; printed together, each check keeps its own totals.
+            frm.dgEmployees.Item(0, 1) = False
+            frm.dgEmployees.Item(1, 1) = True
+            frm.txtCheckDate.Text = "1/12/2019"
+            frm.btnCheckdate.PerformClick()
+            frm.dgEmployees.Item(0, 1) = True
             File.Delete(Path.Combine(Path.GetTempPath(), "ChecksRpt.txt"))
             frm.btnChecks.PerformClick()
         End Using
@@ -48,6 +54,7 @@ Public Class ReportTests
         Assert.StartsWith("   1/14/2019", strCheck)
         Assert.Contains(vbTab & "700" & vbTab, strCheck)
         Assert.Contains(vbTab & "1400" & vbTab, strCheck)
+        Assert.StartsWith("   1/12/2019", strLines.Single(Function(s) s.Contains("Baker")))
     End Sub
 
     <Fact>
