@@ -147,12 +147,13 @@ Public Class frmSetupDeductItem
     End Sub
 
     ''' <summary>
-    ''' btnSave.Enabled serves as the unsaved-changes flag. The Closing event is never cancelled
-    ''' here, so if ValidData fails the form still closes and the pending edits are not written.
+    ''' btnSave.Enabled serves as the unsaved-changes flag. If ValidData fails the edits stay
+    ''' unsaved and the closing is cancelled, so the marked fields can be corrected or cancelled.
     ''' </summary>
     Private Sub frmSetupWageItem_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If btnSave.Enabled Then
             BntCompany_Click(sender, e)
+            e.Cancel = btnSave.Enabled
         End If
     End Sub
 

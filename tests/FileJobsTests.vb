@@ -124,6 +124,10 @@ Public Class FileJobsTests
             frm.txtDesc2.Text = "Dental"
             TestFiles.Leave(frm.txtLimit2)
             Assert.Equal("You must enter a number", frm.ErrorProvider1.GetError(frm.txtLimit2))
+            ' Closing with the bad limit keeps the screen and its edits.
+            frm.Close()
+            Assert.True(frm.Visible)
+            Assert.Equal("Dental", frm.txtDesc2.Text)
             frm.txtDesc2.Text = ""
         End Using
         Using frm As New frmSetupDeductItem
