@@ -43,6 +43,8 @@ Public Class frmSSNReplace
         ' digits. Surrounding whitespace is allowed.
         Dim lRegex As New System.Text.RegularExpressions.Regex("^\s*\d{3}(-)\d{2}\1(\d{4})\s*$")
 
+        ' The checks and updates below take the new SSN without the spaces around it.
+        txtSSNRename.Text = Trim(txtSSNRename.Text)
         If IsNumeric(txtSSNRename.Text) Then
             ' Pads and hyphenates bare digits. For example, 12345678 becomes 012-34-5678. Ten or
             ' more digits widen the first group and fail the regex.

@@ -147,8 +147,8 @@ Public Class EmployeeTests
         DBHelper.DBExecuteNonQuery("INSERT INTO TempWageData (SSN, LName) VALUES ('111-11-1111', 'Adams')", dbh.strCnnPayroll)
         Dim frm As New frmSSNReplace With {.strSSN = "111-11-1111"}
         frm.Show()
-        TestFiles.Answer(MsgBoxResult.Ok, MsgBoxResult.Ok, MsgBoxResult.Ok)
-        For Each strUsed As String In {"222-22-2222", "333-33-3333"}
+        TestFiles.Answer(MsgBoxResult.Ok, MsgBoxResult.Ok, MsgBoxResult.Ok, MsgBoxResult.Ok)
+        For Each strUsed As String In {"222-22-2222", "333-33-3333", "222-22-2222 "}
             frm.txtSSNRename.Text = strUsed
             frm.btnReplace.PerformClick()
             Assert.Contains("The new SSN can not be used.", TestFiles.Messages.Last())
