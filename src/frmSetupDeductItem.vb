@@ -77,11 +77,12 @@ Public Class frmSetupDeductItem
             strQuery = "SELECT * FROM UDPayrollDeductList ORDER BY ID"
             dbh.GetTable(dtPayrollDeductList, strQuery, mstrCnnTaxtable)
 
-            ' SelectedIndex is set while the list still holds the designer items. Setting
-            ' DataSource then replaces those items with the rows of UDPayrollDeductList.
+            ' SelectedIndex is set while the list still holds the designer items (or, on a reload,
+            ' the rows read before), if it holds any. Setting DataSource then replaces those items
+            ' with the rows of UDPayrollDeductList.
             ' ValueMember makes SelectedValue the Description text used by the Add buttons.
             With Me.lstDesc
-                .SelectedIndex = 0
+                If .Items.Count > 0 Then .SelectedIndex = 0
                 .DisplayMember = "Description"
                 .ValueMember = "Description"
                 .DataSource = dtPayrollDeductList

@@ -64,7 +64,8 @@ Partial Public Class frmSetupWageItem
 
 
             With lstDesc
-                .SelectedIndex = 0
+                ' An empty list (no standard wages read) has no index 0 to select.
+                If .Items.Count > 0 Then .SelectedIndex = 0
                 .DisplayMember = "Description"
                 .ValueMember = "Description"
                 .DataSource = dt

@@ -148,6 +148,15 @@ Public Class FileJobsTests
             frm.Show()
             Assert.Equal("Tips", frm.txtDesc3.Text)
         End Using
+        ' With no standard wages in the tax file, Cancel reloads the screen and keeps it open.
+        DBHelper.DBExecuteNonQuery("DELETE * FROM UDPayrollWageList", dbh.strCnnTaxtable)
+        Using frm As New frmSetupWageItem
+            frm.Show()
+            frm.txtDesc3.Text = "Bonus"
+            frm.btnCancel.PerformClick()
+            Assert.True(frm.Visible)
+            Assert.Equal("Tips", frm.txtDesc3.Text)
+        End Using
     End Sub
 
     <Fact>
