@@ -26,6 +26,7 @@ Public Class DataGridTextBoxColorColumn
 
         g.DrawString(o.ToString(), fnt, Brushes.Black, _
                bounds.X, bounds.Y)
+        fnt.Dispose()
     End Sub
 End Class
 
@@ -102,13 +103,17 @@ Public Class DataGridButtonColumn
         sf.LineAlignment = StringAlignment.Center
         sf.Alignment = StringAlignment.Center
 
-        g.FillRectangle(New SolidBrush(BackColor), bounds)
+        Using brBack As New SolidBrush(BackColor)
+            g.FillRectangle(brBack, bounds)
+        End Using
         ' This shrinks the cell by 1 pixel on each side so the bevel stays inside the grid lines.
         ' For example, a 100x20 cell becomes 98x18, offset by (1,1).
         bounds.Inflate(-1, -1)
         Me.rectPaint = bounds
 
-        g.DrawString(sTxt, Me.fnt, New SolidBrush(ForeColor), bounds, sf)
+        Using brFore As New SolidBrush(ForeColor)
+            g.DrawString(sTxt, Me.fnt, brFore, bounds, sf)
+        End Using
         Dim penDark As Pen = New Pen(Color.Gray, 3)
         Dim penLight As Pen = New Pen(Color.White, 3)
         Dim ptsDark(2) As Point
@@ -123,6 +128,9 @@ Public Class DataGridButtonColumn
         ' looks raised. The array names do not match the pens.
         g.DrawLines(penLight, ptsDark)
         g.DrawLines(penDark, ptsLight)
+        penDark.Dispose()
+        penLight.Dispose()
+        sf.Dispose()
     End Sub
 
     Protected Overloads Overrides Sub Edit(ByVal source As CurrencyManager, ByVal rowNum As Integer, ByVal bounds As Rectangle, ByVal [readOnly] As Boolean, ByVal instantText As String, ByVal cellIsVisible As Boolean)
