@@ -40,6 +40,7 @@ Public Class DataGridButtonColumn
     Private fnt As Font = New System.Drawing.Font(Me.TextBox.Font.Name, Me.TextBox.Font.Size, FontStyle.Regular)
     Private WithEvents tmrRedraw As Timer = New Timer
     Private ptRedraw As Point
+    Private mintRowDown As Integer = -1
     Private mcBack As Color = SystemColors.Control
     Private mcFore As Color = SystemColors.ControlText
 
@@ -146,7 +147,9 @@ Public Class DataGridButtonColumn
         Dim p As Pen = New Pen(Me.BackColor, 3)
 
         Dim hti As DataGrid.HitTestInfo = Me.dg.HitTest(New Point(e.X, e.Y))
+        Me.mintRowDown = -1
         If hti.Column = Me.c And hti.Type = DataGrid.HitTestType.Cell Then
+            Me.mintRowDown = hti.Row
             Dim rect As Rectangle = Me.DataGridTableStyle.DataGrid.GetCellBounds(hti.Row, hti.Column)
             rect.Inflate(-1, -1)
 
@@ -170,6 +173,8 @@ Public Class DataGridButtonColumn
             tmrRedraw.Enabled = True
 
         End If
+        p.Dispose()
+        gr.Dispose()
     End Sub
 
     Private Sub tmrRedraw_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrRedraw.Tick
@@ -180,9 +185,8 @@ Public Class DataGridButtonColumn
 
     Private Sub dg_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles dg.MouseUp
         Dim hti As DataGrid.HitTestInfo = Me.dg.HitTest(New Point(e.X, e.Y))
-        ' Click is raised on mouse up over any cell in this column. Its row can differ from the
-        ' row where the mouse went down.
-        If hti.Column = Me.c And hti.Type = DataGrid.HitTestType.Cell Then
+        ' Click is raised on mouse up over the cell of this column where the mouse went down.
+        If hti.Column = Me.c And hti.Type = DataGrid.HitTestType.Cell And hti.Row = Me.mintRowDown Then
             'This captures the button click in the cell
             RaiseEvent Click(Me, New DataGridColumnClickArgs(hti.Row, c))
         End If
