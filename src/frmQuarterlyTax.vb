@@ -164,7 +164,7 @@ Partial Public Class frmQuarterlyTax
     Dim strYear As Integer
     Dim tUnempTaxRate, tUnempWageLimit As Single
     strYear = cboTaxYear.SelectedValue
-    If Not IsNumeric(strYear) Then
+    If Not IsNumeric(cboTaxYear.SelectedValue) Then
         Exit Sub
     End If
     ' Empty or non-numeric entries are saved as 0.
@@ -193,7 +193,7 @@ Private Sub UpdateFedUnempTax()
     Dim strYear As Integer
     Dim tUnempTaxRate, tUnempWageLimit As Single
     strYear = cboTaxYear.SelectedValue
-    If Not IsNumeric(strYear) Then
+    If Not IsNumeric(cboTaxYear.SelectedValue) Then
         Exit Sub
     End If
 
