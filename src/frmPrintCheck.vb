@@ -36,6 +36,7 @@ Public Class frmPrintCheck
 
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             obj.ShowDialog()
+            obj.Dispose()
             Me.Cursor = System.Windows.Forms.Cursors.Arrow
             ' Closes only after the check-printing dialog returns.
             Me.Close()

@@ -454,6 +454,7 @@ Public Class frmPrintCheck1
             frpCheckReport.mTotalChecks = 0
             Me.btnViewChecks.Enabled = False
             frpCheckReport.ShowDialog()
+            frpCheckReport.Dispose()
             Me.btnViewChecks.Enabled = True
 
             Me.Cursor = Cursors.Arrow
