@@ -140,8 +140,9 @@ Public Class frmSetupDeductItem
 
             lblNote.Text = strMsg
         Catch
-            ' Any failure while loading, including too few rows, closes the form rather than
-            ' showing partial data.
+            ' Any failure while loading, including too few rows, is shown and closes the form
+            ' rather than showing partial data.
+            MsgBox("Unable to load this screen." & vbCrLf & Err.Description, vbOKOnly, "DorneVia")
             Close()
         End Try
 
@@ -355,9 +356,9 @@ Public Class frmSetupDeductItem
         End If
         If Len(Trim(txtDesc1.Text)) > 0 Then
 
-            ' Single holds about seven significant digits, so "1234567.89" is stored as
-            ' 1234567.875. The text is parsed with the current culture.
-            mdtReadDB.Rows(0).Item("AnnualLimit") = CType(txtLimit1.Text, Single)
+            ' The limit is kept as Double, so "1234567.89" is stored as typed. The text is parsed
+            ' with the current culture.
+            mdtReadDB.Rows(0).Item("AnnualLimit") = CType(txtLimit1.Text, Double)
         Else
             'Set zero to AnnualLimit if description is Empty
             txtLimit1.Text = 0
@@ -382,7 +383,7 @@ Public Class frmSetupDeductItem
         End If
 
         If Len(Trim(txtDesc2.Text)) > 0 Then
-            mdtReadDB.Rows(1).Item("AnnualLimit") = CType(txtLimit2.Text, Single)
+            mdtReadDB.Rows(1).Item("AnnualLimit") = CType(txtLimit2.Text, Double)
         Else
             'Set zero to AnnualLimit if description is Empty
             txtLimit2.Text = 0
@@ -407,7 +408,7 @@ Public Class frmSetupDeductItem
         End If
 
         If Len(Trim(txtDesc3.Text)) > 0 Then
-            mdtReadDB.Rows(2).Item("AnnualLimit") = CType(txtLimit3.Text, Single)
+            mdtReadDB.Rows(2).Item("AnnualLimit") = CType(txtLimit3.Text, Double)
         Else
             'Set zero to AnnualLimit if description is Empty
             txtLimit3.Text = 0
@@ -432,7 +433,7 @@ Public Class frmSetupDeductItem
         End If
 
         If Len(Trim(txtDesc4.Text)) > 0 Then
-            mdtReadDB.Rows(3).Item("AnnualLimit") = CType(txtLimit4.Text, Single)
+            mdtReadDB.Rows(3).Item("AnnualLimit") = CType(txtLimit4.Text, Double)
         Else
             'Set zero to AnnualLimit if description is Empty
             txtLimit4.Text = 0
@@ -457,7 +458,7 @@ Public Class frmSetupDeductItem
         End If
 
         If Len(Trim(txtDesc5.Text)) > 0 Then
-            mdtReadDB.Rows(4).Item("AnnualLimit") = CType(txtLimit5.Text, Single)
+            mdtReadDB.Rows(4).Item("AnnualLimit") = CType(txtLimit5.Text, Double)
         Else
             'Set zero to AnnualLimit if description is Empty
             txtLimit5.Text = 0
