@@ -96,6 +96,7 @@ Partial Public Class frmSetupWageItem
             LblNote.Text = sNote
 
         Catch
+            MsgBox("Unable to load this screen." & vbCrLf & Err.Description, vbOKOnly, "DorneVia")
             Me.Close()
             Exit Sub
         End Try

@@ -42,6 +42,7 @@ Public Class frmTaxRevisions
             Me.Refresh()
             DataGrid_Load()
         Catch
+            MsgBox("Unable to load this screen." & vbCrLf & Err.Description, vbOKOnly, "DorneVia")
             Close()
 
         End Try
