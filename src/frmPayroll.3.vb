@@ -381,14 +381,14 @@ Partial Public Class frmPayroll
         ' Recalculation runs only after a real edit, not when the user just tabs through.
         If txtHrsRegular.Modified Then
             ErrorProvider1.SetError(txtHrsRegular, "")
-            If Not IsNumeric(txtHrsRegular.Text) Then
+            If Not IsNumeric(txtHrsRegular.Text) OrElse CSng(txtHrsRegular.Text) < 0 Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtHrsRegular.Text) = "" Then
                     ' Blank text is shown as 0 and counts as 0.
                     txtHrsRegular.Text = 0
                 Else
-                    ' The message reads "greater than or equal to zero", but the only check is
-                    ' IsNumeric. Focus goes back to the field, and the flag blocks btnHome.
+                    ' Text that is not a number, or a number below zero, is marked. Focus goes back
+                    ' to the field, and the flag blocks btnHome.
                     ErrorProvider1.SetError(txtHrsRegular, "Must be greater than or equal to zero")
                     txtHrsRegular.Focus()
                     mblnInputError = True
@@ -414,7 +414,7 @@ Partial Public Class frmPayroll
         mblnInputError = False
         If txtHrsOT.Modified Then
             ErrorProvider1.SetError(txtHrsOT, "")
-            If Not IsNumeric(txtHrsOT.Text) Then
+            If Not IsNumeric(txtHrsOT.Text) OrElse CSng(txtHrsOT.Text) < 0 Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtHrsOT.Text) = "" Then
                     txtHrsOT.Text = 0
@@ -441,7 +441,7 @@ Partial Public Class frmPayroll
         mblnInputError = False
         If txtHrsSick.Modified Then
             ErrorProvider1.SetError(txtHrsSick, "")
-            If Not IsNumeric(txtHrsSick.Text) Then
+            If Not IsNumeric(txtHrsSick.Text) OrElse CSng(txtHrsSick.Text) < 0 Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtHrsSick.Text) = "" Then
                     txtHrsSick.Text = 0
@@ -468,7 +468,7 @@ Partial Public Class frmPayroll
         mblnInputError = False
         If txtHrsVacation.Modified Then
             ErrorProvider1.SetError(txtHrsVacation, "")
-            If Not IsNumeric(txtHrsVacation.Text) Then
+            If Not IsNumeric(txtHrsVacation.Text) OrElse CSng(txtHrsVacation.Text) < 0 Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtHrsVacation.Text) = "" Then
                     txtHrsVacation.Text = 0
@@ -496,7 +496,7 @@ Partial Public Class frmPayroll
         mblnInputError = False
         If txtUDPay1Val.Modified Then
             ErrorProvider1.SetError(txtUDPay1Val, "")
-            If Not IsNumeric(txtUDPay1Val.Text) Then
+            If Not IsNumeric(txtUDPay1Val.Text) OrElse CSng(txtUDPay1Val.Text) < 0 Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtUDPay1Val.Text) = "" Then
                     txtUDPay1Val.Text = 0
@@ -523,7 +523,7 @@ Partial Public Class frmPayroll
         mblnInputError = False
         If txtUDPay2Val.Modified Then
             ErrorProvider1.SetError(txtUDPay2Val, "")
-            If Not IsNumeric(txtUDPay2Val.Text) Then
+            If Not IsNumeric(txtUDPay2Val.Text) OrElse CSng(txtUDPay2Val.Text) < 0 Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtUDPay2Val.Text) = "" Then
                     txtUDPay2Val.Text = 0
@@ -550,7 +550,7 @@ Partial Public Class frmPayroll
         mblnInputError = False
         If txtUDPay3Val.Modified Then
             ErrorProvider1.SetError(txtUDPay3Val, "")
-            If Not IsNumeric(txtUDPay3Val.Text) Then
+            If Not IsNumeric(txtUDPay3Val.Text) OrElse CSng(txtUDPay3Val.Text) < 0 Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtUDPay3Val.Text) = "" Then
                     txtUDPay3Val.Text = 0
@@ -580,7 +580,7 @@ Partial Public Class frmPayroll
         mblnInputError = False
         If txtInput.Modified Then
             ErrorProvider1.SetError(txtInput, "")
-            If Not IsNumeric(txtInput.Text) Then
+            If Not IsNumeric(txtInput.Text) OrElse CSng(txtInput.Text) < 0 Then
                 'Assume empty text box consists of only spaces
                 If Trim(txtInput.Text) = "" Then
                     txtInput.Text = 0
