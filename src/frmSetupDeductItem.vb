@@ -141,8 +141,9 @@ Public Class frmSetupDeductItem
             lblNote.Text = strMsg
         Catch
             ' Any failure while loading, including too few rows, is shown and closes the form
-            ' rather than showing partial data.
+            ' rather than showing partial data, which is not offered for saving either.
             MsgBox("Unable to load this screen." & vbCrLf & Err.Description, vbOKOnly, "DorneVia")
+            btnSave.Enabled = False
             Close()
         End Try
 
