@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' The rest of Dataset1 that its other parts call for: the DataSet's own members, the tables'
-' constructors, column fields and properties, row events, and the row event argument classes.
+' Dataset1's own members, the tables' constructors, column fields and properties, row events,
+' and the row event argument classes.
 Partial Public Class Dataset1
     Inherits Global.System.Data.DataSet
 
