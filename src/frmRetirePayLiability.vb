@@ -60,10 +60,10 @@ Partial Friend Class frmRetirePayLiability
         cboPayGroup.ValueMember = "PayGroupID"
 
         ' These values are copied from the globals each time the form loads, before any run.
-        myConnInfo.ServerName = gblnUseClientServer
-        myConnInfo.DatabaseName = gblnPayrollData
+        myConnInfo.ServerName = gstrUseClientServer
+        myConnInfo.DatabaseName = gstrPayrollData
         myConnInfo.UserID = "admin"
-        myConnInfo.Password = gblnAdministor
+        myConnInfo.Password = gstrAdministor
     End Sub
 
     Private Sub SetFormulaData(ByVal strName As String)

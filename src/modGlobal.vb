@@ -13,13 +13,13 @@ Module modGlobal
     Public gblnSeptemberSlots As Boolean 'Date variables for September regular payslip period
     Public gstrPayPath As String
     ''' <summary>
-    ''' These are Strings. frmRetirePayLiability copies gblnUseClientServer, gblnPayrollData and
-    ''' gblnAdministor into its report connection as the server, database and password.
+    ''' frmRetirePayLiability copies gstrUseClientServer, gstrPayrollData and gstrAdministor into
+    ''' its report connection as the server, database and password.
     ''' </summary>
-    Public gblnPayrollData As String
-    Public gblnAdministor As String
-    Public gblnPayrollCalc As String
-    Public gblnUseClientServer As String
+    Public gstrPayrollData As String
+    Public gstrAdministor As String
+    Public gstrPayrollCalc As String
+    Public gstrUseClientServer As String
     Public gadotemp As OleDbDataAdapter
     ''' <summary>
     ''' This command is created once when the module loads and is shared program-wide.
