@@ -19,11 +19,11 @@ Friend Class DBHelper
         AppName = (AppDomain.CurrentDomain.FriendlyName)
     End Function
     Protected Friend Function AppPath() As String
-        Dim kk As String
-        Dim intKK As Integer
-        kk = AppDomain.CurrentDomain.BaseDirectory
-        intKK = Len(kk)
-        AppPath = Left(kk, intKK - 1)
+        Dim strBaseDir As String
+        Dim intBaseDirLen As Integer
+        strBaseDir = AppDomain.CurrentDomain.BaseDirectory
+        intBaseDirLen = Len(strBaseDir)
+        AppPath = Left(strBaseDir, intBaseDirLen - 1)
     End Function
     Protected Friend Function AppDataPath() As String
         'VISTA: C:\ProgramData
@@ -266,7 +266,7 @@ Friend Class DBHelper
                 For i = 0 To .Columns.Count - 1
                     strColumnName = .Columns.Item(i).ColumnName
                     StrColumnType = .Columns.Item(i).DataType.ToString
-                    If Not (strColumnName = strKey1 And Not strKey1.ToString = "") Then
+                    If Not (strColumnName = strKey1 And Not strKey1 = "") Then
                         If Len(Trim(.Rows(introw).Item(i).ToString)) <> 0 Then
                             If newrow Then
                                 If StrColumnType = "System.String" Then
@@ -688,7 +688,7 @@ Friend Class DBHelper
                     strPrompt = "These item(s) could be duplicates checks. Please verify the payroll date is correct. "
                     strPrompt = strPrompt & vbCrLf & vbCrLf & "Are you sure you want to submit this data?"
                     strMsg = strTitle & strFoundName & vbCrLf & vbCrLf & strPrompt
-                    intResponse = MsgBox(strMsg, 3, "Submit Record")
+                    intResponse = MsgBox(strMsg, vbYesNoCancel, "Submit Record")
 
                     If intResponse <> vbYes Then
                         'User choose No, cancel add operation

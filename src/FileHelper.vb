@@ -180,9 +180,8 @@ Public Class FileHelper
                         strMsg = "The current payroll file contains employee information that will be permanently deleted if the employee import is continued."
                         strMsg = strMsg & vbNewLine & vbNewLine & " Would you like to continue with the employee import?"
                         intAnswer = MsgBox(strMsg, MsgBoxStyle.YesNo)
-                        ' 6 is the value of MsgBoxResult.Yes. Any other answer skips this table
-                        ' and leaves it untouched.
-                        If intAnswer = 6 Then
+                        ' Any answer other than Yes skips this table and leaves it untouched.
+                        If intAnswer = MsgBoxResult.Yes Then
                             ' Each import returns the source row count, 0 when the source table is
                             ' empty (the target is left as it is), or -1 after its own error
                             ' message. Anything not above zero takes the Else text.
@@ -206,7 +205,7 @@ Public Class FileHelper
                     strMsg = "The current payroll file contains company information that will be permanently deleted and replaced if the company import is continued."
                     strMsg = strMsg & vbNewLine & vbNewLine & " Would you like to continue with the company import?"
                     intAnswer = MsgBox(strMsg, MsgBoxStyle.YesNo)
-                    If intAnswer = 6 Then
+                    If intAnswer = MsgBoxResult.Yes Then
                         If ImportCompanyInfo(strSourceName) > 0 Then
                             strImportedTables = strImportedTables & vbNewLine & "- Company"
                         Else
@@ -826,7 +825,7 @@ Public Class FileHelper
 
             Try
 
-                FileCopy(CStr(strPath), CStr(strTargetName))
+                FileCopy(strPath, strTargetName)
                 Return True
 
             Catch ex As Exception
