@@ -44,7 +44,7 @@ Public Class QtrTaxCalcEmployer
         Dim i, intEmpCount As Integer
         Dim fltGrossIncome, fltTaxableGrossIncome, FICATaxableIncome As Single
         Dim fltNetIncome, fltSSTax, fltMedicareTax As Single
-        Dim fltIncomeTax As Single, fltGrossIncomeYTD As Single
+        Dim fltIncomeTax As Single, fltGrossSSTaxableIncome As Single
         Dim blnCollectFedUnempTax2, blnCollectStateUnempTax2 As Boolean
         Dim blnCollectCalETTTax2 As Boolean
         Dim fltFedUnempTaxQtr, fltStateUnempTaxQtr As Single
@@ -64,7 +64,7 @@ Public Class QtrTaxCalcEmployer
         fltTaxableGrossIncome = 0
         fltGrossIncome = 0
         FICATaxableIncome = 0
-        fltGrossIncomeYTD = 0
+        fltGrossSSTaxableIncome = 0
         fltNetIncome = 0
         fltSSTax = 0
         fltMedicareTax = 0
@@ -95,9 +95,7 @@ Public Class QtrTaxCalcEmployer
             fltNetIncome = tblPayrollSumsQtr.Rows(i)("SumOfNetIncome")
             fltTaxableGrossIncome = tblPayrollSumsQtr.Rows(i)("SumOfGrossTaxableIncome")
             FICATaxableIncome = tblPayrollSumsQtr.Rows(i)("SumOfGrossFICAIncome")
-            ' Despite the variable name, this holds the quarter's SS-taxable gross and is stored
-            ' in the GrossSSTaxableIncome column.
-            fltGrossIncomeYTD = tblPayrollSumsQtr.Rows(i)("SumOfGrossSSIncome")
+            fltGrossSSTaxableIncome = tblPayrollSumsQtr.Rows(i)("SumOfGrossSSIncome")
             fltSSTax = tblPayrollSumsQtr.Rows(i)("SumOfSSTax")
             fltMedicareTax = tblPayrollSumsQtr.Rows(i)("SumOfMedicareTax")
             fltIncomeTax = tblPayrollSumsQtr.Rows(i)("SumOfIncomeTax")
@@ -177,7 +175,7 @@ Public Class QtrTaxCalcEmployer
                           "LocalIncomeTax, UD1Val, UD2Val, UD3Val, UD4Val, UD5Val,UD1Desc, UD2Desc, UD3Desc, " &
                           "UD4Desc, UD5Desc,FUTATax, SUTATax, CalETTTax, FUTARate, SUTARate, CALETTRate, FUTALimit, SUTALimit, CALETTLimit) " &
                           "VALUES (" & intYear & "," & intQtr & "," & intEmpCount & "," & fltGrossIncome & "," &
-                           fltTaxableGrossIncome & "," & FICATaxableIncome & "," & fltGrossIncomeYTD & "," & fltNetIncome & "," &
+                           fltTaxableGrossIncome & "," & FICATaxableIncome & "," & fltGrossSSTaxableIncome & "," & fltNetIncome & "," &
                            fltSSTax & "," & fltMedicareTax & "," & fltIncomeTax & "," & fltStateIncomeTaxQtr & "," & fltLocalIncomeTaxQtr & "," & fltUD1ValQtr & "," &
                            fltUD2ValQtr & "," & fltUD3ValQtr & "," & fltUD4ValQtr & "," & fltUD5ValQtr
         ArrStrUpd(1) = ",'"
@@ -226,28 +224,28 @@ Public Class QtrTaxCalcEmployer
     Private Function PayrollSumsQtr(ByVal strSSN As String, ByVal intQtr As Integer, ByVal intYear As Integer) As DataTable
 
         Dim tblPayrollSums As New DataTable
-        Dim strSQL, strYearEnd2, dtmbegin2 As String
+        Dim strSQL, strQtrEnd, strQtrBegin As String
 
         Select Case intQtr
             Case 1
-                dtmbegin2 = "#1/1/" & intYear & "#"
-                strYearEnd2 = "#3/31/" & intYear & "#"
+                strQtrBegin = "#1/1/" & intYear & "#"
+                strQtrEnd = "#3/31/" & intYear & "#"
             Case 2
-                dtmbegin2 = "#4/1/" & intYear & "#"
-                strYearEnd2 = "#6/30/" & intYear & "#"
+                strQtrBegin = "#4/1/" & intYear & "#"
+                strQtrEnd = "#6/30/" & intYear & "#"
             Case 3
-                dtmbegin2 = "#7/1/" & intYear & "#"
-                strYearEnd2 = "#9/30/" & intYear & "#"
+                strQtrBegin = "#7/1/" & intYear & "#"
+                strQtrEnd = "#9/30/" & intYear & "#"
             Case 4
-                dtmbegin2 = "#10/1/" & intYear & "#"
-                strYearEnd2 = "#12/31/" & intYear & "#"
+                strQtrBegin = "#10/1/" & intYear & "#"
+                strQtrEnd = "#12/31/" & intYear & "#"
         End Select
 
         strSQL = "SELECT Year([DatePaid]) AS TaxYear, " &
                  " Sum(GrossIncome) AS SumOfGrossIncome, Sum(GrossSSTaxableIncome) AS SumOfGrossSSIncome, Sum(MedicareTax) AS SumOfMedicareTax," &
                  " Sum(LocalIncomeTax) AS SumOfLocalIncomeTax, Sum(SSTax) AS SumOfSSTax, Sum(UD1Val) AS SumOfUD1Val, Sum(UD2Val) AS SumOfUD2Val," &
                  " Sum(UD3Val) AS SumOfUD3Val, Sum(UD4Val) AS SumOfUD4Val, Sum(UD5Val) AS SumOfUD5Val FROM PayrollArchive " &
-                 " Where [DatePaid]>=#" & CType(dtmbegin2, Date).ToShortDateString() & "# AND [DatePaid]<#" & DateAdd(DateInterval.Day, 1, CType(strYearEnd2, Date)).ToShortDateString & "# AND SSN ='" &
+                 " Where [DatePaid]>=#" & CType(strQtrBegin, Date).ToShortDateString() & "# AND [DatePaid]<#" & DateAdd(DateInterval.Day, 1, CType(strQtrEnd, Date)).ToShortDateString & "# AND SSN ='" &
                  Replace(strSSN, "'", "''") & "' GROUP BY Year([DatePaid])"
         dbh.GetTable(tblPayrollSums, strSQL, dbh.strCnnPayroll)
 
@@ -263,7 +261,6 @@ Public Class QtrTaxCalcEmployer
                                 ByVal intYear As Integer) As Single
 
         Dim tblPayrollSums As New DataTable
-        Dim currentrow As DataRow
         Dim fltGrossIncome As Single
         Dim i As Integer
 
@@ -271,8 +268,7 @@ Public Class QtrTaxCalcEmployer
 
         If tblPayrollSums.Rows.Count > 0 Then
             For i = 0 To tblPayrollSums.Rows.Count - 1
-                currentrow = tblPayrollSums.Rows(i)
-                fltGrossIncome = currentrow("SumOfGrossIncome")
+                fltGrossIncome = tblPayrollSums.Rows(i)("SumOfGrossIncome")
             Next
         End If
 
@@ -300,13 +296,13 @@ Public Class QtrTaxCalcEmployer
     ''' the flag is off.
     ''' </summary>
     Private Function CalcFedUnempTaxQtr(ByVal blnCollectFedUnempTax As Boolean, ByVal strSSN As String,
-                                    ByVal intQtr As String, ByVal intYear As Integer) As Single
+                                    ByVal strQtr As String, ByVal intYear As Integer) As Single
 
         Dim objcnnPayroll As System.Data.OleDb.OleDbConnection
         Dim objcnnTaxTables As System.Data.OleDb.OleDbConnection
         Dim objcmdFederal As New System.Data.OleDb.OleDbCommand
         Dim objrdrFederal As System.Data.OleDb.OleDbDataReader
-        Dim fltTaxableGrossIncome, mlngmsngFedUnempRate, fltTotalFedUnempTaxYTD As Single
+        Dim fltTaxableGrossIncome, fltFedUnempRate, fltTotalFedUnempTaxYTD As Single
         Dim fltFedUnempTaxQuarter As Single
         Dim StrSQL, strCnnFederal As String
         Dim intMonth As Integer
@@ -369,7 +365,7 @@ Public Class QtrTaxCalcEmployer
             fltTotalFedUnempTaxYTD = msngFedUnempIncomeLimit * msngFedUnempRate
             'Need to calculate, based on quarter, how much of the income Limit has been used.
 
-            Select Case intQtr
+            Select Case strQtr
                 Case 1
                     fltGross = GrossIncomeQTR(strSSN, 1, intYear)
                     arrQtrGross(1) = GrossIncomeQTR(strSSN, 1, intYear)
@@ -437,7 +433,7 @@ Public Class QtrTaxCalcEmployer
     ''' come from the payroll database.
     ''' </summary>
     Private Function CalcStateUnempTaxQtr(ByVal blnCollectStateUnempTax As Boolean, ByVal strSSN As String,
-                                ByVal intQtr As String, ByVal intYear As Integer) As Single
+                                ByVal strQtr As String, ByVal intYear As Integer) As Single
 
         Dim objcnnPayroll As System.Data.OleDb.OleDbConnection
         Dim objcnnTaxTables As System.Data.OleDb.OleDbConnection
@@ -488,7 +484,7 @@ Public Class QtrTaxCalcEmployer
             fltTotalStateUnempTaxYTD = msngStateUnempIncomeLimit * msngStateUnempRate
             'Need to calculate, based on quarter, how much of the income Limit has been used.
 
-            Select Case intQtr
+            Select Case strQtr
                 Case 1
                     fltGross = GrossIncomeQTR(strSSN, 1, intYear)
                     arrQtrGross(1) = GrossIncomeQTR(strSSN, 1, intYear)
@@ -552,14 +548,14 @@ Public Class QtrTaxCalcEmployer
     ''' EmploymentState is CA.
     ''' </summary>
     Private Function CalcCalETTTaxQtr(ByVal blnCollectCalETTTax As Boolean, ByVal strSSN As String,
-                            ByVal intQtr As String, ByVal intYear As Integer) As Single
+                            ByVal strQtr As String, ByVal intYear As Integer) As Single
 
 
         Dim objcnnPayroll As System.Data.OleDb.OleDbConnection
         Dim objcnnTaxTables As System.Data.OleDb.OleDbConnection
         Dim objcmdFederal As New System.Data.OleDb.OleDbCommand
         Dim objrdrFederal As System.Data.OleDb.OleDbDataReader
-        Dim fltTaxableGrossIncome, mlngmsngCalETTRate, fltTotalCalETTTaxYTD As Single
+        Dim fltTaxableGrossIncome, fltCalETTRate, fltTotalCalETTTaxYTD As Single
         Dim fltCalETTTaxQuarter As Single
         Dim StrSQL, strCnnFederal As String
         Dim intMonth As Integer
@@ -603,7 +599,7 @@ Public Class QtrTaxCalcEmployer
             fltTotalCalETTTaxYTD = msngCalETTIncomeLimit * msngCalETTRate
             'Need to calculate, based on quarter, how much of the income Limit has been used.
 
-            Select Case intQtr
+            Select Case strQtr
                 Case 1
                     fltGross = GrossIncomeQTR(strSSN, 1, intYear)
                     arrQtrGross(1) = GrossIncomeQTR(strSSN, 1, intYear)
@@ -667,21 +663,21 @@ Public Class QtrTaxCalcEmployer
     Private Function CalcPayrollData(ByVal intQtr As Integer, ByVal intYear As Integer) As DataTable
 
         Dim tblPayrollSums As New DataTable
-        Dim strSQL, strYearEnd2, dtmbegin2 As String
+        Dim strSQL, strQtrEnd, strQtrBegin As String
 
         Select Case intQtr
             Case 1
-                dtmbegin2 = "#1/1/" & intYear & "#"
-                strYearEnd2 = "#3/31/" & intYear & "#"
+                strQtrBegin = "#1/1/" & intYear & "#"
+                strQtrEnd = "#3/31/" & intYear & "#"
             Case 2
-                dtmbegin2 = "#4/1/" & intYear & "#"
-                strYearEnd2 = "#6/30/" & intYear & "#"
+                strQtrBegin = "#4/1/" & intYear & "#"
+                strQtrEnd = "#6/30/" & intYear & "#"
             Case 3
-                dtmbegin2 = "#7/1/" & intYear & "#"
-                strYearEnd2 = "#9/30/" & intYear & "#"
+                strQtrBegin = "#7/1/" & intYear & "#"
+                strQtrEnd = "#9/30/" & intYear & "#"
             Case 4
-                dtmbegin2 = "#10/1/" & intYear & "#"
-                strYearEnd2 = "#12/31/" & intYear & "#"
+                strQtrBegin = "#10/1/" & intYear & "#"
+                strQtrEnd = "#12/31/" & intYear & "#"
         End Select
 
         strSQL = "SELECT Year([DateEndPeriod]) AS TaxYear,  Sum(GrossIncome) AS SumOfGrossIncome, Sum(NetIncome) AS SumOfNetIncome," &
@@ -690,7 +686,7 @@ Public Class QtrTaxCalcEmployer
                  " Sum(IncomeTax) AS SumOfIncomeTax, Sum(StateIncomeTax) AS SumOfStateIncomeTax," &
                  " Sum(LocalIncomeTax) AS SumOfLocalIncomeTax, Sum(SSTax) AS SumOfSSTax, Sum(UD1Val) AS SumOfUD1Val, Sum(UD2Val) AS SumOfUD2Val," &
                  " Sum(UD3Val) AS SumOfUD3Val, Sum(UD4Val) AS SumOfUD4Val, Sum(UD5Val) AS SumOfUD5Val FROM PayrollArchive " &
-                 " Where [DateEndPeriod]>=#" & CType(dtmbegin2, Date).ToShortDateString() & "# AND [DateEndPeriod]<#" & DateAdd(DateInterval.Day, 1, CType(strYearEnd2, Date)).ToShortDateString & "#" &
+                 " Where [DateEndPeriod]>=#" & CType(strQtrBegin, Date).ToShortDateString() & "# AND [DateEndPeriod]<#" & DateAdd(DateInterval.Day, 1, CType(strQtrEnd, Date)).ToShortDateString & "#" &
                  " GROUP BY Year([DateEndPeriod])"
         dbh.GetTable(tblPayrollSums, strSQL, dbh.strCnnPayroll)
 
@@ -705,26 +701,26 @@ Public Class QtrTaxCalcEmployer
     Private Function CountEmployees(ByVal intQtr As Integer, ByVal intYear As Integer) As Integer
         ' Function will count the employees who got paid during the qtr
         Dim tblPayrollEmployeeCount As New DataTable
-        Dim strSQL, strYearEnd2, dtmbegin2 As String
+        Dim strSQL, strQtrEnd, strQtrBegin As String
 
 
         Select Case intQtr
             Case 1
-                dtmbegin2 = "#1/1/" & intYear & "#"
-                strYearEnd2 = "#3/31/" & intYear & "#"
+                strQtrBegin = "#1/1/" & intYear & "#"
+                strQtrEnd = "#3/31/" & intYear & "#"
             Case 2
-                dtmbegin2 = "#4/1/" & intYear & "#"
-                strYearEnd2 = "#6/30/" & intYear & "#"
+                strQtrBegin = "#4/1/" & intYear & "#"
+                strQtrEnd = "#6/30/" & intYear & "#"
             Case 3
-                dtmbegin2 = "#7/1/" & intYear & "#"
-                strYearEnd2 = "#9/30/" & intYear & "#"
+                strQtrBegin = "#7/1/" & intYear & "#"
+                strQtrEnd = "#9/30/" & intYear & "#"
             Case 4
-                dtmbegin2 = "#10/1/" & intYear & "#"
-                strYearEnd2 = "#12/31/" & intYear & "#"
+                strQtrBegin = "#10/1/" & intYear & "#"
+                strQtrEnd = "#12/31/" & intYear & "#"
         End Select
 
         strSQL = "SELECT Distinct [SSN] FROM PayrollArchive " &
-                 " Where [DateEndPeriod]>=#" & CType(dtmbegin2, Date).ToShortDateString() & "# AND [DateEndPeriod]<#" & DateAdd(DateInterval.Day, 1, CType(strYearEnd2, Date)).ToShortDateString & "#"
+                 " Where [DateEndPeriod]>=#" & CType(strQtrBegin, Date).ToShortDateString() & "# AND [DateEndPeriod]<#" & DateAdd(DateInterval.Day, 1, CType(strQtrEnd, Date)).ToShortDateString & "#"
         dbh.GetTable(tblPayrollEmployeeCount, strSQL, dbh.strCnnPayroll)
 
         CountEmployees = tblPayrollEmployeeCount.Rows.Count
