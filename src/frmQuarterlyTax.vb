@@ -17,14 +17,12 @@ Partial Public Class frmQuarterlyTax
     End Sub
 
         Private Sub frmQuarterlyTax_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-            Dim str As String
-            str = _
+            lblDescription.Text = _
             "This form allows you to display a Quarterly Tax Report.  " + _
             "The Federal Unemployment Tax Rate and State Unemployment Tax Rate used in the Quarterly tax Report can be manually set.  " + _
             "Guidance information for these taxes has also been included. " + _
             "For state unemployment tax guidance, use the [Select State] selection control located under the 'Guidance - State Unemployment Tax' Section.  " + _
             "This will display guidance ranges and values for the tax rate and limit of the selected state.   "
-            lblDescription.Text = str
             Try
                 'Display guidelines from the States Table Select Control - Bind the table with the state Select Control
                 Dim States As New DataTable
@@ -73,14 +71,13 @@ Partial Public Class frmQuarterlyTax
                     Me.cboTaxYear.DataSource = dtTax
 
                     Dim dtTaxFUR As New DataTable
-                    Dim strTaxYear As Integer
-                    strTaxYear = Me.cboTaxYear.SelectedValue
+                    Dim intTaxYear As Integer
+                    intTaxYear = Me.cboTaxYear.SelectedValue
                     ' This takes the latest federal rate at or before the selected year. For
                     ' example, with rows for years 10 and 13 and 15 selected, it uses the year-13
                     ' rate.
-                    Dim strSqlFUR As String = "SELECT TOP 1 [TAXYEAR],*  FROM TaxRatesFederal  Where [ABBR] = 'FUR' And [TaxYear]<=" & strTaxYear & "  Order by [TaxYear] DESC"
+                    Dim strSqlFUR As String = "SELECT TOP 1 [TAXYEAR],*  FROM TaxRatesFederal  Where [ABBR] = 'FUR' And [TaxYear]<=" & intTaxYear & "  Order by [TaxYear] DESC"
                     Dim TaxRateFUR As Single
-                    Dim strFUR As String
                     dbh.GetTable(dtTaxFUR, strSqlFUR, dbh.strCnnTaxtable)
                     If dtTaxFUR.Rows.Count > 0 Then
                         ' TaxRate is stored as a fraction and shown as a percent, so 0.06 becomes
@@ -88,8 +85,7 @@ Partial Public Class frmQuarterlyTax
                         TaxRateFUR = dtTaxFUR.Rows(0).Item("TaxRate") * 100
 
                     End If
-                    strFUR = "Federal Unemployment Tax Rate Maximum is (%) " & TaxRateFUR
-                    Me.lblFUTADefaultRate.Text = strFUR
+                    Me.lblFUTADefaultRate.Text = "Federal Unemployment Tax Rate Maximum is (%) " & TaxRateFUR
 
                     Me.btnContinue.Enabled = True
                 Else
@@ -143,10 +139,8 @@ Partial Public Class frmQuarterlyTax
     Private Sub cboState_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cboState.KeyPress
 
         'Code added to cause the Tab key to fire when the enter key was pressed.
-        Dim test As Integer
-        test = Asc(e.KeyChar)
         ' 13 is Enter. It moves focus like Tab, and Handled stops the key from reaching the combo.
-        If test = 13 Then
+        If Asc(e.KeyChar) = 13 Then
             ProcessTabKey(True)
             e.Handled = True
         End If
@@ -161,9 +155,9 @@ Partial Public Class frmQuarterlyTax
     Private Sub UpdateStateUnempTax()
     'Replace any existing state unemployment entry for the year with the user's values
     Dim dt As New DataTable
-    Dim strYear As Integer
+    Dim intYear As Integer
     Dim tUnempTaxRate, tUnempWageLimit As Single
-    strYear = cboTaxYear.SelectedValue
+    intYear = cboTaxYear.SelectedValue
     If Not IsNumeric(cboTaxYear.SelectedValue) Then
         Exit Sub
     End If
@@ -181,18 +175,18 @@ Partial Public Class frmQuarterlyTax
 
     ' Deleting first keeps at most one SUTA row per year, and LoadUserTaxInputs reads only
     ' Rows(0).
-    Dim strTaxRateTax As String = "Delete * from UserTaxRates Where TaxYear =" & strYear & "And Abbr='SUTA'"
+    Dim strTaxRateTax As String = "Delete * from UserTaxRates Where TaxYear =" & intYear & "And Abbr='SUTA'"
     DBHelper.DBExecuteNonQuery(strTaxRateTax, dbh.strCnnPayroll)
-    strTaxRateTax = "INSERT INTO UserTaxRates  (ABBR, TaxYear,Taxrate,IncomeLimit ) VALUES ('SUTA', " & strYear & "," & tUnempTaxRate & "," & tUnempWageLimit & ")"
+    strTaxRateTax = "INSERT INTO UserTaxRates  (ABBR, TaxYear,Taxrate,IncomeLimit ) VALUES ('SUTA', " & intYear & "," & tUnempTaxRate & "," & tUnempWageLimit & ")"
     DBHelper.DBExecuteNonQuery(strTaxRateTax, dbh.strCnnPayroll)
 
 End Sub
 Private Sub UpdateFedUnempTax()
     'Replace any existing federal unemployment entry for the year with the user's values
     Dim dt As New DataTable
-    Dim strYear As Integer
+    Dim intYear As Integer
     Dim tUnempTaxRate, tUnempWageLimit As Single
-    strYear = cboTaxYear.SelectedValue
+    intYear = cboTaxYear.SelectedValue
     If Not IsNumeric(cboTaxYear.SelectedValue) Then
         Exit Sub
     End If
@@ -206,26 +200,26 @@ Private Sub UpdateFedUnempTax()
     ' FUTA takes no user wage limit, so it is always stored as 0.
     tUnempWageLimit = 0
 
-    Dim strTaxRateTax As String = "Delete * from UserTaxRates Where TaxYear =" & strYear & "And Abbr='FUTA'"
+    Dim strTaxRateTax As String = "Delete * from UserTaxRates Where TaxYear =" & intYear & "And Abbr='FUTA'"
     DBHelper.DBExecuteNonQuery(strTaxRateTax, dbh.strCnnPayroll)
-    strTaxRateTax = "INSERT INTO UserTaxRates  (ABBR, TaxYear,Taxrate,IncomeLimit ) VALUES ('FUTA', " & strYear & "," & tUnempTaxRate & "," & tUnempWageLimit & ")"
+    strTaxRateTax = "INSERT INTO UserTaxRates  (ABBR, TaxYear,Taxrate,IncomeLimit ) VALUES ('FUTA', " & intYear & "," & tUnempTaxRate & "," & tUnempWageLimit & ")"
     DBHelper.DBExecuteNonQuery(strTaxRateTax, dbh.strCnnPayroll)
 
 End Sub
 
     Private Sub LoadUserTaxInputs()
-        'Phase2Update to include user input for Taxes to include in Quarterly Tax Report
+        'Loads the user input for Taxes to include in Quarterly Tax Report
         Dim dtSUTA As New DataTable
         Dim dtFUTA As New DataTable
 
         Dim strSUTA As String
         Dim strFUTA As String
-        Dim strTaxYear As Integer
+        Dim intTaxYear As Integer
 
         ' This runs on each year change. Years with no saved entries show empty boxes.
-        strTaxYear = cboTaxYear.SelectedValue
+        intTaxYear = cboTaxYear.SelectedValue
 
-        strSUTA = "Select * from UserTaxRates where TaxYear =" & strTaxYear & " And Abbr='SUTA'"
+        strSUTA = "Select * from UserTaxRates where TaxYear =" & intTaxYear & " And Abbr='SUTA'"
 
         dbh.GetTable(dtSUTA, strSUTA, dbh.strCnnPayroll)
         If dtSUTA.Rows.Count > 0 Then
@@ -238,7 +232,7 @@ End Sub
 
         End If
 
-        strFUTA = "Select * from UserTaxRates where TaxYear =" & strTaxYear & " And Abbr='FUTA'"
+        strFUTA = "Select * from UserTaxRates where TaxYear =" & intTaxYear & " And Abbr='FUTA'"
 
         dbh.GetTable(dtFUTA, strFUTA, dbh.strCnnPayroll)
         If dtFUTA.Rows.Count > 0 Then
