@@ -209,8 +209,7 @@ Partial Public Class frmEmployee
             ' Only existing employees are pushed into temp wage data, after their row is saved.
             ' The SSN comes from the saved row, not the text box.
             If Not mblnAdd Then
-                Dim strSSN As String = CStr(mdtEmployee.Rows(0).Item("SSN"))
-                UpdateTempWageWithEmployeeData(strSSN)
+                UpdateTempWageWithEmployeeData(CStr(mdtEmployee.Rows(0).Item("SSN")))
             End If
 
             ' Only when adding. On a match, False is returned before btnCancel is disabled and
