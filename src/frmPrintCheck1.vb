@@ -462,19 +462,16 @@ Public Class frmPrintCheck1
     End Sub
 
     Private Sub btnCheckdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckdate.Click
-        Dim strCheckDate As String
-
         If IsDate(Me.txtCheckDate.Text) = False Then
             MsgBox("Please Select a Check Date", MsgBoxStyle.OkOnly, "DorneVia")
             Call Me.Refresh()
         Else
             'Call the function that updates the CheckDate in the database.
-            strCheckDate = Me.txtCheckDate.Text
             ' Order matters here. The check date is written first, then the typed check numbers
             ' are saved, and only then is the grid reloaded from the database. Reloading before
             ' saving would replace the grid with the stored values and drop the typed numbers. The
             ' save and reload still run when UpdateCheckDate exits early.
-            Call Me.UpdateCheckDate(strCheckDate)
+            Call Me.UpdateCheckDate(Me.txtCheckDate.Text)
 
             '-- Get the datagrid values for check number 
             '   select statement does not exist because
@@ -501,16 +498,16 @@ Public Class frmPrintCheck1
         Dim blnUpdate As Boolean = False
         Dim strUpdateQuery As String
         Dim blnFirst As Boolean
-        Dim intCheckboxCheck As Boolean = False
+        Dim blnCheckboxCheck As Boolean = False
 
         'Test for an item being selected
         For intRow = 0 To Me.mdtEmployeesDG.Rows.Count - 1
             If CBool(Me.mdtEmployeesDG.Rows(intRow)("chkbox")) = True Then
-                intCheckboxCheck = True
+                blnCheckboxCheck = True
             End If
         Next
 
-        If intCheckboxCheck = True Then
+        If blnCheckboxCheck = True Then
             'Check that we have a valid date first.  Then Update the record.
             If IsDate(strCheckDate) = False Then
                 MsgBox("Please select a valid date.", MsgBoxStyle.OkOnly, "DorneVia")
@@ -613,17 +610,17 @@ Public Class frmPrintCheck1
         Dim intRow As Integer
         Dim strEmpID As String
         Dim blnBuild As Boolean = False
-        Dim intCheckboxCheck As Boolean = False
+        Dim blnCheckboxCheck As Boolean = False
         Dim blnFirst As Boolean
 
         'Test for an item being selected
         For intRow = 0 To Me.mdtEmployeesDG.Rows.Count - 1
             If CBool(Me.mdtEmployeesDG.Rows(intRow)("chkbox")) = True Then
-                intCheckboxCheck = True
+                blnCheckboxCheck = True
             End If
         Next
 
-        If intCheckboxCheck = True Then
+        If blnCheckboxCheck = True Then
 
             ' This query is handed to the report and runs later, after InsertTempCheckTable below
             ' has refilled TempCheckYTD. The inner join keeps only employees with a TempCheckYTD
