@@ -39,10 +39,8 @@ Public Class frmSetupDeductItem
 
     Private Sub frmSetupDeductItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dt As New DataTable
-        Dim mstrQuery As String
 
-        mstrQuery = "SELECT *  FROM UDPayrollDeductions Order by  ID"
-        dbh.GetTable(dt, mstrQuery, mstrCnnPayroll)
+        dbh.GetTable(dt, "SELECT *  FROM UDPayrollDeductions Order by  ID", mstrCnnPayroll)
 
         ' Seeding happens only when the table is completely empty. Everything below indexes
         ' Rows(0) to Rows(4) by position, so the table must hold at least five rows ordered by ID.
@@ -51,11 +49,9 @@ Public Class frmSetupDeductItem
         If dt.Rows.Count <= 0 Then
             Dim x As Integer
             For x = 1 To 5
-                Dim mstrQuery1 As String
                 ' IDs 1 to 5 give the ORDER BY ID positions that map row 0 to slot 1 through row 4
                 ' to slot 5.
-                mstrQuery1 = "INSERT INTO UDPayrollDeductions (ID) VALUES (" & x & ")"
-                DBHelper.DBExecuteNonQuery(mstrQuery1, mstrCnnPayroll)
+                DBHelper.DBExecuteNonQuery("INSERT INTO UDPayrollDeductions (ID) VALUES (" & x & ")", mstrCnnPayroll)
             Next
         End If
 
@@ -92,8 +88,7 @@ Public Class frmSetupDeductItem
             ' constructor stays attached across reloads.
             mdtReadDB.Clear()
 
-            ' This sets the class field that SaveToDatabase later passes to SaveDataTableToDB. The
-            ' same name declared in the Load handler is a local and never reaches the field, so a
+            ' This sets the class field that SaveToDatabase later passes to SaveDataTableToDB, so a
             ' save only works after this method has run.
             mstrQuery = "SELECT *  FROM UDPayrollDeductions Order by  ID"
             dbh.GetTable(mdtReadDB, mstrQuery, mstrCnnPayroll)
@@ -153,7 +148,7 @@ Public Class frmSetupDeductItem
     ''' btnSave.Enabled serves as the unsaved-changes flag. If ValidData fails the edits stay
     ''' unsaved and the closing is cancelled, so the marked fields can be corrected or cancelled.
     ''' </summary>
-    Private Sub frmSetupWageItem_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmSetupDeductItem_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If btnSave.Enabled Then
             BntCompany_Click(sender, e)
             e.Cancel = btnSave.Enabled
@@ -651,8 +646,8 @@ Public Class frmSetupDeductItem
     End Sub
     Private Function msgEditRecord() As Boolean
         Dim strMsg As String
-        Dim int1 As Integer
-        Dim blnExit As Boolean = False
+        Dim intButtonPressed As Integer
+        Dim blnAnsw As Boolean = False
 
         strMsg = "Warning, this item has already been associated with payroll data." & vbCrLf & vbCrLf
         strMsg += "Changing it may cause errors on summary reports and Year-To-Date calculations where payroll deductions are included." & " It is highly recommended that this description not be changed." & " If it must be change, the new description must be equivalent in meaning to the old description."
@@ -660,16 +655,16 @@ Public Class frmSetupDeductItem
 
         ' MsgBox returns a MsgBoxResult. Only Yes allows the edit; closing the dialog counts as
         ' No.
-        int1 = MsgBox(strMsg, MsgBoxStyle.YesNo, "WARNING!")
+        intButtonPressed = MsgBox(strMsg, MsgBoxStyle.YesNo, "WARNING!")
         ' Repaints the form area that the dialog covered before the caller enables controls.
         Refresh()
 
 
-        If int1 = MsgBoxResult.Yes Then
-            blnExit = True
+        If intButtonPressed = MsgBoxResult.Yes Then
+            blnAnsw = True
         End If
 
-        Return blnExit
+        Return blnAnsw
     End Function
 
     Protected Sub SaveToDatabase()
@@ -846,11 +841,9 @@ Public Class frmSetupDeductItem
 
     'Change Linklable to link to url by Default browser
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Dim strUrl As String
-        strUrl = "http://www.irs.gov/formspubs/index.html/"
         ' On .NET Framework, Process.Start with a URL string goes through the shell, which opens
         ' the default browser.
-        Process.Start(strUrl)
+        Process.Start("http://www.irs.gov/formspubs/index.html/")
         e.Link.Visited = True
 
     End Sub
