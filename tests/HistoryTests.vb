@@ -1,5 +1,4 @@
 Option Strict Off
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' Payroll history (frmHistory): browse, delete the current record, delete history.

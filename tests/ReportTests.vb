@@ -1,6 +1,5 @@
 Option Strict Off
 Imports System.IO
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' Printing checks (frmPrintCheck, frmPrintCheck1, frmCheckMargin, formreport "ChecksRpt") and the

@@ -1,5 +1,4 @@
 Option Strict Off
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' The retirement pay liability report (frmRetirePayLiability, rptRetirePayLiability,
